@@ -1,0 +1,97 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class f_rcotizaciones
+    Inherits System.Windows.Forms.Form
+
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
+    'Se puede modificar usando el Diseñador de Windows Forms.  
+    'No lo modifique con el editor de código.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim ReportDataSource1 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Dim ReportDataSource2 As Microsoft.Reporting.WinForms.ReportDataSource = New Microsoft.Reporting.WinForms.ReportDataSource()
+        Me.ReportViewer1 = New Microsoft.Reporting.WinForms.ReportViewer()
+        Me.dteproDataSet = New DTE_Pro.dteproDataSet()
+        Me.datosgeneralesBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.datosgeneralesTableAdapter = New DTE_Pro.dteproDataSetTableAdapters.datosgeneralesTableAdapter()
+        Me.cotizaciones_detalleBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.cotizaciones_detalleTableAdapter = New DTE_Pro.dteproDataSetTableAdapters.cotizaciones_detalleTableAdapter()
+        CType(Me.dteproDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.datosgeneralesBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.cotizaciones_detalleBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'ReportViewer1
+        '
+        Me.ReportViewer1.Dock = System.Windows.Forms.DockStyle.Fill
+        ReportDataSource1.Name = "datosgenerales"
+        ReportDataSource1.Value = Me.datosgeneralesBindingSource
+        ReportDataSource2.Name = "cotizaciones"
+        ReportDataSource2.Value = Me.cotizaciones_detalleBindingSource
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource1)
+        Me.ReportViewer1.LocalReport.DataSources.Add(ReportDataSource2)
+        Me.ReportViewer1.LocalReport.ReportEmbeddedResource = "DTE_Pro.r_cotizacion.rdlc"
+        Me.ReportViewer1.Location = New System.Drawing.Point(0, 0)
+        Me.ReportViewer1.Name = "ReportViewer1"
+        Me.ReportViewer1.Size = New System.Drawing.Size(820, 561)
+        Me.ReportViewer1.TabIndex = 0
+        '
+        'dteproDataSet
+        '
+        Me.dteproDataSet.DataSetName = "dteproDataSet"
+        Me.dteproDataSet.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'datosgeneralesBindingSource
+        '
+        Me.datosgeneralesBindingSource.DataMember = "datosgenerales"
+        Me.datosgeneralesBindingSource.DataSource = Me.dteproDataSet
+        '
+        'datosgeneralesTableAdapter
+        '
+        Me.datosgeneralesTableAdapter.ClearBeforeFill = True
+        '
+        'cotizaciones_detalleBindingSource
+        '
+        Me.cotizaciones_detalleBindingSource.DataMember = "cotizaciones_detalle"
+        Me.cotizaciones_detalleBindingSource.DataSource = Me.dteproDataSet
+        '
+        'cotizaciones_detalleTableAdapter
+        '
+        Me.cotizaciones_detalleTableAdapter.ClearBeforeFill = True
+        '
+        'f_rcotizaciones
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(820, 561)
+        Me.Controls.Add(Me.ReportViewer1)
+        Me.Name = "f_rcotizaciones"
+        Me.Text = "f_rcotizaciones"
+        CType(Me.dteproDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.datosgeneralesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.cotizaciones_detalleBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents ReportViewer1 As Microsoft.Reporting.WinForms.ReportViewer
+    Friend WithEvents datosgeneralesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents dteproDataSet As DTE_Pro.dteproDataSet
+    Friend WithEvents cotizaciones_detalleBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents datosgeneralesTableAdapter As DTE_Pro.dteproDataSetTableAdapters.datosgeneralesTableAdapter
+    Friend WithEvents cotizaciones_detalleTableAdapter As DTE_Pro.dteproDataSetTableAdapters.cotizaciones_detalleTableAdapter
+End Class
