@@ -75,7 +75,6 @@ Partial Public Class f_administradordte
 
     End Sub
 
-    Private WithEvents pd58 As PrintDocument
     Public Sub ImprimirTicket()
         ' Only the exact value "no" selects the wide printer document. Any other value prints
         ' through pd58.

@@ -95,7 +95,7 @@ emisor_correo, ambiente, token, clave_publica, clave_privada, clave_api As Strin
         clave_publica = TextoSeguro(f_menu.dconsulta.Rows(0).Cells(23).Value)
         clave_privada = TextoSeguro(f_menu.dconsulta.Rows(0).Cells(24).Value)
         clave_api = TextoSeguro(f_menu.dconsulta.Rows(0).Cells(25).Value)
-        pieticket = TextoSeguro(f_menu.dconsulta.Rows(0).Cells(34).Value)
+        pieticket = TextoSeguro(f_menu.dconsulta.Rows(0).Cells("pieticket").Value)
     End Sub
 
     Sub sumar()

@@ -38,8 +38,8 @@ Public Class f_datosgenerales
 
 
         'ESTAS LINEAS CARGAN EL LOGO
-        If Not IsDBNull(f_menu.dconsulta.Rows(0).Cells("logo").Value) Then
-            Dim imgBytes As Byte() = f_menu.dconsulta.Rows(0).Cells("logo").Value
+        If Not IsDBNull(CType(f_menu.dconsulta.DataSource, DataTable).Rows(0)("logo")) Then
+            Dim imgBytes As Byte() = CType(f_menu.dconsulta.DataSource, DataTable).Rows(0)("logo")
             Using ms As New MemoryStream(imgBytes)
                 tlogo.Image = Image.FromStream(ms)
             End Using

@@ -135,6 +135,31 @@ Public Class f_formadepagos
         End If
     End Sub
 
+    ' Total of the document, set by emisordte before ShowDialog; it reads the amounts after OK.
+    Public totalapagar As Decimal
+
+    ''' <summary>
+    ''' Amount of a payment box; FormatearMonto keeps only digits read as cents, so "1,234.50" is 1234.50.
+    ''' </summary>
+    Public Function monto(ByVal txt As TextBox) As Decimal
+        Dim soloDigitos As String = ""
+        For Each c As Char In txt.Text
+            If Char.IsDigit(c) Then soloDigitos &= c
+        Next
+        If soloDigitos = "" Then Return 0
+        Return CDec(soloDigitos) / 100
+    End Function
+
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        Dim pagos As Decimal = monto(tefectivo) + monto(ttarjeta) + monto(tcheque) + monto(ttransferencia) + monto(totraformadepago)
+        If pagos < totalapagar Then
+            MsgBox("El pago ($ " & pagos.ToString("n2") & ") es menor que el total a pagar ($ " & totalapagar.ToString("n2") & ").", vbExclamation)
+            tefectivo.Focus()
+            Exit Sub
+        End If
+        Me.DialogResult = DialogResult.OK
+    End Sub
+
     Private Sub f_formadepagos_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Each assignment goes through Monto_TextChanged, which keeps "0.00".
         tefectivo.Text = "0.00"

@@ -196,7 +196,7 @@ Partial Public Class f_menu
         Me.clave_publica = Me.dconsulta.Rows(0).Cells(23).Value
         Me.clave_privada = Me.dconsulta.Rows(0).Cells(24).Value
         Me.clave_api = Me.dconsulta.Rows(0).Cells(25).Value
-        Me.pieticket = Me.dconsulta.Rows(0).Cells(34).Value.ToString
+        Me.pieticket = Me.dconsulta.Rows(0).Cells("pieticket").Value.ToString
     End Sub
 
     Private Sub f_menu_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed

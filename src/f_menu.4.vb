@@ -143,6 +143,8 @@ Partial Public Class f_menu
             ' --- 1. CARGAS SENCILLAS PRIMERO ---
             valor_propina = 0.0F
             restablecertipodte = "Factura" ' Esto previo al inicio
+            verificar_y_crear_tabla_productos_familia()
+            verificar_y_crear_objetos_saldo()
             datosgenerales()
             ConfigurarColumnasSucursalesOptimizado()
             CargarPendientesExistenciasSoloAviso()

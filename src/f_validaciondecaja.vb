@@ -18,7 +18,7 @@ Public Class f_validaciondecaja
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        My.Forms.f_menu.dconsulta.DataSource = data.consultar("Select * from caja where caja = '" & MySqlHelper.EscapeString(tcaja.Text) & "' and contrasena = '" & MySqlHelper.EscapeString(tcontraseña.Text) & "' ")
+        My.Forms.f_menu.dconsulta.DataSource = data.consultar("Select * from caja where nombre = '" & MySqlHelper.EscapeString(tcaja.Text) & "' and contrasena = '" & MySqlHelper.EscapeString(tcontraseña.Text) & "' ")
     End Sub
 
 End Class
