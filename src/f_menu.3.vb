@@ -10,7 +10,7 @@ Partial Public Class f_menu
     Sub actualizarexistencia()
         Dim nombreArchivo As String = "C:\dte\actualizarexistencias.txt"
         Dim carpeta As String = Path.GetDirectoryName(nombreArchivo)
-        If Not Directory.Exists(carpeta) Then
+        If carpeta <> "" AndAlso Not Directory.Exists(carpeta) Then
             Directory.CreateDirectory(carpeta)
         End If
         Using escritor As StreamWriter = File.AppendText(nombreArchivo)

@@ -16,6 +16,10 @@ Public Class pos_venta
         bbuscarcliente.Visible = False
         bactividad.Visible = False
         bbuscarproducto.Visible = False
+        ' In the places of the buttons they stand for, as the emisor's layout came out scaled.
+        bcliente.SetBounds(bactividad.Left, bactividad.Top, bbuscarcliente.Right - bactividad.Left, bactividad.Height)
+        bbuscar.Bounds = bbuscarproducto.Bounds
+        dproductos.Bounds = ddatos.Bounds
         clienteelegido("CLIENTE FINAL", "")
     End Sub
 

@@ -180,4 +180,39 @@ Public Class PosTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub PosVenta_SinCajaAbierta_LaPideConSuContrasena()
+        PruebaBase.Preparar()
+        DTE_Pro.My.MyProject.Forms.f_menu.tsucursal.Text = "SUC1"
+        DTE_Pro.My.MyProject.Forms.emisordte.idcaja = 0
+        PruebaBase.Ejecutar("INSERT INTO caja (fechainicio, fechainicio_count, nombre, contrasena, sucursal, apertura, estado) VALUES ('1/1/2025', 366, 'CAJA POS CLAVE', '999', 'SUC1', 20, 'ACTIVA')")
+        Dim idcaja As Integer = CInt(PruebaBase.Sql("SELECT MAX(id) FROM caja").Rows(0)(0))
+        ' Answers f_validaciondecaja as the cashier would: the register and its password.
+        Dim t As New System.Windows.Forms.Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each v As f_validaciondecaja In Application.OpenForms.OfType(Of f_validaciondecaja).ToList
+                                   t.Stop()
+                                   v.tcaja.SelectedIndex = v.tcaja.FindStringExact("CAJA POS CLAVE")
+                                   v.tcontraseña.Text = "999"
+                                   v.Button1.PerformClick()
+                               Next
+                           End Sub
+        t.Start()
+        Dim f As New pos_venta()
+        f.Show()
+        Try
+            For i As Integer = 1 To 40
+                Application.DoEvents()
+                If f.idcaja > 0 Then Exit For
+                Threading.Thread.Sleep(50)
+            Next
+            t.Stop()
+            Assert.Equal(idcaja, f.idcaja)
+            Assert.Equal("CAJA POS CLAVE", f.caja)
+            Assert.Contains("CAJA POS CLAVE", f.lcaja.Text)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
 End Class

@@ -9,7 +9,8 @@ Imports Xunit
 ''' </summary>
 Public Module PruebaBase
     Public Const Servidor As String = "server=127.0.0.1;port=3306;user id=dtepro;password=dtepro;"
-    Public Const Base As String = "dtepro_test"
+    ' DTEPRO_TEST_DB names another test database, so that two checkouts can run their tests at once.
+    Public ReadOnly Base As String = If(Environment.GetEnvironmentVariable("DTEPRO_TEST_DB"), "dtepro_test")
     Private preparado As Boolean = False
 
     Public ReadOnly Property Cadena As String
