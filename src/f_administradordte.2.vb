@@ -55,7 +55,7 @@ Partial Public Class f_administradordte
         If Not Directory.Exists(folderPath) Then Directory.CreateDirectory(folderPath)
 
         Dim cu_qr As String = "codigo_qr.png"
-        Dim ruta As String = Path.Combine(folderPath, cu_qr)
+        Dim ruta As String = folderPath & "\" & cu_qr
 
         ' Same fixed file every call, so each run overwrites the previous image.
         _image.Save(ruta, ImageFormat.Png)

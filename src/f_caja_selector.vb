@@ -10,8 +10,6 @@ Public Class f_caja_selector
     End Sub
 
     Private Sub f_caja_selector_Shown(sender As Object, e As EventArgs) Handles Me.Shown
-        tsucursal.Text = f_menu.tsucursal.Text
-        TextBoxX1.Text = f_menu.tcodigoestablecimiento.Text
         If tcaja.Items.Count = 0 Then
             MsgBox("No hay cajas activas en la sucursal " & f_menu.tsucursal.Text & "." & vbCrLf & "Abra una en Caja > Administrador de Cajas.", vbExclamation)
             Me.Close()

@@ -33,6 +33,7 @@ Partial Class f_nuevaconexion
         Me.LabelX4 = New DevComponents.DotNetBar.LabelX()
         Me.lblestado = New DevComponents.DotNetBar.Controls.TextBoxX()
         Me.LabelX5 = New DevComponents.DotNetBar.LabelX()
+        Me.txtpassword = New DevComponents.DotNetBar.Controls.TextBoxX()
         Me.bprobarconexion = New System.Windows.Forms.Button()
         Me.bcrearbase = New System.Windows.Forms.Button()
         Me.bguardarconexion = New System.Windows.Forms.Button()
@@ -203,6 +204,16 @@ Partial Class f_nuevaconexion
         Me.LabelX5.TabIndex = 23
         Me.LabelX5.Text = "ESTADO"
         '
+        'txtpassword
+        '
+        Me.txtpassword.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.txtpassword.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtpassword.Location = New System.Drawing.Point(110, 316)
+        Me.txtpassword.Name = "txtpassword"
+        Me.txtpassword.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
+        Me.txtpassword.Size = New System.Drawing.Size(315, 26)
+        Me.txtpassword.WatermarkText = "PASSWORD"
+        '
         'bprobarconexion
         '
         Me.bprobarconexion.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -244,6 +255,7 @@ Partial Class f_nuevaconexion
         Me.Controls.Add(Me.LabelX2)
         Me.Controls.Add(Me.LabelX1)
         Me.Controls.Add(Me.lblestado)
+        Me.Controls.Add(Me.txtpassword)
         Me.Controls.Add(Me.txtdatabase)
         Me.Controls.Add(Me.txtuser)
         Me.Controls.Add(Me.txtport)
@@ -267,6 +279,7 @@ Partial Class f_nuevaconexion
     Friend WithEvents txtdatabase As DevComponents.DotNetBar.Controls.TextBoxX
     Friend WithEvents LabelX4 As DevComponents.DotNetBar.LabelX
     Friend WithEvents lblestado As DevComponents.DotNetBar.Controls.TextBoxX
+    Friend WithEvents txtpassword As DevComponents.DotNetBar.Controls.TextBoxX
     Friend WithEvents LabelX5 As DevComponents.DotNetBar.LabelX
     Friend WithEvents bprobarconexion As System.Windows.Forms.Button
     Friend WithEvents bcrearbase As System.Windows.Forms.Button

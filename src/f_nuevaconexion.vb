@@ -81,7 +81,7 @@ Partial Public Class f_nuevaconexion
         Return "server=" & txtserver.Text.Trim &
                ";port=" & txtport.Text.Trim &
                ";user id=" & txtuser.Text.Trim &
-               ";password=" & lblestado.Text &
+               ";password=" & txtpassword.Text &
                ";SslMode=Preferred;Connection Timeout=10;"
     End Function
 
@@ -268,7 +268,7 @@ Partial Public Class f_nuevaconexion
                                              "server=" & txtserver.Text.Trim & ";" & vbCrLf &
                                              "port=" & txtport.Text.Trim & ";" & vbCrLf &
                                              "user id=" & txtuser.Text.Trim & ";" & vbCrLf &
-                                             "password=" & lblestado.Text & ";" & vbCrLf &
+                                             "password=" & txtpassword.Text & ";" & vbCrLf &
                                              "database=" & txtdatabase.Text.Trim & ";" & vbCrLf &
                                              "SslMode=Preferred;" & vbCrLf &
                                              "Connection Timeout=10;"
