@@ -178,6 +178,8 @@ Public Class contingencia
 
     Private Sub contingencia_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         crear_tabla_contingencia_sellos_si_no_existe()
+        ' The credentials read below from emisordte, current even when only pos_venta was opened.
+        My.Forms.emisordte.cargaremisor()
         ttipocontingencia.Items.Clear()
         ttipocontingencia.Items.Add("1 - No disponibilidad de sistema del MH")
         ttipocontingencia.Items.Add("2 - No disponibilidad de sistema del emisor")

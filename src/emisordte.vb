@@ -55,6 +55,12 @@ Public Class emisordte
         mostrarcaja()
         sumar()
         Me.ActiveControl = tcodigodebarras
+        ' The screens that work on the documents transmitted here: on the right-click menu and F8 / F9.
+        Dim menu As New ContextMenuStrip()
+        menu.Items.Add("Contingencia [F8]", Nothing, Sub() contingencia.Show())
+        menu.Items.Add("Pruebas DTE - Masivo [F9]", Nothing, Sub() pruebasdte.Show())
+        Me.ContextMenuStrip = menu
+        Panel1.ContextMenuStrip = menu
     End Sub
 
     Sub cargaremisor()
@@ -204,6 +210,8 @@ Public Class emisordte
             Case Keys.F2 : bbuscarproducto.PerformClick()
             Case Keys.F3 : bbuscarcliente.PerformClick()
             Case Keys.F12 : bfacturar.PerformClick()
+            Case Keys.F8 : contingencia.Show()
+            Case Keys.F9 : pruebasdte.Show()
         End Select
     End Sub
 
@@ -405,7 +413,7 @@ Public Class emisordte
                     "@fp_tarjeta", fp_tarjeta, "@fp_transferencia", fp_transferencia, "@fp_transferencia_ref", fp_transferencia_ref, "@fp_otros", fp_otros, "@fp_otros_ref", fp_otros_ref,
                     "@codigogeneracion", codigogeneracion, "@numerodecontrol", numerodecontrol, "@fechayhora", fecha.ToString("yyyy-MM-dd HH:mm:ss"),
                     "@emisor_codigo", estableciemientoypuntodeventa, "@valorenletras", letras(totalapagar), "@qr", qr, "@json", json.ToString(Newtonsoft.Json.Formatting.None),
-                    "@documentorelacionado", If(relacionado Is Nothing, "", relacionado("idoperacion").ToString), "@desde", desde, "@para", para, "@metodo", metododeingreso,
+                    "@documentorelacionado", If(relacionado Is Nothing, "0", relacionado("idoperacion").ToString), "@desde", desde, "@para", para, "@metodo", metododeingreso,
                     "@pais", tpais.Text.Trim, "@pais_codigo", tcodigopais.Text.Trim, "@idcaja", idcaja)
 
                 For Each fila As DataGridViewRow In ddatos.Rows
@@ -466,10 +474,40 @@ Public Class emisordte
     End Function
 
     ''' <summary>
-    ''' Transmission of the stored document (signing and sending to Hacienda). Until it is written
-    ''' the document stays stored with estado 'PENDIENTE'.
+    ''' Signs the stored DTE and sends it to Hacienda with pruebasdte's FirmarDocumento and
+    ''' EnviarDocumento, then stores the answer: PROCESADO with its sello, RECHAZADO with Hacienda's
+    ''' message shown, or CONTINGENCIA when the signer or Hacienda cannot be reached (contingencia
+    ''' sends it later). A purchase on the supplier's document (no control number) is not sent: it is
+    ''' recorded PROCESADO, as f_trasladosyajustes records its documents.
     ''' </summary>
     Public Sub transmitir(ByVal idoperacion As Integer)
+        Dim dt As DataTable = consultar("SELECT id, tipodocumento_codigo, codigogeneracion, numerodecontrol, json_enviado FROM documentosemitidos WHERE idoperacion = @id", "@id", idoperacion)
+        If dt.Rows.Count = 0 Then Exit Sub
+        Dim r As DataRow = dt.Rows(0)
+        Dim respuesta As String = "", estado As String = "PROCESADO", detalle As String = "", sello As String = ""
+        If r("numerodecontrol").ToString <> "" Then
+            Using p As New pruebasdte
+                Try
+                    p.CargarConfiguracion()
+                    respuesta = p.EnviarDocumento(r("tipodocumento_codigo").ToString, r("codigogeneracion").ToString, p.FirmarDocumento(r("json_enviado").ToString))
+                    p.ObtenerDetalleRespuesta(respuesta, estado, detalle)
+                    sello = p.SelloRecibido(respuesta)
+                    estado = If(sello <> "", "PROCESADO", "RECHAZADO")
+                Catch ex As Exception
+                    ' No answer at all (not a refusal): the document waits for the contingency event.
+                    estado = If(TypeOf ex Is Net.WebException OrElse TypeOf ex.InnerException Is Net.WebException, "CONTINGENCIA", "RECHAZADO")
+                    detalle = ex.Message
+                    respuesta = ex.Message
+                End Try
+            End Using
+        End If
+        Using cn As New MySqlConnection(conexion.ConexionActual())
+            cn.Open()
+            ejecutar(cn, Nothing, "UPDATE documentosemitidos SET sello = @sello, json_respuesta = @respuesta, estado = @estado WHERE id = @id",
+                     "@sello", sello, "@respuesta", respuesta, "@estado", estado, "@id", r("id"))
+        End Using
+        If estado = "RECHAZADO" Then MsgBox("Documento " & r("numerodecontrol").ToString & " RECHAZADO" & vbCrLf & vbCrLf & detalle, vbCritical, "DTE rechazado")
+        If estado = "CONTINGENCIA" Then MsgBox("No se pudo transmitir el documento " & r("numerodecontrol").ToString & vbCrLf & detalle & vbCrLf & vbCrLf & "Queda en CONTINGENCIA: envíelo desde Contingencia [F8].", vbExclamation, "DTE en contingencia")
     End Sub
 
     ''' <summary>

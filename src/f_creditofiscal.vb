@@ -39,12 +39,12 @@ Public Class f_creditofiscal
             System.Net.ServicePointManager.SecurityProtocol = System.Net.SecurityProtocolType.Tls12
 
             ' Guardamos ambos archivos directamente en la carpeta base según tu requerimiento
-            Dim carpetaBaseEnvio As String = "C:\dte\enviosporcorreo\"
+            Dim carpetaBaseEnvio As String = "C:\dte\enviosporcorreo" & Path.DirectorySeparatorChar
 
             ' Ruta final sin importar el tipo de numeración
             Dim archivoPDFDTE As String = carpetaBaseEnvio & numerodecontrol & ".pdf"
-            ' These paths must match the folder and names the exports wrote. The base keeps its
-            ' trailing backslash because this method concatenates instead of using Path.Combine.
+            ' These paths must match the folder and names the exports wrote (with Path.Combine), so
+            ' the base ends in the system's separator.
             Dim archivoJSON As String = carpetaBaseEnvio & numerodecontrol & ".json"
 
             ' ======================================================

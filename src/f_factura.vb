@@ -43,8 +43,8 @@ Public Class f_factura
             message.IsBodyHtml = True ' Configuración del correo en formato de HTML
 
             ' Ruta del archivo PDF y JSON que se desea adjuntar
-            Dim pdfPath As String = "C:\dte\enviosporcorreo\" & numerodecontrol & ".pdf"
-            Dim jsonPath As String = "C:\dte\enviosporcorreo\" & numerodecontrol & ".json"
+            Dim pdfPath As String = Path.Combine("C:\dte\enviosporcorreo", numerodecontrol & ".pdf")
+            Dim jsonPath As String = Path.Combine("C:\dte\enviosporcorreo", numerodecontrol & ".json")
 
             ' Verificar si el archivo PDF existe y adjuntarlo al correo
             If System.IO.File.Exists(pdfPath) Then
@@ -94,7 +94,7 @@ Public Class f_factura
             Dim contenidoColumna45 As String = f_menu.dconsulta.Rows(0).Cells(51).Value.ToString()
             Dim contenidoColumna46 As String = f_menu.dconsulta.Rows(0).Cells(52).Value.ToString()
 
-            Dim archivoJsonRuta As String = "C:\dte\enviosporcorreo\" & numerodecontrol & ".json"
+            Dim archivoJsonRuta As String = Path.Combine("C:\dte\enviosporcorreo", numerodecontrol & ".json")
 
             ' Parsear los JSON desde las columnas
             Dim jsonColumna45 = JObject.Parse(contenidoColumna45)

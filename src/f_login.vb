@@ -14,10 +14,22 @@ Public Class f_login
     ' igual que f_ordenes_desbloquear cierra f_menu cuando no se desbloquea.
     Private Sub f_login_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         Try
-            If Not ingreso Then f_menu.Close()
+            If Not ingreso Then
+                habilitarmenu()
+                f_menu.Close()
+            End If
         Catch ex As Exception
 
         End Try
+    End Sub
+
+    ' En Mono, f_menu se deshabilita en su Load antes de crear su ventana, que queda deshabilitada: Enabled = True no
+    ' la habilita en el formulario principal, que así no recibe clics ni se deja cerrar. Se habilita también la
+    ' ventana (XplatUI no existe en .NET, donde basta Enabled).
+    Private Sub habilitarmenu()
+        f_menu.Enabled = True
+        Dim xplat As Type = GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUI")
+        If xplat IsNot Nothing Then xplat.GetMethod("EnableWindow", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic).Invoke(Nothing, New Object() {f_menu.Handle, True})
     End Sub
 
     Private Function consultarparametros(ByVal sql As String, ByVal nombre As String, ByVal valor As String) As DataTable
@@ -84,7 +96,7 @@ Public Class f_login
             f_menu.dsucursales.DataSource = data.consultar("SELECT * FROM sucursales")
 
             ingreso = True
-            f_menu.Enabled = True
+            habilitarmenu()
             Me.Close()
             f_menu.Activate()
         Catch ex As Exception

@@ -76,7 +76,7 @@ Public Class f_sujetoexcluido
             Dim json_enviado As String = f_menu.dconsulta.Rows(0).Cells(51).Value.ToString()
             Dim json_respuesta As String = f_menu.dconsulta.Rows(0).Cells(52).Value.ToString()
             ' Definir la ruta de salida
-            Dim outputFile As String = "C:\dte\enviosporcorreo\" & numerodecontrol & ".json"
+            Dim outputFile As String = Path.Combine("C:\dte\enviosporcorreo", numerodecontrol & ".json")
             ' Convertir las cadenas JSON en objetos JSON
             Dim jsonObjectEnviado As JObject = JObject.Parse(json_enviado)
             Dim jsonObjectRespuesta As JObject = JObject.Parse(json_respuesta)
@@ -145,7 +145,7 @@ Public Class f_sujetoexcluido
     Private Sub benviarporcorreo_Click(sender As Object, e As EventArgs) Handles benviarporcorreo.Click
         ' Set before exporting because both the PDF and the JSON file names are built from
         ' numerodecontrol.
-        numerodecontrol = emisordte.dte_numeroControl
+        numerodecontrol = dteproDataSet.documentosemitidos(0).numerodecontrol
         ' The export must run before the send, since the mail attaches whatever the export leaves
         ' in C:\dte\enviosporcorreo.
         ExportarReportViewerAPDF(numerodecontrol & ".pdf")

@@ -15,6 +15,7 @@ Public Class pruebasdte
     Dim ambiente As String = ""
     Dim token As String = ""
     Dim nitEmisor As String = ""
+    Dim clavePrivada As String = ""
 
     Dim cantidadPrueba As Decimal = 1
     Dim precioPrueba As Decimal = 1.13D
@@ -54,7 +55,7 @@ Public Class pruebasdte
         lestado.Text = "Listo"
     End Sub
 
-    Private Sub CargarConfiguracion()
+    Friend Sub CargarConfiguracion()
         Dim dt As DataTable = data.consultar("SELECT * FROM datosgenerales LIMIT 1")
 
         If dt.Rows.Count = 0 Then
@@ -67,6 +68,7 @@ Public Class pruebasdte
         ambiente = dt.Rows(0)(20).ToString()
         token = dt.Rows(0)(21).ToString()
         nitEmisor = dt.Rows(0)(4).ToString()
+        clavePrivada = dt.Rows(0)(24).ToString()
     End Sub
 
     Private Sub CargarTiposDte()
@@ -243,7 +245,7 @@ Public Class pruebasdte
         MsgBox("Proceso finalizado.", MsgBoxStyle.Information)
     End Sub
 
-    Private Sub ObtenerDetalleRespuesta(respuestaMh As String, ByRef estado As String, ByRef detalle As String)
+    Friend Sub ObtenerDetalleRespuesta(respuestaMh As String, ByRef estado As String, ByRef detalle As String)
         estado = ""
         detalle = ""
 
@@ -686,7 +688,7 @@ Public Class pruebasdte
 
 #Region "COMUNICACIÓN FIRMADOR Y MH"
 
-    Private Function FirmarDocumento(jsonOriginal As String) As String
+    Friend Function FirmarDocumento(jsonOriginal As String) As String
         Try
             Dim url As String = "http://localhost:8113/firmardocumento/"
             Dim request As HttpWebRequest = CType(WebRequest.Create(url), HttpWebRequest)
@@ -697,7 +699,7 @@ Public Class pruebasdte
             Dim firmadorBody As New JObject()
             firmadorBody("nit") = nitEmisor
             firmadorBody("activo") = True
-            firmadorBody("passwordPri") = ""
+            firmadorBody("passwordPri") = clavePrivada
             ' Parsed back into an object so the document is embedded as JSON rather than as a
             ' quoted string.
             firmadorBody("dteJson") = JObject.Parse(jsonOriginal)
@@ -717,8 +719,11 @@ Public Class pruebasdte
                     Dim objeto As JObject = JObject.Parse(respuesta)
 
                     ' "body" is preferred over "firma". Whichever is returned is the text
-                    ' EnviarDocumento sends as the signed document.
-                    If objeto("body") IsNot Nothing Then
+                    ' EnviarDocumento sends as the signed document. A refusal (status ERROR) carries
+                    ' the signer's reason in "body".
+                    If objeto("status") IsNot Nothing AndAlso objeto("status").ToString() = "ERROR" Then
+                        Throw New Exception("Error firmador: " & objeto("body").ToString())
+                    ElseIf objeto("body") IsNot Nothing Then
                         Return objeto("body").ToString()
                     ElseIf objeto("firma") IsNot Nothing Then
                         Return objeto("firma").ToString()
@@ -737,11 +742,11 @@ Public Class pruebasdte
                 End Using
             End If
 
-            Throw New Exception("Error firmador: " & ex.Message)
+            Throw New Exception("Error firmador: " & ex.Message, ex)
         End Try
     End Function
 
-    Private Function EnviarDocumento(tipo As String, codigoGeneracion As String, documentoFirmado As String) As String
+    Friend Function EnviarDocumento(tipo As String, codigoGeneracion As String, documentoFirmado As String) As String
         Dim url As String = ""
 
         ' Any ambiente other than "00" selects the production endpoint.
@@ -806,7 +811,7 @@ Public Class pruebasdte
                 End Using
             End If
 
-            Throw New Exception("Error envío MH: " & ex.Message)
+            Throw New Exception("Error envío MH: " & ex.Message, ex)
         End Try
     End Function
 
@@ -820,15 +825,7 @@ Public Class pruebasdte
 
         ObtenerDetalleRespuesta(respuesta, estadoMh, detalleMh)
 
-        Dim completado As String = ""
-
-        Try
-            Dim objeto As JObject = JObject.Parse(respuesta)
-            If objeto("selloRecibido") IsNot Nothing Then
-                completado = objeto("selloRecibido").ToString()
-            End If
-        Catch
-        End Try
+        Dim completado As String = SelloRecibido(respuesta)
 
         Dim fecha As String = Date.Now.ToString("yyyy-MM-dd")
         ' Whole days since the fixed base date. The base is written as 1/1, which reads the same
@@ -869,6 +866,23 @@ Public Class pruebasdte
             ActualizarCorrelativo(tipo)
         End If
     End Sub
+
+    ''' <summary>
+    ''' The reply's selloRecibido, or "" when it has none or is not JSON.
+    ''' </summary>
+    Friend Function SelloRecibido(respuesta As String) As String
+        Dim completado As String = ""
+
+        Try
+            Dim objeto As JObject = JObject.Parse(respuesta)
+            If objeto("selloRecibido") IsNot Nothing Then
+                completado = objeto("selloRecibido").ToString()
+            End If
+        Catch
+        End Try
+
+        Return completado
+    End Function
 
     Private Function LimpiarSql(texto As String) As String
         If texto Is Nothing Then Return ""
