@@ -6,7 +6,7 @@ Partial Public Class f_administradordte
     Private Sub bbuscardte_Click(sender As Object, e As EventArgs) Handles bbuscardte.Click
         ' This document type forces metodo to COMPRA and shows extra columns, which are picked by
         ' position, so these indexes depend on the grid's column order.
-        If ttipodedocumento.Text = "Factura de sujeto excluido" Then
+        If ttipodedocumento.Text = "Factura de sujeto excluido" AndAlso gtipodte.Enabled Then
             ddatos.Columns(54).Visible = True
             ddatos.Columns(56).Visible = True
             ddatos.Columns(57).Visible = True

@@ -284,7 +284,7 @@ Partial Public Class f_administradordte
                             f_sujetoexcluido.correo_destino = correodestino
                             f_sujetoexcluido.Show()
 
-                            f_factura.benviarporcorreo.PerformClick()
+                            f_sujetoexcluido.benviarporcorreo.PerformClick()
 
                     End Select
                 End If

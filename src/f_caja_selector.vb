@@ -38,7 +38,7 @@ Public Class f_caja_selector
             Exit Sub
         End If
         emisordte.idcaja = CInt(t.Rows(0)("id"))
-        emisordte.caja = t.Rows(0)("nombre").ToString
+        emisordte.caja = t.Rows(0)("id").ToString & "-" & t.Rows(0)("nombre").ToString
         emisordte.Show()
         emisordte.mostrarcaja()
         emisordte.Activate()

@@ -276,6 +276,8 @@ emisor_correo, ambiente, token, clave_publica, clave_privada, clave_api As Strin
         Dim monto_produccion As Decimal
         Dim idvent As String
         Dim cantidadf As Decimal
+        ' Lines that f_itempersonalizado put in the grid before the form was first shown are among the draft rows read here.
+        ddatos.Rows.Clear()
         For Each fila As DataGridViewRow In f_menu.dconsulta.Rows
             If fila.IsNewRow Then Continue For
 

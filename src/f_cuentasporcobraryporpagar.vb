@@ -84,7 +84,7 @@ Public Class f_cuentasporcobraryporpagar
     End Sub
 
     Private Sub bcxc_Click(sender As Object, e As EventArgs) Handles bcxc.Click
-        ddatos.DataSource = 0
+        ddatos.DataSource = Nothing
         ' modo decides which clientes rows the search loads and which documents and payments the
         ' grid actions read.
         modo = "CXC"
@@ -96,7 +96,7 @@ Public Class f_cuentasporcobraryporpagar
     End Sub
 
     Private Sub bcxp_Click(sender As Object, e As EventArgs) Handles bcxp.Click
-        ddatos.DataSource = 0
+        ddatos.DataSource = Nothing
         modo = "CXP"
         bcxp.ForeColor = Color.White
         bcxp.BackColor = Color.DeepSkyBlue

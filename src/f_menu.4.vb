@@ -447,7 +447,7 @@ Partial Public Class f_menu
         Try
             ' Verificar si hay una fila seleccionada
             If ddatos.CurrentRow IsNot Nothing Then
-                Dim descripcion As String = ddatos.CurrentRow.Cells(0).Value.ToString()
+                Dim descripcion As String = ddatos.CurrentRow.Cells(2).Value.ToString()
 
                 ' Copiar al portapapeles (imagen y descripción juntas)
                 Dim datosPortapapeles As New DataObject()

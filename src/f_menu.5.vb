@@ -81,11 +81,12 @@ Partial Public Class f_menu
         Task.Factory.StartNew(
     Sub()
         Me.Invoke(Sub()
+                      ' Recomputes e1..e5 of the queued codes and gives the "Hemos terminado" notice.
+                      bactualizarexistencias_LinkClicked(bactualizarexistencias, Nothing)
                       dactualizarproductos.Rows.Clear()
                       gactualizarexistencias.Visible = False
                       Me.Cursor = Cursors.Default
                       bactualizar.Enabled = True
-                      MsgBox("Hemos terminado" & vbCrLf & vbCrLf & "gracias por actualizar sus existencias.", MsgBoxStyle.Information, "Aviso")
                   End Sub)
     End Sub, TaskCreationOptions.LongRunning)
     End Sub

@@ -7,6 +7,9 @@ Public Class f_mesasadmin
     ''' the sum of column 7 of the table's ACTIVO orders.
     ''' </summary>
     Public Sub loaddata()
+        ' Off while rows and totals are written (Mono raises CellValueChanged for Rows.Add too), or each
+        ' one would store a group change.
+        evaluarcambios = False
         ddatos.Rows.Clear()
         f_ordenes.dconsulta.DataSource = data.consultar("Select * from ord_mesas ORDER by nombre")
         For Each row As DataGridViewRow In f_ordenes.dconsulta.Rows
@@ -30,6 +33,7 @@ Public Class f_mesasadmin
             row.Cells(2).Value = valor.ToString("n2")
         Next
         ddatos.ClearSelection()
+        evaluarcambios = True
 
     End Sub
 
@@ -41,6 +45,9 @@ Public Class f_mesasadmin
         ' Load the groups before adding rows so the GRUPO combo column already has its list when
         ' cell 3 gets its value.
         Me.Ord_gruposTableAdapter.Fill(Me.DteproDataSet.ord_grupos)
+        ' Mono makes the form's BindingContext when the GRUPO combo first opens, and that ends the edit
+        ' storing the row object as the group; made here first.
+        Dim contexto As BindingContext = Me.BindingContext
         ' Only "si" computes totals from active orders; otherwise every total stays "0.00".
         If cargardata = "si" Then
             loaddata()
@@ -159,6 +166,7 @@ Public Class f_mesasadmin
     ''' The filtered views do not compute totals; every total shows "0.00".
     ''' </summary>
     Private Sub bocupadas_Click(sender As Object, e As EventArgs) Handles bocupadas.Click
+        evaluarcambios = False
         ddatos.Rows.Clear()
         f_ordenes.dconsulta.DataSource = data.consultar("Select * from ord_mesas where estado = 'OCUPADA' ORDER by nombre")
         For Each row As DataGridViewRow In f_ordenes.dconsulta.Rows
@@ -171,9 +179,11 @@ Public Class f_mesasadmin
         End If
 
         ddatos.ClearSelection()
+        evaluarcambios = True
     End Sub
 
     Private Sub blibres_Click(sender As Object, e As EventArgs) Handles blibres.Click
+        evaluarcambios = False
         ddatos.Rows.Clear()
         f_ordenes.dconsulta.DataSource = data.consultar("Select * from ord_mesas where estado = 'DISPONIBLE' ORDER by nombre")
         For Each row As DataGridViewRow In f_ordenes.dconsulta.Rows
@@ -186,6 +196,7 @@ Public Class f_mesasadmin
         End If
 
         ddatos.ClearSelection()
+        evaluarcambios = True
     End Sub
     Public evaluarcambios As Boolean
 End Class

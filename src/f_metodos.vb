@@ -34,7 +34,6 @@ Public Class f_metodos
                 ' Cell 0 is the hidden id column, which identifies the row to delete.
                 data.ejecutarcomandoOledb("delete from ajustesdeinventario where id = '" & ddatos.CurrentRow.Cells(0).Value & "'")
                 ddatos.DataSource = data.consultar("Select * from ajustesdeinventario where metodo = '" & ttipo.Text & "'")
-                ddatos.Rows.Remove(ddatos.CurrentRow)
             Else
                 ddatos.ClearSelection()
             End If

@@ -291,7 +291,7 @@ Public Class f_ordenes
         formatoDesc.Alignment = StringAlignment.Near      ' inicio izquierda
         formatoDesc.LineAlignment = StringAlignment.Near  ' alineado arriba
         formatoDesc.Trimming = StringTrimming.Word        ' evita cortes dentro de palabras
-        formatoDesc.FormatFlags = StringFormatFlags.LineLimit ' sin cortar líneas parcialmente
+        formatoDesc.FormatFlags = StringFormatFlags.LineLimit Or StringFormatFlags.NoClip ' sin cortar líneas parcialmente (NoClip: Mono recorta la última letra)
 
         ' Filas
         If currentItems IsNot Nothing Then
@@ -425,7 +425,7 @@ Public Class f_ordenes
             Select Case estado
                 Case "disponible"
                     btn.BackColor = Color.Honeydew
-                Case "ocupado"
+                Case "ocupada"
                     btn.BackColor = Color.MistyRose
                 Case "reservado"
                     btn.BackColor = Color.LemonChiffon
@@ -909,7 +909,7 @@ Public Class f_ordenes
             Select Case estado
                 Case "disponible"
                     btn.BackColor = Color.Honeydew
-                Case "ocupado"
+                Case "ocupada"
                     btn.BackColor = Color.MistyRose
                 Case "reservado"
                     btn.BackColor = Color.LemonChiffon
@@ -949,7 +949,7 @@ Public Class f_ordenes
             Select Case estado
                 Case "disponible"
                     btn.BackColor = Color.Honeydew
-                Case "ocupado"
+                Case "ocupada"
                     btn.BackColor = Color.MistyRose
                 Case "reservado"
                     btn.BackColor = Color.LemonChiffon
@@ -1175,6 +1175,9 @@ Public Class f_ordenes
 
     ' === Precuenta ===
     Private Sub precuenta_PrintPage(sender As Object, e As System.Drawing.Printing.PrintPageEventArgs)
+        ' Mono's printer takes a Display unit as a point (1/72 in), not 1/100 in: scaled so the
+        ' layout below, in hundredths of an inch, fits the 3.15 in paper.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then e.Graphics.ScaleTransform(0.72F, 0.72F)
         Dim y As Single = 0
         Dim x As Single = e.MarginBounds.Left
         Dim ancho As Single = e.MarginBounds.Width
@@ -1188,7 +1191,8 @@ Public Class f_ordenes
         formatoDerecha.Alignment = StringAlignment.Far
         formatoDerecha.LineAlignment = StringAlignment.Near
 
-        Dim formatoDesc As New StringFormat(StringFormatFlags.LineLimit)
+        ' NoClip: Mono's printer clips the last letters of a line that fits the measured width.
+        Dim formatoDesc As New StringFormat(StringFormatFlags.LineLimit Or StringFormatFlags.NoClip)
         formatoDesc.Trimming = StringTrimming.Word
 
         Dim cultura As New System.Globalization.CultureInfo("es-SV")
@@ -1267,7 +1271,9 @@ Public Class f_ordenes
             Dim altoLinea As Single = Math.Max(medida.Height, fuenteNormal.GetHeight(e.Graphics))
 
             e.Graphics.DrawString(linea, fuenteNormal, Brushes.Black, rectDesc, formatoDesc)
-            e.Graphics.DrawString(montoTexto, fuenteNormal, Brushes.Black, rectMonto, formatoDerecha)
+            ' Right-aligned by measuring: Mono's printer drops strings laid out with StringAlignment.Far
+            ' in a rectangle (here and below).
+            e.Graphics.DrawString(montoTexto, fuenteNormal, Brushes.Black, rectMonto.Right - e.Graphics.MeasureString(montoTexto, fuenteNormal).Width, y)
             y += altoLinea
         Next
 
@@ -1288,14 +1294,14 @@ Public Class f_ordenes
         ' either way.
         If f_menu.valor_propina <> 0 Then
             Dim rectPropina As New RectangleF(x, y, ancho - 40, fuenteNegrita.GetHeight(e.Graphics))
-            e.Graphics.DrawString(lpropina.Text & propina.ToString("C", cultura), fuenteNegrita, Brushes.Black, rectPropina, formatoDerecha)
+            e.Graphics.DrawString(lpropina.Text & propina.ToString("C", cultura), fuenteNegrita, Brushes.Black, rectPropina.Right - e.Graphics.MeasureString(lpropina.Text & propina.ToString("C", cultura), fuenteNegrita).Width, y)
             y += 22
         End If
 
         ' Total
         total = CDec(CSng(total) + propina)
         Dim rectTotal As New RectangleF(x, y, ancho - 40, fuenteNegrita.GetHeight(e.Graphics))
-        e.Graphics.DrawString("TOTAL: " & total.ToString("C", cultura), fuenteNegrita, Brushes.Black, rectTotal, formatoDerecha)
+        e.Graphics.DrawString("TOTAL: " & total.ToString("C", cultura), fuenteNegrita, Brushes.Black, rectTotal.Right - e.Graphics.MeasureString("TOTAL: " & total.ToString("C", cultura), fuenteNegrita).Width, y)
         y += 22
 
         ' Pie

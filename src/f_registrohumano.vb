@@ -360,11 +360,11 @@ Public Class f_registrohumano
         tactividad.Text = ValorCelda(fila, 13)
 
         If fila.Cells.Count > 17 Then
-            tpais.Text = ValorCelda(fila, 17)
+            tpais.Text = CType(fila.DataBoundItem, DataRowView)("pais").ToString
         End If
 
         If fila.Cells.Count > 18 Then
-            tpaiscodigo.Text = ValorCelda(fila, 18)
+            tpaiscodigo.Text = CType(fila.DataBoundItem, DataRowView)("pais_codigo").ToString
         End If
 
     End Sub
@@ -392,11 +392,11 @@ Public Class f_registrohumano
         emisordte.tactividad.Text = ValorCelda(fila, 13)
 
         If fila.Cells.Count > 17 Then
-            emisordte.tpais.Text = ValorCelda(fila, 17)
+            emisordte.tpais.Text = CType(fila.DataBoundItem, DataRowView)("pais").ToString
         End If
 
         If fila.Cells.Count > 18 Then
-            emisordte.tcodigopais.Text = ValorCelda(fila, 18)
+            emisordte.tcodigopais.Text = CType(fila.DataBoundItem, DataRowView)("pais_codigo").ToString
         End If
 
         Me.Close()

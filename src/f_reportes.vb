@@ -1314,6 +1314,8 @@ Public Class f_reportes
         ' Reiniciar índice de fila antes de imprimir
         rowIndex = 0
         pdTicket.PrinterSettings = New PrinterSettings()
+        ' The preview window (Mono's PrintPreviewControl) leaves its preview controller on the document.
+        pdTicket.PrintController = New PrintControllerWithStatusDialog(New StandardPrintController())
         pdTicket.DefaultPageSettings.PaperSize = New PaperSize("POS80", 315, 1000) ' Ticket angosto 80mm
         pdTicket.DefaultPageSettings.Margins = New Margins(5, 5, 5, 5)
         pdTicket.Print()

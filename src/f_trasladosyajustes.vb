@@ -185,7 +185,7 @@ Public Class f_trasladosyajustes
             ' total is the value last set by sumar. It is not recalculated from the rows during
             ' the save.
             data.ejecutarcomandoOledb("Insert into documentosemitidos (fecha, fecha_count, idoperacion, tipodocumento, tipodocumento_codigo, cliente, cantidaditem, ventas_afectas, totalapagar, estado, desde, para, metodo) values ('" & Date.Now.Date & "', '" & weekno & "', '" & correlativodocumento & "', '" & tdocumento & "', '" & codigotipo & "', '" & Replace(tdescripcion.Text, "'", "''") & "', '" & nitems & "', '" & total & "', '" & total & "', '" & estado & "', '" & Replace(tdesde.Text, "'", "''") & "', '" & Replace(tpara.Text, "'", "''") & "', '" & tipodocumento & "')")
-            data.ejecutarcomandoOledb("Update correlativos set numero = '" & correlativodocumento + 1 & "' WHERE descripcion = 'operacion' ")
+            data.ejecutarcomandoOledb("Update correlativos set numero = '" & correlativodocumento & "' WHERE descripcion = 'operacion' ")
             ' Runs after every movement is written, so the refreshed stock includes this document.
             f_menu.actualizarexistencia()
             MsgBox("Guardado exitosamente", vbInformation)

@@ -135,7 +135,14 @@ Public Class f_ventaskardex
 
 
     Private Sub ddatos_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles ddatos.CellEndEdit
-        f_menu.dactualizarproductos.Rows.Add(ddatos.CurrentRow.Cells(0).Value)
+        ' The new code (column 5) is written to its kardex row (id in column 0) and queued for the stock refresh.
+        Using cn As New MySql.Data.MySqlClient.MySqlConnection(conexion.ConexionActual()), cmd As New MySql.Data.MySqlClient.MySqlCommand("UPDATE kardex SET codigo = @codigo WHERE id = @id", cn)
+            cmd.Parameters.AddWithValue("@codigo", ddatos.CurrentRow.Cells(5).Value.ToString)
+            cmd.Parameters.AddWithValue("@id", ddatos.CurrentRow.Cells(0).Value)
+            cn.Open()
+            cmd.ExecuteNonQuery()
+        End Using
+        f_menu.dactualizarproductos.Rows.Add(ddatos.CurrentRow.Cells(5).Value)
         f_menu.actualizarexistencia()
         MsgBox("Codigo actualizado exitosamente", MsgBoxStyle.Information)
     End Sub

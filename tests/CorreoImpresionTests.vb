@@ -1,0 +1,204 @@
+Imports System.Reflection
+Imports System.Text
+Imports System.Text.RegularExpressions
+Imports MySql.Data.MySqlClient
+Imports Newtonsoft.Json.Linq
+Imports DTE_Pro
+
+''' <summary>
+''' Mail and printing (issue 10): what the program sends through the local mail server and prints on the
+''' default printer, read back where scripts/mail-print.sh keeps it (run/mail/new and run/print of the checkout).
+''' </summary>
+Public Class CorreoImpresionTests
+    Private Const Oculto As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic
+    Private Shared sesion As Boolean = False
+
+    ''' <summary>run/&lt;carpeta&gt; of the checkout: the first folder above the test's own that holds run/.</summary>
+    Private Shared Function Ejecucion(carpeta As String) As String
+        Dim d As New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
+        Do Until Directory.Exists(Path.Combine(d.FullName, "run"))
+            d = d.Parent
+        Loop
+        Return Path.Combine(d.FullName, "run", carpeta)
+    End Function
+
+    ''' <summary>The program as started: f_menu loads its settings (the mail account too) and admin logs in.</summary>
+    Private Shared Function Menu() As f_menu
+        PruebaBase.Preparar()
+        Dim m As f_menu = DTE_Pro.My.MyProject.Forms.f_menu
+        If Not sesion Then
+            m.Show()
+            Dim login As f_login = DTE_Pro.My.MyProject.Forms.f_login
+            login.tusuario.Text = "admin"
+            login.tcontrasena.Text = "admin"
+            login.bingresar.PerformClick()
+            sesion = True
+        End If
+        Return m
+    End Function
+
+    ''' <summary>Runs accion answering each message box it opens (with respuestas in order, then OK); returns their texts.</summary>
+    Private Shared Function Responder(accion As Action, ParamArray respuestas() As DialogResult) As List(Of String)
+        Dim textos As New List(Of String)
+        Dim t As New Timer With {.Interval = 150}
+        AddHandler t.Tick, Sub()
+                               For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList
+                                   If frm.GetType.Name <> "MessageBoxForm" OrElse Not frm.Visible Then Continue For
+                                   textos.Add(CStr(frm.GetType.GetField("msgbox_text", Oculto).GetValue(frm)))
+                                   frm.DialogResult = If(textos.Count <= respuestas.Length, respuestas(textos.Count - 1), DialogResult.OK)
+                               Next
+                           End Sub
+        t.Start()
+        Try
+            accion()
+        Finally
+            t.Stop()
+        End Try
+        Return textos
+    End Function
+
+    ''' <summary>A sale as emisordte.guardar stores it (documentosemitidos + one kardex row per line), with the authority's answer stored.</summary>
+    Private Shared Function Documento(tipo As String, correo As String) As Integer
+        PruebaBase.Preparar()
+        Dim op As Integer = CInt(PruebaBase.Sql("SELECT GREATEST(IFNULL(MAX(idoperacion), 0), 800000) + 1 FROM documentosemitidos").Rows(0)(0))
+        Dim control As String = "DTE-" & tipo & "-M001P001-" & op.ToString("000000000000000")
+        Dim codigo As String = Guid.NewGuid.ToString.ToUpper
+        Dim enviado As New JObject From {
+            {"identificacion", New JObject From {{"version", 1}, {"ambiente", "00"}, {"tipoDte", tipo}, {"numeroControl", control}, {"codigoGeneracion", codigo}, {"fecEmi", Date.Today.ToString("yyyy-MM-dd")}}},
+            {"resumen", New JObject From {{"totalPagar", 14.69D}}}}
+        Dim respuesta As New JObject From {{"estado", "PROCESADO"}, {"codigoGeneracion", codigo}, {"selloRecibido", "2025SELLO" & op}}
+        Using cn As New MySqlConnection(PruebaBase.Cadena)
+            cn.Open()
+            Dim cmd As New MySqlCommand("INSERT INTO documentosemitidos (fecha, fecha_count, idoperacion, tipodocumento, tipodocumento_codigo, cliente, cliente_id, dui, nit, direccion, depto, municipio, correo, telefono, nrc, " &
+                "cantidaditem, ventas_afectas, ventas_exentas, ventas_nosujetsa, ivaretenido, iva, renta, totalapagar, vuelto, vendedor, caja, fp_efectivo, fp_cheque, fp_tarjeta, fp_transferencia, fp_otros, " &
+                "codigogeneracion, numerodecontrol, sello, modelodefacturacion, tipotransmision, fechayhorageneracion, emisor_codigo, valorenletras, condiciondelaoperacion, qr, estado, json_enviado, json_respuesta, documentorelacionado, desde, para, metodo, tri_turismo, idcaja) " &
+                "SELECT @fecha, @fc, @op, valores, @tipo, 'CLIENTE CORREO', '', '01234567-8', '', 'COL. ESCALON', 'SAN SALVADOR', 'SAN SALVADOR', @correo, '7777-0000', '', " &
+                "2, IF(@tipo = '03', 13.00, 14.69), 0, 0, 0, 1.69, 0, 14.69, 0, 'admin', 'CAJA 1', 14.69, 0, 0, 0, 0, " &
+                "@cod, @nc, @sello, '1', '1', NOW(), 'M001P001', 'CATORCE DOLARES CON SESENTA Y NUEVE CENTAVOS', 'CONTADO', @qr, 'PROCESADO', @env, @resp, '0', 'SUC1', 'Otros', 'VENTA', 0, 1 FROM `cat-002` WHERE codigo = @tipo;" &
+                "INSERT INTO kardex (fecha, fecha_count, idoperacion, tipoinventario, codigo, cantidad, descripcion, preciounitario, monto, tipodeventa, tipodocumento, doc_referencia, desde, para, metodo) " &
+                "SELECT fecha, fecha_count, idoperacion, 'SALIDA', l.codigo, l.cantidad, l.descripcion, l.precio, l.cantidad * l.precio, 'AFECTAS', tipodocumento, numerodecontrol, 'SUC1', 'Otros', 'VENTA' " &
+                "FROM documentosemitidos, (SELECT 'COR-1' codigo, 2 cantidad, 'ACEITE 20W50' descripcion, 5.65 precio UNION ALL SELECT 'COR-2', 1, 'FILTRO DE AIRE', 3.39) l WHERE idoperacion = @op", cn)
+            For Each p In New Dictionary(Of String, Object) From {{"@fecha", Date.Today.ToString("d/M/yyyy", Globalization.CultureInfo.InvariantCulture)}, {"@fc", CInt(DateDiff(DateInterval.Day, CDate("1/1/2024"), Date.Today))}, {"@op", op}, {"@tipo", tipo},
+                    {"@correo", correo}, {"@cod", codigo}, {"@nc", control}, {"@sello", "2025SELLO" & op}, {"@qr", "https://admin.factura.gob.sv/consultaPublica?ambiente=00&codGen=" & codigo & "&fechaEmi=" & Date.Today.ToString("yyyy-MM-dd")},
+                    {"@env", enviado.ToString(Newtonsoft.Json.Formatting.None)}, {"@resp", respuesta.ToString(Newtonsoft.Json.Formatting.None)}}
+                cmd.Parameters.AddWithValue(p.Key, p.Value)
+            Next
+            cmd.ExecuteNonQuery()
+        End Using
+        Return op
+    End Function
+
+    ''' <summary>Administrador de DTE from the menu, listing today's sales of the given type.</summary>
+    Private Shared Function Administrador(tipo As String) As f_administradordte
+        Menu().AdministradorDeDTEToolStripMenuItem.PerformClick()
+        Dim f As f_administradordte = DTE_Pro.My.MyProject.Forms.f_administradordte
+        f.tdesde.Value = Date.Today
+        f.thasta.Value = Date.Today
+        f.bventa.PerformClick()
+        f.ttipodedocumento.SelectedValue = PruebaBase.Sql("SELECT valores FROM `cat-002` WHERE codigo = '" & tipo & "'").Rows(0)(0)
+        f.bbuscardte.PerformClick()
+        Return f
+    End Function
+
+    ''' <summary>A click on a cell of the document's row, as the user makes it: the row becomes current, then CellContentClick.</summary>
+    Private Shared Sub Clic(f As f_administradordte, columna As Integer, op As Integer)
+        Dim fila As DataGridViewRow = f.ddatos.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells(3).Value) = op)
+        f.ddatos.CurrentCell = fila.Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
+        GetType(DataGridView).GetMethod("OnCellContentClick", Oculto).Invoke(f.ddatos, {New DataGridViewCellEventArgs(columna, fila.Index)})
+    End Sub
+
+    ''' <summary>Runs accion and waits (up to 60 s) for a new file in carpeta for which es holds; Nothing if none comes.</summary>
+    Private Shared Function Esperar(carpeta As String, accion As Action, es As Func(Of String, Boolean)) As String
+        Dim antes As String() = If(Directory.Exists(carpeta), Directory.GetFiles(carpeta), {})
+        accion()
+        Dim limite As Date = Date.Now.AddSeconds(60)
+        Do
+            For Each archivo In If(Directory.Exists(carpeta), Directory.GetFiles(carpeta), {}).Except(antes)
+                If es(archivo) Then Return archivo
+            Next
+            If Date.Now > limite Then Return Nothing
+            Threading.Thread.Sleep(300)
+            Application.DoEvents()
+        Loop
+    End Function
+
+    ''' <summary>The attachments of a stored message: file name and decoded content.</summary>
+    Private Shared Function Adjuntos(mensaje As String) As Dictionary(Of String, Byte())
+        Dim r As New Dictionary(Of String, Byte())
+        For Each parte As String In Regex.Split(mensaje, "\r?\n--")
+            Dim nombre As Match = Regex.Match(parte, "filename=""?([^""\r\n;]+)")
+            If nombre.Success Then r(nombre.Groups(1).Value) = Convert.FromBase64String(Regex.Replace(Regex.Split(parte, "\r?\n\r?\n")(1), "\s", ""))
+        Next
+        Return r
+    End Function
+
+    ''' <summary>The lines of a PDF's text (pdftotext -layout), blanks collapsed; none while the printer is still writing it.</summary>
+    Private Shared Function Lineas(pdf As String) As String()
+        Dim p As Process = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
+        Dim texto As String = p.StandardOutput.ReadToEnd()
+        p.WaitForExit()
+        Return texto.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Select(Function(l) Regex.Replace(l.Trim, "\s+", " ")).ToArray
+    End Function
+
+    <Fact>
+    Public Sub EnviarPorCorreo_CreditoFiscal_LlegaConSuPdfYSuJson()
+        Dim op As Integer = Documento("03", "cliente03@dtepro.local")
+        Dim control As String = "DTE-03-M001P001-" & op.ToString("000000000000000")
+        Dim f As f_administradordte = Administrador("03")
+        Try
+            Dim mensajes As List(Of String) = Nothing
+            Dim recibido As String = Esperar(Ejecucion("mail/new"), Sub() mensajes = Responder(Sub() Clic(f, 59, op), DialogResult.Yes), Function(a) File.ReadAllText(a).Contains(control))
+            Assert.Equal({"¿Desea enviar este DTE al correo cliente03@dtepro.local?", "Correo enviado exitosamente."}, mensajes)
+            Assert.NotNull(recibido)
+            Dim correo As String = File.ReadAllText(recibido)
+            Assert.Contains("To: cliente03@dtepro.local", correo)
+            Dim archivos As Dictionary(Of String, Byte()) = Adjuntos(correo)
+            Assert.Equal({control & ".json", control & ".pdf"}, archivos.Keys.OrderBy(Function(k) k).ToArray)
+            Assert.Equal("%PDF", Encoding.ASCII.GetString(archivos(control & ".pdf"), 0, 4))
+            Dim json As JObject = JObject.Parse(Encoding.UTF8.GetString(archivos(control & ".json")))
+            Assert.Equal(control, json("json_enviado")("identificacion")("numeroControl").ToString)
+            Assert.Equal("2025SELLO" & op, json("json_respuesta")("selloRecibido").ToString)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CorreoDePrueba_ServidorQueRechazaLaCuenta_ElProgramaLoAvisa()
+        Menu().CorreoToolStripMenuItem.PerformClick()
+        Dim f As f_correo = DTE_Pro.My.MyProject.Forms.f_correo
+        Try
+            f.tcorredestino.Text = "prueba@dtepro.local"
+            f.tcontrasena.Text = "clave-equivocada"
+            Assert.Equal({"Actualizado exitosamente"}, Responder(Sub() f.bguardar.PerformClick()))
+            Assert.Equal("Error al enviar el correo: 535 Incorrect authentication data", Responder(Sub() f.benviar.PerformClick()).Single.TrimEnd)
+        Finally
+            f.tcontrasena.Text = "correolocal"
+            Responder(Sub() f.bguardar.PerformClick())
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ReimprimirTicket_80y58mm_PdfConSusLineasYTotal()
+        Dim m As f_menu = Menu()
+        Dim op As Integer = Documento("01", "cliente01@dtepro.local")
+        Dim control As String = "DTE-01-M001P001-" & op.ToString("000000000000000")
+        Dim f As f_administradordte = Administrador("01")
+        Try
+            For Each pos58 In {"no", "si"}
+                m.pos58 = pos58
+                Dim pdf As String = Esperar(Ejecucion("print"), Sub() Clic(f, 56, op), Function(a) Lineas(a).Contains(control))
+                Assert.NotNull(pdf)
+                Dim texto As String() = Lineas(pdf)
+                Assert.Contains("2 ACEITE 20W50 11.30 [A]", texto)
+                Assert.Contains("1 FILTRO DE AIRE 3.39 [A]", texto)
+                Assert.Contains("Total a Pagar : 14.69", texto)
+            Next
+        Finally
+            m.pos58 = "no"
+            f.Close()
+        End Try
+    End Sub
+
+End Class
