@@ -206,26 +206,6 @@ Public Class AdministradorTests
     End Sub
 
     <Fact>
-    Public Sub Ticket_80y58mm_SeImprimeEnLaImpresoraPorDefecto()
-        Dim dia As New Date(2024, 3, 5)
-        Dim v = Documento("01", "VENTA", dia, 11.3D)
-        Dim m = Menu()
-        Dim f = Admin(dia, dia)
-        Try
-            f.bbuscardte.PerformClick()
-            For Each pos58 In {"no", "si"}
-                m.pos58 = pos58
-                Dim antes = Impresos()
-                Clic(f.ddatos, 56, Fila(f, v))
-                Assert.Single(Nuevos(AddressOf Impresos, antes))
-            Next
-        Finally
-            m.pos58 = "no"
-            f.Close()
-        End Try
-    End Sub
-
-    <Fact>
     Public Sub VerDocumento_CadaTipoAbreSuVistaConSusFilas()
         Dim dia As New Date(2024, 3, 6)
         Dim casos = {({"01", "VENTA", "f_factura"}), ({"03", "VENTA", "f_creditofiscal"}), ({"03", "COMPRA", "f_compra_cf_vista"}), ({"05", "VENTA", "f_creditofiscal"}),

@@ -103,6 +103,7 @@ Public Class ConfiguracionTests
     <Fact>
     Public Sub ConfiguracionGeneral_GuardaLosValores_YSucursalesAgregaYEdita()
         Dim menu As f_menu = Sesion()
+        PruebaBase.Ejecutar("UPDATE configuraciones SET valor = 'no' WHERE id = 7")
         Dim antes As DataTable = PruebaBase.Sql("SELECT id, valor FROM configuraciones")
         menu.FacturacionToolStripMenuItem.PerformClick()
         Dim f As f_configuracion_facturacion = DTE_Pro.My.MyProject.Forms.f_configuracion_facturacion

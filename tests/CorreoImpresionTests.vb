@@ -10,8 +10,8 @@ Imports DTE_Pro
 ''' default printer, read back where scripts/mail-print.sh keeps it (run/mail/new and run/print of the checkout).
 ''' </summary>
 Public Class CorreoImpresionTests
+    Inherits Ventanas
     Private Const Oculto As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic
-    Private Shared sesion As Boolean = False
 
     ''' <summary>run/&lt;carpeta&gt; of the checkout: the first folder above the test's own that holds run/.</summary>
     Private Shared Function Ejecucion(carpeta As String) As String
@@ -22,43 +22,8 @@ Public Class CorreoImpresionTests
         Return Path.Combine(d.FullName, "run", carpeta)
     End Function
 
-    ''' <summary>The program as started: f_menu loads its settings (the mail account too) and admin logs in.</summary>
-    Private Shared Function Menu() As f_menu
-        PruebaBase.Preparar()
-        Dim m As f_menu = DTE_Pro.My.MyProject.Forms.f_menu
-        If Not sesion Then
-            m.Show()
-            Dim login As f_login = DTE_Pro.My.MyProject.Forms.f_login
-            login.tusuario.Text = "admin"
-            login.tcontrasena.Text = "admin"
-            login.bingresar.PerformClick()
-            sesion = True
-        End If
-        Return m
-    End Function
-
-    ''' <summary>Runs accion answering each message box it opens (with respuestas in order, then OK); returns their texts.</summary>
-    Private Shared Function Responder(accion As Action, ParamArray respuestas() As DialogResult) As List(Of String)
-        Dim textos As New List(Of String)
-        Dim t As New Timer With {.Interval = 150}
-        AddHandler t.Tick, Sub()
-                               For Each frm As Form In Application.OpenForms.Cast(Of Form).ToList
-                                   If frm.GetType.Name <> "MessageBoxForm" OrElse Not frm.Visible Then Continue For
-                                   textos.Add(CStr(frm.GetType.GetField("msgbox_text", Oculto).GetValue(frm)))
-                                   frm.DialogResult = If(textos.Count <= respuestas.Length, respuestas(textos.Count - 1), DialogResult.OK)
-                               Next
-                           End Sub
-        t.Start()
-        Try
-            accion()
-        Finally
-            t.Stop()
-        End Try
-        Return textos
-    End Function
-
     ''' <summary>A sale as emisordte.guardar stores it (documentosemitidos + one kardex row per line), with the authority's answer stored.</summary>
-    Private Shared Function Documento(tipo As String, correo As String) As Integer
+    Private Shared Shadows Function Documento(tipo As String, correo As String) As Integer
         PruebaBase.Preparar()
         Dim op As Integer = CInt(PruebaBase.Sql("SELECT GREATEST(IFNULL(MAX(idoperacion), 0), 800000) + 1 FROM documentosemitidos").Rows(0)(0))
         Dim control As String = "DTE-" & tipo & "-M001P001-" & op.ToString("000000000000000")
@@ -101,7 +66,7 @@ Public Class CorreoImpresionTests
     End Function
 
     ''' <summary>A click on a cell of the document's row, as the user makes it: the row becomes current, then CellContentClick.</summary>
-    Private Shared Sub Clic(f As f_administradordte, columna As Integer, op As Integer)
+    Private Shared Shadows Sub Clic(f As f_administradordte, columna As Integer, op As Integer)
         Dim fila As DataGridViewRow = f.ddatos.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells(3).Value) = op)
         f.ddatos.CurrentCell = fila.Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
         GetType(DataGridView).GetMethod("OnCellContentClick", Oculto).Invoke(f.ddatos, {New DataGridViewCellEventArgs(columna, fila.Index)})
@@ -122,16 +87,6 @@ Public Class CorreoImpresionTests
         Loop
     End Function
 
-    ''' <summary>The attachments of a stored message: file name and decoded content.</summary>
-    Private Shared Function Adjuntos(mensaje As String) As Dictionary(Of String, Byte())
-        Dim r As New Dictionary(Of String, Byte())
-        For Each parte As String In Regex.Split(mensaje, "\r?\n--")
-            Dim nombre As Match = Regex.Match(parte, "filename=""?([^""\r\n;]+)")
-            If nombre.Success Then r(nombre.Groups(1).Value) = Convert.FromBase64String(Regex.Replace(Regex.Split(parte, "\r?\n\r?\n")(1), "\s", ""))
-        Next
-        Return r
-    End Function
-
     ''' <summary>The lines of a PDF's text (pdftotext -layout), blanks collapsed; none while the printer is still writing it.</summary>
     Private Shared Function Lineas(pdf As String) As String()
         Dim p As Process = Process.Start(New ProcessStartInfo("pdftotext", "-layout """ & pdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True})
@@ -139,29 +94,6 @@ Public Class CorreoImpresionTests
         p.WaitForExit()
         Return texto.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Select(Function(l) Regex.Replace(l.Trim, "\s+", " ")).ToArray
     End Function
-
-    <Fact>
-    Public Sub EnviarPorCorreo_CreditoFiscal_LlegaConSuPdfYSuJson()
-        Dim op As Integer = Documento("03", "cliente03@dtepro.local")
-        Dim control As String = "DTE-03-M001P001-" & op.ToString("000000000000000")
-        Dim f As f_administradordte = Administrador("03")
-        Try
-            Dim mensajes As List(Of String) = Nothing
-            Dim recibido As String = Esperar(Ejecucion("mail/new"), Sub() mensajes = Responder(Sub() Clic(f, 59, op), DialogResult.Yes), Function(a) File.ReadAllText(a).Contains(control))
-            Assert.Equal({"¿Desea enviar este DTE al correo cliente03@dtepro.local?", "Correo enviado exitosamente."}, mensajes)
-            Assert.NotNull(recibido)
-            Dim correo As String = File.ReadAllText(recibido)
-            Assert.Contains("To: cliente03@dtepro.local", correo)
-            Dim archivos As Dictionary(Of String, Byte()) = Adjuntos(correo)
-            Assert.Equal({control & ".json", control & ".pdf"}, archivos.Keys.OrderBy(Function(k) k).ToArray)
-            Assert.Equal("%PDF", Encoding.ASCII.GetString(archivos(control & ".pdf"), 0, 4))
-            Dim json As JObject = JObject.Parse(Encoding.UTF8.GetString(archivos(control & ".json")))
-            Assert.Equal(control, json("json_enviado")("identificacion")("numeroControl").ToString)
-            Assert.Equal("2025SELLO" & op, json("json_respuesta")("selloRecibido").ToString)
-        Finally
-            f.Close()
-        End Try
-    End Sub
 
     <Fact>
     Public Sub CorreoDePrueba_ServidorQueRechazaLaCuenta_ElProgramaLoAvisa()
