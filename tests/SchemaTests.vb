@@ -32,10 +32,11 @@ Public Class SchemaTests
         PruebaBase.Ejecutar("DROP DATABASE IF EXISTS " & nombre)
         Dim f As New f_nuevaconexion()
         Try
-            ' The same three steps as f_nuevaconexion.CrearBaseEImportar.
-            Llamar(f, "CrearBaseDeDatos", PruebaBase.Servidor, nombre)
+            ' The same three steps as f_nuevaconexion.CrearBaseEImportar, on the connection typed in the form.
+            f.txtserver.Text = "127.0.0.1" : f.txtport.Text = "3306" : f.txtuser.Text = "dtepro" : f.txtpassword.Text = "dtepro" : f.txtdatabase.Text = nombre
+            Llamar(f, "CrearBaseDeDatos", Llamar(f, "ObtenerCadenaServidor"), nombre)
             Dim volcado As String = File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "lubricantes_obvevia.sql"), System.Text.Encoding.UTF8)
-            Llamar(f, "EjecutarScriptSql", cadena, CStr(Llamar(f, "AdaptarScriptSql", volcado, nombre)))
+            Llamar(f, "EjecutarScriptSql", Llamar(f, "ObtenerCadenaConBD"), CStr(Llamar(f, "AdaptarScriptSql", volcado, nombre)))
 
             ' datosgenerales: one row, read by position in f_menu.datosgenerales.
             Dim dg As DataTable = Consultar(cadena, "Select * from datosgenerales")
