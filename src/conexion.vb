@@ -225,6 +225,26 @@ Public Class conexion
     End Function
 
     ''' <summary>
+    ''' The same query with its values as parameters, given as name, value, name, value... Errors are
+    ''' left to the caller.
+    ''' </summary>
+    Function consultar(ByVal sql As String, ByVal ParamArray parametros() As Object) As DataTable
+        Dim t As New DataTable
+        Using cn As New MySqlConnection(cnStr)
+            Using cmd As New MySqlCommand(sql, cn)
+                For i As Integer = 0 To parametros.Length - 2 Step 2
+                    cmd.Parameters.AddWithValue(CStr(parametros(i)), parametros(i + 1))
+                Next
+                Using da As New MySqlDataAdapter(cmd)
+                    cn.Open()
+                    da.Fill(t)
+                End Using
+            End Using
+        End Using
+        Return t
+    End Function
+
+    ''' <summary>
     ''' On error this returns 0, which looks the same as a command that affected no rows.
     ''' </summary>
     Function ejecutarcomandoOledb(ByVal sql As String) As Integer

@@ -78,7 +78,7 @@ Public Class emisordte
         End If
         ' Establishment and point of sale of the session's branch, e.g. "M001-P001".
         Dim establecimiento As String = "M001", puntodeventa As String = "P001"
-        Dim suc As DataTable = consultar("SELECT cod_establecimiento, cod_puntodeventa FROM sucursales WHERE nombre = @nombre", "@nombre", f_menu.tsucursal.Text)
+        Dim suc As DataTable = data.consultar("SELECT cod_establecimiento, cod_puntodeventa FROM sucursales WHERE nombre = @nombre", "@nombre", f_menu.tsucursal.Text)
         If suc.Rows.Count > 0 Then
             If suc.Rows(0)(0).ToString.Trim <> "" Then establecimiento = suc.Rows(0)(0).ToString.Trim
             If suc.Rows(0)(1).ToString.Trim <> "" Then puntodeventa = suc.Rows(0)(1).ToString.Trim
@@ -117,7 +117,7 @@ Public Class emisordte
     ''' A code already listed with the same description gets its quantity raised instead.
     ''' </summary>
     Public Sub agregarproducto(ByVal codigoproducto As String)
-        Dim dt As DataTable = consultar("SELECT * FROM productos WHERE codigo = @codigo", "@codigo", codigoproducto.Trim)
+        Dim dt As DataTable = data.consultar("SELECT * FROM productos WHERE codigo = @codigo", "@codigo", codigoproducto.Trim)
         If dt.Rows.Count = 0 Then
             MsgBox("Código ingresado no existe", vbCritical)
             tcodigodebarras.SelectAll()
@@ -370,7 +370,7 @@ Public Class emisordte
 
         Dim relacionado As DataRow = Nothing
         If tipo = "05" Then
-            Dim rel As DataTable = consultar("SELECT * FROM documentosemitidos WHERE idoperacion = @id", "@id", tdocrelacionado.Text.Trim)
+            Dim rel As DataTable = data.consultar("SELECT * FROM documentosemitidos WHERE idoperacion = @id", "@id", tdocrelacionado.Text.Trim)
             If rel.Rows.Count = 0 Then Throw New Exception("No se encontró el documento relacionado " & tdocrelacionado.Text)
             relacionado = rel.Rows(0)
             If tnombrecliente.Text.Trim = "" Then clientedesde(relacionado)
@@ -481,7 +481,7 @@ Public Class emisordte
     ''' recorded PROCESADO, as f_trasladosyajustes records its documents.
     ''' </summary>
     Public Sub transmitir(ByVal idoperacion As Integer)
-        Dim dt As DataTable = consultar("SELECT id, tipodocumento_codigo, codigogeneracion, numerodecontrol, json_enviado FROM documentosemitidos WHERE idoperacion = @id", "@id", idoperacion)
+        Dim dt As DataTable = data.consultar("SELECT id, tipodocumento_codigo, codigogeneracion, numerodecontrol, json_enviado FROM documentosemitidos WHERE idoperacion = @id", "@id", idoperacion)
         If dt.Rows.Count = 0 Then Exit Sub
         Dim r As DataRow = dt.Rows(0)
         Dim respuesta As String = "", estado As String = "PROCESADO", detalle As String = "", sello As String = ""
@@ -585,7 +585,7 @@ Public Class emisordte
     ''' </summary>
     Sub completaractividad()
         If tactividad.Text.Trim = "" Then Exit Sub
-        Dim dt As DataTable = consultar("SELECT codigo FROM `cat-019` WHERE valores = @valores LIMIT 1", "@valores", tactividad.Text.Trim)
+        Dim dt As DataTable = data.consultar("SELECT codigo FROM `cat-019` WHERE valores = @valores LIMIT 1", "@valores", tactividad.Text.Trim)
         If dt.Rows.Count > 0 Then tactividad_codigo.Text = dt.Rows(0)(0).ToString
     End Sub
 
@@ -622,22 +622,6 @@ Public Class emisordte
         ejecutar(cn, tr, "UPDATE productos SET costo = @costo, ultimacompra = @fecha, ultimacompra_count = @fc WHERE codigo = @codigo",
                  "@costo", costo, "@fecha", fecha, "@fc", fechacount, "@codigo", cod)
     End Sub
-
-    Private Function consultar(ByVal sql As String, ByVal ParamArray parametros() As Object) As DataTable
-        Dim t As New DataTable
-        Using cn As New MySqlConnection(conexion.ConexionActual())
-            Using cmd As New MySqlCommand(sql, cn)
-                For i As Integer = 0 To parametros.Length - 2 Step 2
-                    cmd.Parameters.AddWithValue(CStr(parametros(i)), parametros(i + 1))
-                Next
-                Using da As New MySqlDataAdapter(cmd)
-                    cn.Open()
-                    da.Fill(t)
-                End Using
-            End Using
-        End Using
-        Return t
-    End Function
 
     Private Function escalar(ByVal cn As MySqlConnection, ByVal tr As MySqlTransaction, ByVal sql As String, ByVal ParamArray parametros() As Object) As Object
         Using cmd As New MySqlCommand(sql, cn, tr)

@@ -1,5 +1,3 @@
-Imports MySql.Data.MySqlClient
-
 Public Class f_login
 
     Dim data As New conexion
@@ -32,20 +30,6 @@ Public Class f_login
         If xplat IsNot Nothing Then xplat.GetMethod("EnableWindow", Reflection.BindingFlags.Static Or Reflection.BindingFlags.NonPublic).Invoke(Nothing, New Object() {f_menu.Handle, True})
     End Sub
 
-    Private Function consultarparametros(ByVal sql As String, ByVal nombre As String, ByVal valor As String) As DataTable
-        Dim t As New DataTable
-        Using cn As New MySqlConnection(conexion.ConexionActual())
-            Using cmd As New MySqlCommand(sql, cn)
-                cmd.Parameters.AddWithValue(nombre, valor)
-                Using da As New MySqlDataAdapter(cmd)
-                    cn.Open()
-                    da.Fill(t)
-                End Using
-            End Using
-        End Using
-        Return t
-    End Function
-
     Private Sub bingresar_Click(sender As Object, e As EventArgs) Handles bingresar.Click
         Dim usuario As String = tusuario.Text.Trim
         Dim contra As String = tcontrasena.Text
@@ -56,7 +40,7 @@ Public Class f_login
         Try
             ' La contraseña se compara exacta (mayúsculas y minúsculas) con la del usuario
             Dim fila As DataRow = Nothing
-            For Each row As DataRow In consultarparametros("SELECT * FROM usuarios WHERE usuario = @usuario", "@usuario", usuario).Rows
+            For Each row As DataRow In data.consultar("SELECT * FROM usuarios WHERE usuario = @usuario", "@usuario", usuario).Rows
                 If row("contrasena").ToString = contra Then
                     fila = row
                     Exit For
@@ -70,7 +54,7 @@ Public Class f_login
             End If
 
             Dim sucursal As String = fila("sucursal").ToString
-            Dim tsuc As DataTable = consultarparametros("SELECT * FROM sucursales WHERE nombre = @nombre", "@nombre", sucursal)
+            Dim tsuc As DataTable = data.consultar("SELECT * FROM sucursales WHERE nombre = @nombre", "@nombre", sucursal)
             Dim establecimiento As String = "", puntodeventa As String = ""
             Dim alias_ As String = "", direccion As String = "", telefono As String = ""
             If tsuc.Rows.Count > 0 Then

@@ -1,5 +1,3 @@
-Imports MySql.Data.MySqlClient
-
 ''' <summary>
 ''' POS Venta (f_menu "POS Venta"): the emisordte of the session's register and branch with the
 ''' POS customer picker (f_buscar_cliente_pos, "CLIENTE FINAL" by default) and a product search
@@ -84,16 +82,7 @@ Public Class pos_venta
     Sub clienteelegido(ByVal nombre As String, ByVal dui As String)
         limpiarcliente()
         If nombre <> "CLIENTE FINAL" Then
-            Dim t As New DataTable
-            Using cn As New MySqlConnection(conexion.ConexionActual())
-                Using cmd As New MySqlCommand("SELECT * FROM clientes WHERE tipo = 'CLIENTE' AND UPPER(TRIM(nombre)) = @nombre AND TRIM(dui) = @dui ORDER BY id LIMIT 1", cn)
-                    cmd.Parameters.AddWithValue("@nombre", nombre)
-                    cmd.Parameters.AddWithValue("@dui", dui)
-                    Using da As New MySqlDataAdapter(cmd)
-                        da.Fill(t)
-                    End Using
-                End Using
-            End Using
+            Dim t As DataTable = New conexion().consultar("SELECT * FROM clientes WHERE tipo = 'CLIENTE' AND UPPER(TRIM(nombre)) = @nombre AND TRIM(dui) = @dui ORDER BY id LIMIT 1", "@nombre", nombre, "@dui", dui)
             If t.Rows.Count > 0 Then
                 Dim r As DataRow = t.Rows(0)
                 idcliente = CInt(r("id"))
@@ -135,15 +124,7 @@ Public Class pos_venta
     ''' on one adds it as if its code had been typed.
     ''' </summary>
     Private Sub bbuscar_Click(sender As Object, e As EventArgs) Handles bbuscar.Click
-        Dim t As New DataTable
-        Using cn As New MySqlConnection(conexion.ConexionActual())
-            Using cmd As New MySqlCommand("SELECT codigo AS CODIGO, descripcion AS DESCRIPCION, p1 AS `PRECIO 1`, p2 AS `PRECIO 2`, p3 AS `PRECIO 3` FROM productos WHERE descripcion LIKE @texto OR codigo LIKE @texto ORDER BY descripcion LIMIT 200", cn)
-                cmd.Parameters.AddWithValue("@texto", "%" & tcodigodebarras.Text.Trim & "%")
-                Using da As New MySqlDataAdapter(cmd)
-                    da.Fill(t)
-                End Using
-            End Using
-        End Using
+        Dim t As DataTable = New conexion().consultar("SELECT codigo AS CODIGO, descripcion AS DESCRIPCION, p1 AS `PRECIO 1`, p2 AS `PRECIO 2`, p3 AS `PRECIO 3` FROM productos WHERE descripcion LIKE @texto OR codigo LIKE @texto ORDER BY descripcion LIMIT 200", "@texto", "%" & tcodigodebarras.Text.Trim & "%")
         dproductos.DataSource = t
         dproductos.Visible = True
         dproductos.BringToFront()
