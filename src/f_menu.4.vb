@@ -24,6 +24,7 @@ Partial Public Class f_menu
             dactualizarproductos.Columns.Clear() ' Limpiar columnas (por si acaso)
             dactualizarproductos.Columns.Add("Codigo", "Código") ' Solo una columna: Codigo
             gactualizarexistencias.Visible = False ' Ocultar groupBox (o mostrar alerta)
+            gactualizarexistencias.BringToFront() ' Lies over the product grid: in front of it whenever it is shown
 
             If Not File.Exists(rutaArchivo) Then Exit Sub ' No hay archivo, salir
 

@@ -251,11 +251,11 @@ Public Class f_productos
 
     Private Sub tcontrasena_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tcontrasena.TextChanged
         If tcontrasena.Text = CStr(Date.Now.Day) & CStr(Date.Now.Month) & CStr(Date.Now.Year) Then
-            ddatos.Columns(23).Visible = True
-            ddatos.Columns(21).Visible = True
+            ddatos.Columns(29).Visible = True
+            ddatos.Columns(27).Visible = True
         Else
-            ddatos.Columns(23).Visible = False
-            ddatos.Columns(21).Visible = False
+            ddatos.Columns(29).Visible = False
+            ddatos.Columns(27).Visible = False
         End If
 
 

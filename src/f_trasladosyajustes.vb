@@ -88,6 +88,7 @@ Public Class f_trasladosyajustes
                     st = p * cantidad
                     ddatos.Rows.Add(codigo, cantidad, item, p, st)
                 End If
+                sumar()
 
                 tcodigodebarras.Clear()
                 tcodigodebarras.Focus()

@@ -5,6 +5,7 @@ Public Class f_ventaskardex
     Public fechainicio As Date = CDate("1/1/2024")
     Public llamadodesde As String
     Public contrasena As String
+    Dim codigoanterior As String
     Sub sumar()
         Dim total1 As Single = 0
         Dim total2 As Single = 0
@@ -98,6 +99,7 @@ Public Class f_ventaskardex
 
     Private Sub ddatos_CellBeginEdit(sender As Object, e As DataGridViewCellCancelEventArgs) Handles ddatos.CellBeginEdit
         If contrasena = "Aceptado" AndAlso e.ColumnIndex = 5 Then
+            codigoanterior = Convert.ToString(ddatos.Rows(e.RowIndex).Cells(5).Value)
         Else
             e.Cancel = True
         End If
@@ -135,13 +137,14 @@ Public Class f_ventaskardex
 
 
     Private Sub ddatos_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles ddatos.CellEndEdit
-        ' The new code (column 5) is written to its kardex row (id in column 0) and queued for the stock refresh.
+        ' The new code (column 5) is written to its kardex row (id in column 0); both codes are queued for the stock refresh.
         Using cn As New MySql.Data.MySqlClient.MySqlConnection(conexion.ConexionActual()), cmd As New MySql.Data.MySqlClient.MySqlCommand("UPDATE kardex SET codigo = @codigo WHERE id = @id", cn)
             cmd.Parameters.AddWithValue("@codigo", ddatos.CurrentRow.Cells(5).Value.ToString)
             cmd.Parameters.AddWithValue("@id", ddatos.CurrentRow.Cells(0).Value)
             cn.Open()
             cmd.ExecuteNonQuery()
         End Using
+        f_menu.dactualizarproductos.Rows.Add(codigoanterior)
         f_menu.dactualizarproductos.Rows.Add(ddatos.CurrentRow.Cells(5).Value)
         f_menu.actualizarexistencia()
         MsgBox("Codigo actualizado exitosamente", MsgBoxStyle.Information)

@@ -204,15 +204,21 @@ Public Class ProductosTests
     End Sub
 
     <Fact>
-    Public Sub Productos_ContrasenaDelDia_MuestraLasColumnas_OtraNo()
-        Sesion()
+    Public Sub Productos_ContrasenaDelDia_MuestraEditarYEliminarAlVendedor_OtraNo()
+        Dim menu As f_menu = Sesion()
+        menu.trol.Text = "VENDEDOR"
         Dim catalogo As f_productos = DTE_Pro.My.MyProject.Forms.f_productos
+        catalogo.Close()
+        catalogo = DTE_Pro.My.MyProject.Forms.f_productos
         catalogo.Show()
+        menu.trol.Text = "ADMINISTRADOR"
+        Assert.False(catalogo.ddatos.Columns("ceditar").Visible)
         catalogo.tcontrasena.Text = "123"
-        Assert.False(catalogo.ddatos.Columns(21).Visible)
+        Assert.False(catalogo.ddatos.Columns("eliminar").Visible)
         catalogo.tcontrasena.Text = CStr(Date.Now.Day) & CStr(Date.Now.Month) & CStr(Date.Now.Year)
-        Assert.True(catalogo.ddatos.Columns(21).Visible)
-        Assert.True(catalogo.ddatos.Columns(23).Visible)
+        Assert.True(catalogo.ddatos.Columns("ceditar").Visible)
+        Assert.True(catalogo.ddatos.Columns("eliminar").Visible)
+        Assert.True(catalogo.ddatos.Columns("e8").Visible = False AndAlso catalogo.ddatos.Columns("e10").Visible = False)
         catalogo.Close()
     End Sub
 
@@ -247,9 +253,9 @@ Public Class ProductosTests
     <Fact>
     Public Sub Kardex_DelProductoDesdeElMenu_YCambioDeCodigoConLaContrasenaDelDia()
         Dim menu As f_menu = Sesion()
-        PruebaBase.Ejecutar("DELETE FROM productos WHERE codigo IN ('KAR-1')")
+        PruebaBase.Ejecutar("DELETE FROM productos WHERE codigo IN ('KAR-1','KAR-9')")
         PruebaBase.Ejecutar("DELETE FROM kardex WHERE codigo IN ('KAR-1','KAR-9')")
-        PruebaBase.Ejecutar("INSERT INTO productos (codigo, descripcion, proveedor) VALUES ('KAR-1','CON KARDEX','')")
+        PruebaBase.Ejecutar("INSERT INTO productos (codigo, descripcion, proveedor) VALUES ('KAR-1','CON KARDEX',''),('KAR-9','OTRO','')")
         PruebaBase.Ejecutar("INSERT INTO kardex (codigo, cantidad, preciounitario, monto, desde, para, metodo) VALUES ('KAR-1', 10, 1, 10, 'Otros', 'SUC1', 'ENTRADA'),('KAR-1', 3, 2, 6, 'SUC1', 'Otros', 'VENTA')")
         menu.tbuscar.Text = "KAR-1"
         Responder(Sub() menu.bbuscar.PerformClick())
@@ -268,21 +274,33 @@ Public Class ProductosTests
         Dim aviso = Responder(Sub() k.ddatos.EndEdit())
         Assert.Equal({"Codigo actualizado exitosamente"}, aviso.ToArray)
         Assert.Equal(1, CInt(PruebaBase.Sql("SELECT COUNT(*) FROM kardex WHERE codigo = 'KAR-9'").Rows(0)(0)))
-        Assert.Contains(menu.dactualizarproductos.Rows.Cast(Of DataGridViewRow), Function(f) CStr(f.Cells(0).Value) = "KAR-9")
+        ' Both products are queued; at the next start the panel's Actualizar refreshes them from their kardex.
+        Pendientes(menu)
+        Responder(Sub() menu.bactualizar.PerformClick(), "")
+        Assert.Equal(10.0F, CSng(Producto("KAR-1")("e1")))
+        Assert.Equal(-3.0F, CSng(Producto("KAR-9")("e1")))
         k.Close()
     End Sub
 
+    ''' <summary>What f_menu's Load does with the codes queued in C:\dte\actualizarexistencias.txt.</summary>
+    Private Shared Sub Pendientes(menu As f_menu)
+        GetType(f_menu).GetMethod("CargarPendientesExistenciasSoloAviso", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(menu, Nothing)
+    End Sub
+
     <Fact>
-    Public Sub ActualizarExistencias_RecalculaLasSucursalesDeLosCodigosEnCola()
+    Public Sub ActualizarExistencias_PendientesDelArchivoAlInicio_SeVenYSeRecalculan()
         Dim menu As f_menu = Sesion()
         PruebaBase.Ejecutar("DELETE FROM productos WHERE codigo = 'EXI-1'")
         PruebaBase.Ejecutar("DELETE FROM kardex WHERE codigo = 'EXI-1'")
         PruebaBase.Ejecutar("INSERT INTO productos (codigo, descripcion, e1, e2) VALUES ('EXI-1','EXISTENCIAS',99,99)")
         PruebaBase.Ejecutar("INSERT INTO kardex (codigo, cantidad, desde, para) VALUES ('EXI-1', 10, 'Otros', 'SUC1'),('EXI-1', 4, 'SUC1', 'SUC2'),('EXI-1', 1, 'SUC2', 'Otros')")
-        menu.dactualizarproductos.Rows.Clear()
-        menu.dactualizarproductos.Rows.Add("EXI-1")
-        Dim aviso = Responder(Sub() Enlace(menu.bactualizarexistencias))
+        File.WriteAllText("C:\dte\actualizarexistencias.txt", "EXI-1" & vbCrLf)
+        Pendientes(menu)
+        Assert.True(menu.gactualizarexistencias.Visible)
+        Assert.True(menu.Controls.GetChildIndex(menu.gactualizarexistencias) < menu.Controls.GetChildIndex(menu.ddatos))
+        Dim aviso = Responder(Sub() menu.bactualizar.PerformClick(), "")
         Assert.Single(aviso)
+        Assert.False(menu.gactualizarexistencias.Visible)
         Dim p As DataRow = Producto("EXI-1")
         Assert.Equal(6.0F, CSng(p("e1")))
         Assert.Equal(3.0F, CSng(p("e2")))
@@ -315,6 +333,7 @@ Public Class ProductosTests
             Enter(f.tcodigodebarras, "TRA-1")
             Assert.Equal(1, f.ddatos.Rows.Count)
             Assert.Equal(2.0F, CSng(f.ddatos.Rows(0).Cells(1).Value))
+            Assert.Equal("TOTAL : $ 4.00", f.ttotal.Text)
             Assert.Equal({"Código ingresado no existe"}, Responder(Sub() Enter(f.tcodigodebarras, "NO-EXISTE")).ToArray)
 
             ' From the catalogue, through f_itempersonalizado.
