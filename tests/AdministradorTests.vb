@@ -235,6 +235,32 @@ Public Class AdministradorTests
     End Sub
 
     <Fact>
+    Public Sub Ajuste_DeTrasladosYAjustes_SeListaConSumasYSeAnula()
+        Menu()
+        PruebaBase.Ejecutar("INSERT INTO productos (codigo, descripcion, p1) VALUES ('ADM-3', 'AJUSTE ADM', 4)")
+        Dim t As f_trasladosyajustes = DTE_Pro.My.MyProject.Forms.f_trasladosyajustes
+        t.Show()
+        t.tdesde.Text = "Otros"
+        t.tcodigodebarras.Text = "ADM-3"
+        Disparar(t.tcodigodebarras, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        t.sumar()
+        Responder(Sub() t.bguardar.PerformClick(), DialogResult.OK, DialogResult.No)
+        t.Close()
+        Dim op As Integer = CInt(PruebaBase.Sql("SELECT numero FROM correlativos WHERE descripcion = 'operacion'").Rows(0)(0))
+        Dim f = Admin(Date.Today, Date.Today)
+        Try
+            f.bajustes.PerformClick()
+            f.bbuscardte.PerformClick()
+            Assert.Contains("; Exentas: $ 0.00 ; No Sujetas: $ 0.00", f.ttotal.Text)
+            Responder(Sub() Clic(f.ddatos, 62, Fila(f, op)), DialogResult.Yes, DialogResult.OK, DialogResult.No)
+            Assert.Equal("ANULADO", PruebaBase.Sql("SELECT estado FROM documentosemitidos WHERE idoperacion = " & op).Rows(0)(0))
+            Assert.Equal("ANULADA", PruebaBase.Sql("SELECT desde FROM kardex WHERE idoperacion = " & op).Rows(0)(0))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub DescargarJson_UneElDocumentoConLaRespuesta()
         Dim dia As New Date(2024, 3, 7)
         Dim v = Documento("01", "VENTA", dia, 11.3D, sello:="2024SELLOJSON")
