@@ -5,9 +5,11 @@
 #                   https://apitest.dtes.mh.gob.sv and https://api.dtes.mh.gob.sv through
 #                   /etc/hosts (127.0.0.1), a local CA trusted by the system and Mono, and socat
 #                   terminating TLS on 127.0.0.1:443.
+#   stubs/Navegador the browser xdg-open runs for the QR column's URL (./start sets BROWSER to it);
+#                   built here, run by xdg-open, never started by this script.
 # Idempotent: builds only when the sources are newer than the build, starts only what is not
 # listening yet; the default run stops nothing. Needs root (/etc/hosts, CA store, port 443), dotnet and
-# mono; installs socat, openssl and ca-certificates-mono from Debian when missing.
+# mono; installs socat, openssl, ca-certificates-mono and xdg-utils from Debian when missing.
 # Everything it makes is under run/ (git-ignored): run/ca/ (CA and certificates),
 # run/standins/ (builds, settings, keys, logs, pid files; ApiMH's record in run/standins/apimh/recibidos/).
 #
@@ -183,7 +185,7 @@ case "${1:-}" in
         exit 0 ;;
 esac
 
-faltan=$(for p in socat openssl ca-certificates ca-certificates-mono; do
+faltan=$(for p in socat openssl ca-certificates ca-certificates-mono xdg-utils; do
     dpkg -s "$p" 2>/dev/null | grep -q "^Status: install ok installed" || echo "$p"; done)
 if [ -n "$faltan" ]; then
     apt-get update -qq && DEBIAN_FRONTEND=noninteractive apt-get install -y -qq $faltan >/dev/null
@@ -191,6 +193,7 @@ fi
 mkdir -p "$ST"
 construir Firmador
 construir ApiMH
+construir Navegador
 configurar
 emitir_cert apimh $HOSTS_MH
 confiar_ca

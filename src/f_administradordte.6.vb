@@ -296,8 +296,13 @@ Partial Public Class f_administradordte
             Dim url As String = contenidoqr
             If Not String.IsNullOrEmpty(url) Then
                 ' Process.Start with a URL opens it in the default browser; an empty QR cell does
-                ' nothing.
-                Process.Start(url)
+                ' nothing. Mono 6.8 looks up the desktop's opener (xdg-open) for a URL but does not
+                ' run it and throws Win32Exception; the URL then goes to xdg-open directly.
+                Try
+                    Process.Start(url)
+                Catch ex As System.ComponentModel.Win32Exception
+                    Process.Start("xdg-open", """" & url & """")
+                End Try
             End If
         End If
 

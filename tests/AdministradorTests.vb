@@ -261,6 +261,24 @@ Public Class AdministradorTests
     End Sub
 
     <Fact>
+    Public Sub QR_LlevaLaConsultaPublicaAlNavegador()
+        Dim dia As New Date(2024, 3, 9)
+        Dim v = Documento("01", "VENTA", dia, 11.3D)
+        ' The stand-in browser, as ./start points BROWSER at it; it writes navegador.txt in this working folder.
+        Environment.SetEnvironmentVariable("BROWSER", "mono " & Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../run/standins/bin/Navegador/Navegador.exe")))
+        File.Delete("navegador.txt")
+        Dim f = Admin(dia, dia)
+        Try
+            f.bbuscardte.PerformClick()
+            Clic(f.ddatos, 60, Fila(f, v))
+            Dim qr As String = CStr(PruebaBase.Sql("SELECT qr FROM documentosemitidos WHERE idoperacion = " & v).Rows(0)(0))
+            Assert.Single(Nuevos(Function() Directory.GetFiles(".", "navegador.txt"), {}, qr))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub DescargarJson_UneElDocumentoConLaRespuesta()
         Dim dia As New Date(2024, 3, 7)
         Dim v = Documento("01", "VENTA", dia, 11.3D, sello:="2024SELLOJSON")
