@@ -238,6 +238,13 @@ Partial Public Class f_administradordte
                         f_sujetoexcluido.ReportViewer1.RefreshReport()
                         'Generar el PDF en memoria
                         archivo = f_sujetoexcluido.ReportViewer1.LocalReport.Render("PDF")
+                    Case "Facturas de exportación"
+                        f_facturaexportacion.documentosemitidosTableAdapter.xidoperacionFillBy(f_facturaexportacion.dteproDataSet.documentosemitidos, xidoperacion)
+                        f_facturaexportacion.datosgeneralesTableAdapter.Fill(f_facturaexportacion.dteproDataSet.datosgenerales)
+                        f_facturaexportacion.kardexTableAdapter.xidoperacionFillBy(f_facturaexportacion.dteproDataSet.kardex, xidoperacion)
+                        f_facturaexportacion.ReportViewer1.RefreshReport()
+                        'Generar el PDF en memoria
+                        archivo = f_facturaexportacion.ReportViewer1.LocalReport.Render("PDF")
                     ' Factura renders through reportviawer_ticket, not ReportViewer1. Neither
                     ' Factura nor sujeto excluido loads related documents.
                     Case "Factura"

@@ -429,17 +429,19 @@ Public Class AdministradorTests
     <Fact>
     Public Sub ExportarEnBloque_UnJsonYUnPdfPorDocumento()
         Dim dia As New Date(2024, 3, 13)
-        Dim v1 = Documento("01", "VENTA", dia, 11.3D, sello:="2024SELLOA")
-        Dim v2 = Documento("01", "VENTA", dia, 5.65D, sello:="2024SELLOB")
+        Dim v1 = Documento("01", "VENTA", dia, 11.3D, sello:="2024SELLOA", cliente:="CLIENTE BLOQUE")
+        Dim v2 = Documento("11", "VENTA", dia, 5.65D, sello:="2024SELLOB", cliente:="CLIENTE BLOQUE")
         Dim carpeta As String = Path.GetFullPath("bloque_" & v1)
         Directory.CreateDirectory(carpeta)
         Dim f = Admin(dia, dia)
         Try
-            f.bbuscardte.PerformClick()
+            ' The search lists every type: a Factura and a Factura de exportación.
+            f.tbuscarpersonalizado.Text = "CLIENTE BLOQUE"
+            Disparar(f.PictureBox1, "OnClick", EventArgs.Empty)
             Assert.Contains("Archivos OK: 2. Con incidencias: 0", Responder(Sub() f.bdescargarlosjoson.PerformClick(), carpeta, DialogResult.OK).Last)
             Responder(Sub() f.bdescargarlospdf.PerformClick(), carpeta, DialogResult.OK)
             For Each op In {v1, v2}
-                Dim control As String = "DTE-01-M001P001-" & op.ToString("000000000000000")
+                Dim control As String = "DTE-" & If(op = v1, "01", "11") & "-M001P001-" & op.ToString("000000000000000")
                 Dim json As JObject = JObject.Parse(File.ReadAllText(Path.Combine(carpeta, control & ".json")))
                 Assert.Equal(control, json("identificacion")("numeroControl").ToString)
                 Assert.StartsWith("2024SELLO", json("selloRecibido").ToString)
