@@ -235,6 +235,49 @@ Public Class AdministradorTests
     End Sub
 
     <Fact>
+    Public Sub Ajuste_DeTrasladosYAjustes_SeListaConSumasYSeAnula()
+        Menu()
+        PruebaBase.Ejecutar("INSERT INTO productos (codigo, descripcion, p1) VALUES ('ADM-3', 'AJUSTE ADM', 4)")
+        Dim t As f_trasladosyajustes = DTE_Pro.My.MyProject.Forms.f_trasladosyajustes
+        t.Show()
+        t.tdesde.Text = "Otros"
+        t.tcodigodebarras.Text = "ADM-3"
+        Disparar(t.tcodigodebarras, "OnKeyDown", New KeyEventArgs(Keys.Enter))
+        Responder(Sub() t.bguardar.PerformClick(), DialogResult.OK, DialogResult.No)
+        t.Close()
+        Dim op As Integer = CInt(PruebaBase.Sql("SELECT numero FROM correlativos WHERE descripcion = 'operacion'").Rows(0)(0))
+        Dim f = Admin(Date.Today, Date.Today)
+        Try
+            f.bajustes.PerformClick()
+            f.bbuscardte.PerformClick()
+            Assert.Contains("; Exentas: $ 0.00 ; No Sujetas: $ 0.00", f.ttotal.Text)
+            Responder(Sub() Clic(f.ddatos, 62, Fila(f, op)), DialogResult.Yes, DialogResult.OK, DialogResult.No)
+            Assert.Equal("ANULADO", PruebaBase.Sql("SELECT estado FROM documentosemitidos WHERE idoperacion = " & op).Rows(0)(0))
+            Assert.Equal("ANULADA", PruebaBase.Sql("SELECT desde FROM kardex WHERE idoperacion = " & op).Rows(0)(0))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub QR_LlevaLaConsultaPublicaAlNavegador()
+        Dim dia As New Date(2024, 3, 9)
+        Dim v = Documento("01", "VENTA", dia, 11.3D)
+        ' The stand-in browser, as ./start points BROWSER at it; it writes navegador.txt in this working folder.
+        Environment.SetEnvironmentVariable("BROWSER", "mono " & Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../run/standins/bin/Navegador/Navegador.exe")))
+        File.Delete("navegador.txt")
+        Dim f = Admin(dia, dia)
+        Try
+            f.bbuscardte.PerformClick()
+            Clic(f.ddatos, 60, Fila(f, v))
+            Dim qr As String = CStr(PruebaBase.Sql("SELECT qr FROM documentosemitidos WHERE idoperacion = " & v).Rows(0)(0))
+            Assert.Single(Nuevos(Function() Directory.GetFiles(".", "navegador.txt"), {}, qr))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub DescargarJson_UneElDocumentoConLaRespuesta()
         Dim dia As New Date(2024, 3, 7)
         Dim v = Documento("01", "VENTA", dia, 11.3D, sello:="2024SELLOJSON")
@@ -385,17 +428,19 @@ Public Class AdministradorTests
     <Fact>
     Public Sub ExportarEnBloque_UnJsonYUnPdfPorDocumento()
         Dim dia As New Date(2024, 3, 13)
-        Dim v1 = Documento("01", "VENTA", dia, 11.3D, sello:="2024SELLOA")
-        Dim v2 = Documento("01", "VENTA", dia, 5.65D, sello:="2024SELLOB")
+        Dim v1 = Documento("01", "VENTA", dia, 11.3D, sello:="2024SELLOA", cliente:="CLIENTE BLOQUE")
+        Dim v2 = Documento("11", "VENTA", dia, 5.65D, sello:="2024SELLOB", cliente:="CLIENTE BLOQUE")
         Dim carpeta As String = Path.GetFullPath("bloque_" & v1)
         Directory.CreateDirectory(carpeta)
         Dim f = Admin(dia, dia)
         Try
-            f.bbuscardte.PerformClick()
+            ' The search lists every type: a Factura and a Factura de exportación.
+            f.tbuscarpersonalizado.Text = "CLIENTE BLOQUE"
+            Disparar(f.PictureBox1, "OnClick", EventArgs.Empty)
             Assert.Contains("Archivos OK: 2. Con incidencias: 0", Responder(Sub() f.bdescargarlosjoson.PerformClick(), carpeta, DialogResult.OK).Last)
             Responder(Sub() f.bdescargarlospdf.PerformClick(), carpeta, DialogResult.OK)
             For Each op In {v1, v2}
-                Dim control As String = "DTE-01-M001P001-" & op.ToString("000000000000000")
+                Dim control As String = "DTE-" & If(op = v1, "01", "11") & "-M001P001-" & op.ToString("000000000000000")
                 Dim json As JObject = JObject.Parse(File.ReadAllText(Path.Combine(carpeta, control & ".json")))
                 Assert.Equal(control, json("identificacion")("numeroControl").ToString)
                 Assert.StartsWith("2024SELLO", json("selloRecibido").ToString)
