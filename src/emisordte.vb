@@ -359,7 +359,7 @@ Public Class emisordte
         Dim tipo As String = tipodte()
         Dim tipotexto As String = ttipodte.Text
         Dim fecha As Date = Date.Now
-        Dim fechatexto As String = fecha.ToString("d/M/yyyy", CultureInfo.InvariantCulture)
+        Dim fechatexto As String = CStr(fecha.Date)
         Dim fechacount As Integer = CInt(DateDiff(DateInterval.Day, CDate("1/1/2024"), fecha.Date))
         Dim codigogeneracion As String = Guid.NewGuid().ToString().ToUpper()
         Dim sucursal As String = f_menu.tsucursal.Text
@@ -685,7 +685,7 @@ Public Class emisordte
             dr("tipoGeneracion") = 2
             dr("numeroDocumento") = relacionado("codigogeneracion").ToString
             Dim f As Date
-            If Not Date.TryParseExact(relacionado("fecha").ToString, "d/M/yyyy", CultureInfo.InvariantCulture, DateTimeStyles.None, f) Then f = fecha
+            If Not Date.TryParse(relacionado("fecha").ToString, f) Then f = fecha
             dr("fechaEmision") = f.ToString("yyyy-MM-dd")
             json("documentoRelacionado") = New JArray(dr)
         ElseIf tipo <> "14" Then

@@ -38,9 +38,8 @@ Partial Public Class f_administradordte
     Sub dte_qr()
         Dim codgeneracion As String = CStr(ddatos.CurrentRow.Cells(9).Value)
         Dim fechaoriginal As String = ddatos.CurrentRow.Cells(1).Value.ToString
-        ' Throws FormatException unless the cell text matches day/month/year with a four-digit
-        ' year.
-        Dim fechaConvertida As Date = DateTime.ParseExact(fechaoriginal, "d/M/yyyy", System.Globalization.CultureInfo.InvariantCulture)
+        ' The cell holds the date as the program writes it, the current culture's short date.
+        Dim fechaConvertida As Date = CDate(fechaoriginal)
         Dim fechanueva As String = fechaConvertida.ToString("yyyy-MM-dd")
 
         Dim encoder = New QRCodeEncoder()

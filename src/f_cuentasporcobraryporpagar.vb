@@ -273,6 +273,8 @@ Public Class f_cuentasporcobraryporpagar
             Dim totalapagar As Decimal = 0
             Dim tipodocumento_codigo As String = ""
             Dim referencia_2 As String = ""
+            ' Documents go in before the payments, so that a day's charge comes before that day's payments.
+            Dim cargos As Integer = 0
 
             f_menu.dconsulta.DataSource = data.consultar("Select fecha, fecha_count, doc_referencia, abono from abonos where idcliente = '" & ddatos.CurrentRow.Cells(0).Value & "'")
             For Each r As DataGridViewRow In f_menu.dconsulta.Rows
@@ -319,7 +321,8 @@ Public Class f_cuentasporcobraryporpagar
                     End If
 
                     monto = diferencia
-                    datos_ticket.Rows.Add(fecha_2, Val(headerfechacount), tipo, referencia_2, monto)
+                    datos_ticket.Rows.Insert(cargos, fecha_2, Val(headerfechacount), tipo, referencia_2, monto)
+                    cargos += 1
                 End If
 
 

@@ -108,7 +108,7 @@ Public MustInherit Class Ventanas
                 "VALUES (@f, @fc, @op, @td, @tipo, @cli, @idcli, '01234567-8', '', CONCAT('adm', @op, '@dtepro.local'), 1, @t, 0, 0, ROUND(@t - @t / 1.13, 2), @t, 0, 'admin', 'CAJA 1', @pag, 0, '', 0, '', 0, '', 0, '', @cod, @nc, @sello, '', 'CONTADO', @qr, @estado, @env, @resp, '0', @desde, @para, @metodo, 0, 1);" &
                 "INSERT INTO kardex (fecha, fecha_count, idoperacion, tipoinventario, codigo, cantidad, descripcion, preciounitario, monto, tipodeventa, tipodocumento, doc_referencia, desde, para, metodo) " &
                 "VALUES (@f, @fc, @op, @inv, 'ADM-1', 2, 'ACEITE ADM', @t / 2, @t, 'AFECTAS', @td, @nc, @desde, @para, @metodo)", cn)
-            For Each p In New Dictionary(Of String, Object) From {{"@f", fecha.ToString("d/M/yyyy", Globalization.CultureInfo.InvariantCulture)}, {"@fc", FechaCount(fecha)}, {"@op", op}, {"@td", texto}, {"@tipo", tipo}, {"@cli", cliente}, {"@idcli", idcliente.ToString}, {"@t", total}, {"@pag", If(pagado < 0, total, pagado)}, {"@cod", codigo}, {"@nc", control}, {"@sello", sello}, {"@qr", qr}, {"@estado", estado}, {"@env", enviado.ToString(Newtonsoft.Json.Formatting.None)}, {"@resp", respuesta.ToString(Newtonsoft.Json.Formatting.None)}, {"@metodo", metodo}, {"@inv", inv}, {"@desde", If(metodo = "COMPRA", "Otros", "SUC1")}, {"@para", If(metodo = "COMPRA", "SUC1", "Otros")}}
+            For Each p In New Dictionary(Of String, Object) From {{"@f", CStr(fecha)}, {"@fc", FechaCount(fecha)}, {"@op", op}, {"@td", texto}, {"@tipo", tipo}, {"@cli", cliente}, {"@idcli", idcliente.ToString}, {"@t", total}, {"@pag", If(pagado < 0, total, pagado)}, {"@cod", codigo}, {"@nc", control}, {"@sello", sello}, {"@qr", qr}, {"@estado", estado}, {"@env", enviado.ToString(Newtonsoft.Json.Formatting.None)}, {"@resp", respuesta.ToString(Newtonsoft.Json.Formatting.None)}, {"@metodo", metodo}, {"@inv", inv}, {"@desde", If(metodo = "COMPRA", "Otros", "SUC1")}, {"@para", If(metodo = "COMPRA", "SUC1", "Otros")}}
                 cmd.Parameters.AddWithValue(p.Key, p.Value)
             Next
             cmd.ExecuteNonQuery()
@@ -207,7 +207,7 @@ Public Class AdministradorTests
 
     <Fact>
     Public Sub VerDocumento_CadaTipoAbreSuVistaConSusFilas()
-        Dim dia As New Date(2024, 3, 6)
+        Dim dia As New Date(2024, 3, 16)
         Dim casos = {({"01", "VENTA", "f_factura"}), ({"03", "VENTA", "f_creditofiscal"}), ({"03", "COMPRA", "f_compra_cf_vista"}), ({"05", "VENTA", "f_creditofiscal"}),
                      ({"05", "COMPRA", "f_notadecreditoproveedor"}), ({"14", "COMPRA", "f_sujetoexcluido"}), ({"11", "VENTA", "f_facturaexportacion"}), ({"", "TRASLADO", "f_rajustesetraslados"})}
         Dim f = Admin(dia, dia)
@@ -348,24 +348,21 @@ Public Class AdministradorTests
 
     <Fact>
     Public Sub Anular_ConSello_PorLaAutoridad()
-        ' A factura signed and sealed by the authority (stand-ins), through the program's pruebasdte.
+        ' A factura of today, stored by the Emisor and sealed by the authority (stand-ins).
         Dim m = Menu()
-        Dim p As pruebasdte = DTE_Pro.My.MyProject.Forms.pruebasdte
-        p.Show()
-        p.cbTipoDte.SelectedValue = "01"
-        p.tNombreCliente.Text = "CLIENTE ANULACION"
-        p.tDuiNit.Text = "01234567-8"
-        Responder(Sub() p.bFacturarMasivo.PerformClick(), DialogResult.OK)
-        p.Close()
-        Dim codigo As String = CStr(PruebaBase.Sql("SELECT codigogeneracion FROM documentosemitidos WHERE cliente = 'CLIENTE ANULACION' AND sello <> ''").Rows(0)(0))
-        ' What pruebasdte leaves out and emisordte stores: the operation, its type and method, its stock line.
-        Dim dia As New Date(2024, 3, 12)
-        PruebaBase.Ejecutar("UPDATE documentosemitidos SET idoperacion = 899001, tipodocumento = 'Factura', metodo = 'VENTA', ventas_exentas = 0, ventas_nosujetsa = 0, fecha_count = " & FechaCount(dia) & " WHERE codigogeneracion = '" & codigo & "'")
-        PruebaBase.Ejecutar("INSERT INTO kardex (idoperacion, codigo, cantidad, preciounitario, monto, desde, metodo) VALUES (899001, 'ADM-2', 1, 1.13, 1.13, 'SUC1', 'VENTA')")
-        Dim f = Admin(dia, dia)
+        Dim e As emisordte = TransmisionTests.Abrir()
+        Dim op As Integer = TransmisionTests.Vender(e, "01")
+        e.transmitir(op)
+        e.Close()
+        Dim codigo As String = CStr(PruebaBase.Sql("SELECT codigogeneracion FROM documentosemitidos WHERE idoperacion = " & op).Rows(0)(0))
+        Dim existencia = Function() CSng(PruebaBase.Sql("SELECT e1 FROM productos WHERE codigo = 'TRX-A'").Rows(0)(0))
+        Dim actualizar = Sub() Responder(Sub() Disparar(m.bactualizarexistencias, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(m.bactualizarexistencias.Links(0))))
+        actualizar()
+        Dim antes As Single = existencia()
+        Dim f = Admin(Date.Today, Date.Today)
         Try
             f.bbuscardte.PerformClick()
-            Clic(f.ddatos, 62, Fila(f, 899001))
+            Clic(f.ddatos, 62, Fila(f, op))
             Dim a As f_dteanulacion = DTE_Pro.My.MyProject.Forms.f_dteanulacion
             Assert.True(a.Visible)
             a.resp_nombre.Text = "ADMINISTRADOR"
@@ -373,10 +370,13 @@ Public Class AdministradorTests
             a.tmotivo.Text = "ERROR EN EL DOCUMENTO"
             Dim avisos = Responder(Sub() a.binvalidar.PerformClick(), DialogResult.Yes, DialogResult.Yes, DialogResult.OK)
             Assert.Equal("Este DTE ha sido anulado satisfactoriamente.", avisos.Last)
-            Dim r As DataRow = PruebaBase.Sql("SELECT estado, json_anulado FROM documentosemitidos WHERE idoperacion = 899001").Rows(0)
-            Assert.Equal("ANULADO", r("estado"))
-            Assert.NotEqual("", JObject.Parse(CStr(r("json_anulado")))("selloRecibido").ToString)
-            Assert.Equal("ANULADA", PruebaBase.Sql("SELECT desde FROM kardex WHERE idoperacion = 899001").Rows(0)(0))
+            ' The authority's record of the annulment, with the document's date of issue.
+            Dim recibido As JObject = JObject.Parse(File.ReadAllText(Path.Combine(CorreoImpresionTests.Ejecucion("standins"), "apimh", "recibidos", "anulaciones", codigo & ".json")))
+            Assert.Equal("PROCESADO", recibido("respuesta")("estado").ToString)
+            Assert.Equal(Date.Today.ToString("yyyy-MM-dd"), recibido("documento")("documento")("fecEmi").ToString)
+            Assert.Equal("ANULADO", PruebaBase.Sql("SELECT estado FROM documentosemitidos WHERE idoperacion = " & op).Rows(0)(0))
+            actualizar()
+            Assert.Equal(antes + 2, existencia())
         Finally
             f.Close()
         End Try

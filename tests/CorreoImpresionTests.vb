@@ -14,7 +14,7 @@ Public Class CorreoImpresionTests
     Private Const Oculto As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic
 
     ''' <summary>run/&lt;carpeta&gt; of the checkout: the first folder above the test's own that holds run/.</summary>
-    Private Shared Function Ejecucion(carpeta As String) As String
+    Public Shared Function Ejecucion(carpeta As String) As String
         Dim d As New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
         Do Until Directory.Exists(Path.Combine(d.FullName, "run"))
             d = d.Parent
@@ -43,7 +43,7 @@ Public Class CorreoImpresionTests
                 "INSERT INTO kardex (fecha, fecha_count, idoperacion, tipoinventario, codigo, cantidad, descripcion, preciounitario, monto, tipodeventa, tipodocumento, doc_referencia, desde, para, metodo) " &
                 "SELECT fecha, fecha_count, idoperacion, 'SALIDA', l.codigo, l.cantidad, l.descripcion, l.precio, l.cantidad * l.precio, 'AFECTAS', tipodocumento, numerodecontrol, 'SUC1', 'Otros', 'VENTA' " &
                 "FROM documentosemitidos, (SELECT 'COR-1' codigo, 2 cantidad, 'ACEITE 20W50' descripcion, 5.65 precio UNION ALL SELECT 'COR-2', 1, 'FILTRO DE AIRE', 3.39) l WHERE idoperacion = @op", cn)
-            For Each p In New Dictionary(Of String, Object) From {{"@fecha", Date.Today.ToString("d/M/yyyy", Globalization.CultureInfo.InvariantCulture)}, {"@fc", CInt(DateDiff(DateInterval.Day, CDate("1/1/2024"), Date.Today))}, {"@op", op}, {"@tipo", tipo},
+            For Each p In New Dictionary(Of String, Object) From {{"@fecha", CStr(Date.Today)}, {"@fc", CInt(DateDiff(DateInterval.Day, CDate("1/1/2024"), Date.Today))}, {"@op", op}, {"@tipo", tipo},
                     {"@correo", correo}, {"@cod", codigo}, {"@nc", control}, {"@sello", "2025SELLO" & op}, {"@qr", "https://admin.factura.gob.sv/consultaPublica?ambiente=00&codGen=" & codigo & "&fechaEmi=" & Date.Today.ToString("yyyy-MM-dd")},
                     {"@env", enviado.ToString(Newtonsoft.Json.Formatting.None)}, {"@resp", respuesta.ToString(Newtonsoft.Json.Formatting.None)}}
                 cmd.Parameters.AddWithValue(p.Key, p.Value)

@@ -34,7 +34,7 @@ Public Class TransmisionTests
     ''' A fresh emisordte on the session's register with 2 × 2.26 + 1.13 = 5.65 (IVA 0.65) paid in
     ''' cash, of type tipo (03 to a customer with NIT and NRC), stored by guardar. Returns the idoperacion.
     ''' </summary>
-    Private Shared Function Vender(f As emisordte, tipo As String) As Integer
+    Public Shared Function Vender(f As emisordte, tipo As String) As Integer
         PruebaBase.Ejecutar("DELETE FROM productos WHERE codigo IN ('TRX-A','TRX-B')")
         PruebaBase.Ejecutar("INSERT INTO productos (codigo, descripcion, costo, p1, p2, p3, tipodeventa) VALUES ('TRX-A','ACEITE 15W40',1.50,2.26,2.10,2.00,'AFECTAS'),('TRX-B','FILTRO DE ACEITE',0.80,1.13,1.10,1.00,'AFECTAS')")
         f.idcaja = 1
@@ -56,7 +56,7 @@ Public Class TransmisionTests
         Return f.guardar()
     End Function
 
-    Private Shared Function Abrir() As emisordte
+    Public Shared Function Abrir() As emisordte
         PruebaBase.Preparar()
         Dim menu As f_menu = DTE_Pro.My.MyProject.Forms.f_menu
         menu.tsucursal.Text = "SUC1"
