@@ -308,9 +308,7 @@ Public Class emisordte
             Exit Sub
         End If
 
-        ' The payment dialog refuses a payment short of the total (f_formadepagos.Button4).
         Using fp As New f_formadepagos
-            fp.totalapagar = totalapagar
             fp.tcliente.Text = tnombrecliente.Text
             fp.LabelX2.Text = ttipodte.Text & " - TOTAL A PAGAR : $ " & totalapagar.ToString("n2")
             fp.Button1.Visible = False
@@ -401,7 +399,7 @@ Public Class emisordte
                     "codigogeneracion, numerodecontrol, sello, modelodefacturacion, tipotransmision, fechayhorageneracion, emisor_codigo, valorenletras, condiciondelaoperacion, qr, estado, json_enviado, json_respuesta, documentorelacionado, desde, para, metodo, pais, pais_codigo, tri_turismo, idcaja) VALUES (" &
                     "@fecha, @fecha_count, @idoperacion, @tipodocumento, @tipodocumento_codigo, @cliente, @cliente_id, @dui, @nit, @direccion, @depto, @depto_codigo, @municipio, @municipio_codigo, @correo, @telefono, @nrc, @actividad, @actividad_codigo, " &
                     "@cantidaditem, @ventas_afectas, @ventas_exentas, @ventas_nosujetas, 0, @iva, 0, @totalapagar, @vuelto, @vendedor, @caja, @fp_efectivo, @fp_cheque, @fp_cheque_ref, @fp_tarjeta, '', @fp_transferencia, @fp_transferencia_ref, @fp_otros, @fp_otros_ref, " &
-                    "@codigogeneracion, @numerodecontrol, '', '1', '1', @fechayhora, @emisor_codigo, @valorenletras, 'CONTADO', @qr, 'PENDIENTE', @json, '', @documentorelacionado, @desde, @para, @metodo, @pais, @pais_codigo, 0, @idcaja)"
+                    "@codigogeneracion, @numerodecontrol, '', '1', '1', @fechayhora, @emisor_codigo, @valorenletras, @condicion, @qr, 'PENDIENTE', @json, '', @documentorelacionado, @desde, @para, @metodo, @pais, @pais_codigo, 0, @idcaja)"
                 ejecutar(cn, tr, sql,
                     "@fecha", fechatexto, "@fecha_count", fechacount, "@idoperacion", idoperacion, "@tipodocumento", tipotexto, "@tipodocumento_codigo", tipo,
                     "@cliente", tnombrecliente.Text.Trim, "@cliente_id", If(idcliente > 0, idcliente.ToString, ""), "@dui", tdui.Text.Trim, "@nit", tnit.Text.Trim,
@@ -412,7 +410,7 @@ Public Class emisordte
                     "@vuelto", vuelto, "@vendedor", f_menu.tusuario.Text, "@caja", caja, "@fp_efectivo", fp_efectivo, "@fp_cheque", fp_cheque, "@fp_cheque_ref", fp_cheque_ref,
                     "@fp_tarjeta", fp_tarjeta, "@fp_transferencia", fp_transferencia, "@fp_transferencia_ref", fp_transferencia_ref, "@fp_otros", fp_otros, "@fp_otros_ref", fp_otros_ref,
                     "@codigogeneracion", codigogeneracion, "@numerodecontrol", numerodecontrol, "@fechayhora", fecha.ToString("yyyy-MM-dd HH:mm:ss"),
-                    "@emisor_codigo", estableciemientoypuntodeventa, "@valorenletras", letras(totalapagar), "@qr", qr, "@json", json.ToString(Newtonsoft.Json.Formatting.None),
+                    "@emisor_codigo", estableciemientoypuntodeventa, "@valorenletras", letras(totalapagar), "@condicion", If(CInt(json("resumen")("condicionOperacion")) = 2, "CREDITO", "CONTADO"), "@qr", qr, "@json", json.ToString(Newtonsoft.Json.Formatting.None),
                     "@documentorelacionado", If(relacionado Is Nothing, "0", relacionado("idoperacion").ToString), "@desde", desde, "@para", para, "@metodo", metododeingreso,
                     "@pais", tpais.Text.Trim, "@pais_codigo", tcodigopais.Text.Trim, "@idcaja", idcaja)
 
@@ -762,6 +760,8 @@ Public Class emisordte
             End If
         Next
 
+        ' A payment short of the total leaves the rest owed: credit (2) instead of cash (1).
+        Dim condicion As Integer = If(fp_efectivo + fp_tarjeta + fp_cheque + fp_transferencia + fp_otros < totalapagar, 2, 1)
         Dim r As New JObject()
         If tipo = "14" Then
             r("totalCompra") = totalapagar
@@ -772,7 +772,7 @@ Public Class emisordte
             r("reteRenta") = 0
             r("totalPagar") = totalapagar
             r("totalLetras") = letras(totalapagar)
-            r("condicionOperacion") = 1
+            r("condicionOperacion") = condicion
             r("pagos") = If(pagos.Count > 0, pagos, Nothing)
             r("observaciones") = Nothing
         Else
@@ -805,7 +805,7 @@ Public Class emisordte
             r("totalLetras") = letras(totalapagar)
             If tipo = "01" Then r("totalIva") = iva
             r("saldoFavor") = 0
-            r("condicionOperacion") = 1
+            r("condicionOperacion") = condicion
             r("pagos") = If(pagos.Count > 0, pagos, Nothing)
             r("numPagoElectronico") = Nothing
         End If

@@ -135,9 +135,6 @@ Public Class f_formadepagos
         End If
     End Sub
 
-    ' Total of the document, set by emisordte before ShowDialog; it reads the amounts after OK.
-    Public totalapagar As Decimal
-
     ''' <summary>
     ''' Amount of a payment box; FormatearMonto keeps only digits read as cents, so "1,234.50" is 1234.50.
     ''' </summary>
@@ -151,12 +148,6 @@ Public Class f_formadepagos
     End Function
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
-        Dim pagos As Decimal = monto(tefectivo) + monto(ttarjeta) + monto(tcheque) + monto(ttransferencia) + monto(totraformadepago)
-        If pagos < totalapagar Then
-            MsgBox("El pago ($ " & pagos.ToString("n2") & ") es menor que el total a pagar ($ " & totalapagar.ToString("n2") & ").", vbExclamation)
-            tefectivo.Focus()
-            Exit Sub
-        End If
         Me.DialogResult = DialogResult.OK
     End Sub
 

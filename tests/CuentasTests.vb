@@ -25,15 +25,15 @@ Public Class CuentasTests
         Return f
     End Function
 
-    ''' <summary>ABONAR: f_abonos with the balance, an amount in cash, the register and its password.</summary>
-    Private Shared Function Abonar(f As f_cuentasporcobraryporpagar, caja As String, monto As String, boton As String, clave As String) As List(Of String)
+    ''' <summary>ABONAR: f_abonos with the balance, an amount in cash, the register and its password; the receipt printed or not (ticket).</summary>
+    Private Shared Function Abonar(f As f_cuentasporcobraryporpagar, caja As String, monto As String, boton As String, clave As String, Optional ticket As DialogResult = DialogResult.Yes) As List(Of String)
         Clic(f.ddatos, 7, 0)
         Dim a As f_abonos = DTE_Pro.My.MyProject.Forms.f_abonos
         a.tdocumentoreferencia.Text = "REC-" & monto
         a.tefectivo.Text = monto
         a.tcaja.SelectedItem = caja
         Dim b As Button = If(boton = "abono", a.babonar, a.bdebitar)
-        Return Responder(Sub() b.PerformClick(), clave, DialogResult.Yes, DialogResult.OK, DialogResult.OK)
+        Return Responder(Sub() b.PerformClick(), clave, ticket, DialogResult.OK, DialogResult.OK)
     End Function
 
     Private Shared Function Saldo(id As Integer) As Decimal
@@ -97,6 +97,54 @@ Public Class CuentasTests
             Assert.Equal(0, PruebaBase.Sql("SELECT * FROM abonos WHERE idcliente = " & id).Rows.Count)
             Assert.Equal(60D, Saldo(id))
             a.Close()
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub VentaPagadaEnParte_QuedaACredito_TomaDosAbonos_YSuTicketDe80mmLlevaLosSaldosEnOrden()
+        Dim m = Menu()
+        Dim automatico As String = m.actualizarexistenciasautomatico
+        m.actualizarexistenciasautomatico = "no"
+        PruebaBase.Ejecutar("INSERT INTO clientes (nombre, tipo) VALUES ('CLIENTE CREDITO', 'CLIENTE')")
+        Dim id As Integer = CInt(PruebaBase.Sql("SELECT MAX(id) FROM clientes").Rows(0)(0))
+        PruebaBase.Ejecutar("INSERT INTO caja (fechainicio, fechainicio_count, nombre, contrasena, sucursal, apertura, estado) VALUES ('1/4/2024', 91, 'CAJA CREDITO', '4321', 'SUC1', 20, 'ACTIVA')")
+        PruebaBase.Ejecutar("DELETE FROM productos WHERE codigo = 'CRE-1'")
+        PruebaBase.Ejecutar("INSERT INTO productos (codigo, descripcion, p1, p2, p3, tipodeventa) VALUES ('CRE-1', 'BATERIA', 40, 40, 40, 'AFECTAS')")
+        ' A factura of 40.00 sold today in the Emisor, 10.00 paid in the payment dialog.
+        Dim e As emisordte = TransmisionTests.Abrir()
+        e.idcaja = CInt(PruebaBase.Sql("SELECT MAX(id) FROM caja").Rows(0)(0))
+        e.caja = e.idcaja & "-CAJA CREDITO"
+        e.idcliente = id
+        e.tnombrecliente.Text = "CLIENTE CREDITO"
+        e.agregarproducto("CRE-1")
+        Dim pagar As Action(Of Form) = Sub(v)
+                                           CType(v, f_formadepagos).tefectivo.Text = "10.00"
+                                           CType(v, f_formadepagos).Button4.PerformClick()
+                                           If v.DialogResult <> DialogResult.OK Then v.DialogResult = DialogResult.Cancel
+                                       End Sub
+        Responder(Sub() e.bfacturar.PerformClick(), pagar, DialogResult.No)
+        e.Close()
+        m.actualizarexistenciasautomatico = automatico
+        Dim d As DataRow = PruebaBase.Sql("SELECT condiciondelaoperacion, json_enviado FROM documentosemitidos WHERE cliente_id = '" & id & "'").Rows(0)
+        Assert.Equal("CREDITO", d(0))
+        Assert.Equal(2, CInt(Newtonsoft.Json.Linq.JObject.Parse(CStr(d(1)))("resumen")("condicionOperacion")))
+
+        Dim f = Cuentas("CLIENTE CREDITO")
+        Try
+            Assert.Equal(30D, Saldo(id))
+            Abonar(f, e.caja, "10", "abono", "4321", DialogResult.No)
+            Abonar(f, e.caja, "5", "abono", "4321", DialogResult.No)
+            Assert.Equal(15D, Saldo(id))
+            ' The sale, then the day's two payments.
+            Clic(f.ddatos, 9, 0)
+            Assert.Equal({30D, 20D, 15D}, f.datos_ticket.Rows.Cast(Of DataGridViewRow).Select(Function(x) CDec(x.Cells("csaldo").Value)).ToArray)
+            f.tdesde.Value = Date.Today
+            f.thasta.Value = Date.Today
+            Dim antes = Impresos()
+            Responder(Sub() f.bimprimirestadodecuenta.PerformClick(), DialogResult.Yes, DialogResult.OK)
+            Assert.Single(Nuevos(AddressOf Impresos, antes))
         Finally
             f.Close()
         End Try
