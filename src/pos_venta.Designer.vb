@@ -60,9 +60,6 @@ Partial Class pos_venta
         '
         'pos_venta
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(1180, 690)
         Me.gcliente.Controls.Add(Me.bcliente)
         Me.Controls.Add(Me.dproductos)
         Me.Controls.Add(Me.bbuscar)

@@ -120,6 +120,8 @@ Public Class PosTests
         Try
             Assert.Equal("CLIENTE FINAL", f.tnombrecliente.Text)
             Assert.Equal("01", f.tipodte())
+            ' The whole layout, the total and FACTURAR included, fits in the window.
+            Assert.True(f.ClientRectangle.Contains(f.bfacturar.Bounds) AndAlso f.ClientRectangle.Contains(f.ttotal.Bounds))
 
             ' One product by its code, the other through the search list.
             f.agregarproducto("POS-A")
