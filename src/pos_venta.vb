@@ -50,7 +50,7 @@ Public Class pos_venta
                                                 Exit Sub
                                             End If
                                             idcaja = CInt(t.Rows(0)("id"))
-                                            caja = t.Rows(0)("nombre").ToString
+                                            caja = t.Rows(0)("id").ToString & "-" & t.Rows(0)("nombre").ToString
                                             v.DialogResult = DialogResult.OK
                                         End Sub
             v.ShowDialog(Me)

@@ -210,7 +210,7 @@ Public Class PosTests
             Next
             t.Stop()
             Assert.Equal(idcaja, f.idcaja)
-            Assert.Equal("CAJA POS CLAVE", f.caja)
+            Assert.Equal(idcaja & "-CAJA POS CLAVE", f.caja)
             Assert.Contains("CAJA POS CLAVE", f.lcaja.Text)
         Finally
             f.Close()
