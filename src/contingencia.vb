@@ -490,6 +490,8 @@ Public Class contingencia
 
     Public Sub firmar_contingencia()
         Try
+            contingencia_firma = ""
+            contingencia_json_firmado = ""
             If Trim(contingencia_json_sin_firmar) = "" Then
                 MsgBox("No existe JSON de contingencia para firmar.", MsgBoxStyle.Critical)
                 Exit Sub
@@ -774,6 +776,11 @@ Public Class contingencia
     End Sub
 
     Public Sub enviar_dtes_uno_a_uno()
+        Dim botonesActivos() As Boolean = {bcargardtespendientes.Enabled, bgenerarjson.Enabled, benviarcontingencia.Enabled, bsellar.Enabled}
+        bcargardtespendientes.Enabled = False
+        bgenerarjson.Enabled = False
+        benviarcontingencia.Enabled = False
+        bsellar.Enabled = False
         Try
             Dim total As Integer = contar_filas_validas()
             Dim actual As Integer = 0
@@ -816,6 +823,11 @@ Public Class contingencia
         Catch ex As Exception
             cambiar_estado("Error enviando DTE.")
             MsgBox("Error al enviar DTE uno a uno: " & ex.Message, MsgBoxStyle.Critical)
+        Finally
+            bcargardtespendientes.Enabled = botonesActivos(0)
+            bgenerarjson.Enabled = botonesActivos(1)
+            benviarcontingencia.Enabled = botonesActivos(2)
+            bsellar.Enabled = botonesActivos(3)
         End Try
     End Sub
 
