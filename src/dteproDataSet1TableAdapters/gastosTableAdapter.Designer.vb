@@ -349,7 +349,7 @@ Namespace dteproDataSet1TableAdapters
             Dim param As Global.MySql.Data.MySqlClient.MySqlParameter = New Global.MySql.Data.MySqlClient.MySqlParameter()
             param.ParameterName = "@p1"
             param.DbType = Global.System.Data.DbType.[String]
-            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Datetime
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Text
             param.Size = 2147483647
             param.IsNullable = true
             param.SourceColumn = "caja_nombre"
