@@ -150,7 +150,7 @@ Namespace dteproDataSetTableAdapters
             Me._adapter.TableMappings.Add(tableMapping)
             Me._adapter.DeleteCommand = New Global.MySql.Data.MySqlClient.MySqlCommand()
             Me._adapter.DeleteCommand.Connection = Me.Connection
-            Me._adapter.DeleteCommand.CommandText = "DELETE FROM `clientes` WHERE ((`id` = @Original_id) AND (`saldo` = @Original_saldo"& _ 
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM `clientes` WHERE ((`id` = @Original_id) AND (ABS(`saldo` - @Original_saldo) <= ABS(@Original_saldo) * 1E-6"& _ 
                 "))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
             Dim param As Global.MySql.Data.MySqlClient.MySqlParameter = New Global.MySql.Data.MySqlClient.MySqlParameter()
@@ -281,7 +281,7 @@ Namespace dteproDataSetTableAdapters
                 "dad_codigo, `direccion` = @direccion, `telefono` = @telefono, `correo` = @correo"& _ 
                 ", `nrc` = @nrc, `codigo_actividad` = @codigo_actividad, `actividad` = @actividad"& _ 
                 ", `tipo` = @tipo, `observaciones` = @observaciones, `saldo` = @saldo WHERE ((`id`"& _ 
-                " = @Original_id) AND (`saldo` = @Original_saldo))"
+                " = @Original_id) AND (ABS(`saldo` - @Original_saldo) <= ABS(@Original_saldo) * 1E-6))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             param = New Global.MySql.Data.MySqlClient.MySqlParameter()
             param.ParameterName = "@nombre"
