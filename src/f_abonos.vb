@@ -72,6 +72,9 @@ Public Class f_abonos
         e.Graphics.DrawString("Usuario : " & f_menu.tusuario.Text, fuente, colorLetra, LeftMargin, TopMargin)
         TopMargin += lineSpacing
 
+        colorLetra.Dispose()
+        fuente.Dispose()
+
     End Sub
     Public Sub sumar()
 
@@ -84,32 +87,32 @@ Public Class f_abonos
         If String.IsNullOrEmpty(tefectivo.Text) Then
             efectivo = 0
         Else
-            efectivo = Convert.ToSingle(tefectivo.Text)
+            Single.TryParse(tefectivo.Text, efectivo)
         End If
 
 
         If String.IsNullOrEmpty(ttarjeta.Text) Then
             tarjeta = 0
         Else
-            tarjeta = Convert.ToSingle(ttarjeta.Text)
+            Single.TryParse(ttarjeta.Text, tarjeta)
         End If
 
         If String.IsNullOrEmpty(tcheque.Text) Then
             cheque = 0
         Else
-            cheque = Convert.ToSingle(tcheque.Text)
+            Single.TryParse(tcheque.Text, cheque)
         End If
 
         If String.IsNullOrEmpty(ttransferencia.Text) Then
             transferencia = 0
         Else
-            transferencia = Convert.ToSingle(ttransferencia.Text)
+            Single.TryParse(ttransferencia.Text, transferencia)
         End If
 
         If String.IsNullOrEmpty(totraformadepago.Text) Then
             otros = 0
         Else
-            otros = Convert.ToSingle(totraformadepago.Text)
+            Single.TryParse(totraformadepago.Text, otros)
         End If
 
         tabono.Text = efectivo + tarjeta + cheque + transferencia + otros
@@ -124,7 +127,7 @@ Public Class f_abonos
         For Each row As DataRow In dt.Rows
             tcaja.Items.Add(row("id").ToString() & "-" & row("nombre").ToString())
         Next
-        tcaja.SelectedIndex = 0
+        If tcaja.Items.Count > 0 Then tcaja.SelectedIndex = 0
         tcaja.DropDownStyle = ComboBoxStyle.DropDownList
         tcaja.Text = "Selecciona la caja"
 
@@ -253,8 +256,12 @@ Public Class f_abonos
         tabono.Clear()
         tfecha.Value = Date.Now.Date
 
-        f_menu.idcliente = CInt(tidcliente.Text)
-        f_menu.actualizarcuentas()
+        Try
+            f_menu.idcliente = CInt(tidcliente.Text)
+            f_menu.actualizarcuentas()
+        Catch ex As Exception
+            MsgBox("Error al recalcular saldos: " & ex.Message, MsgBoxStyle.Critical, "SQL")
+        End Try
         Close()
 
 
