@@ -66,12 +66,12 @@ Public Class f_admindte_edit
             ttotalapagar.Text = ConvertirTexto(.Cells(27).Value)
             tefectivo.Text = ConvertirTexto(.Cells(31).Value)
             tcheque.Text = ConvertirTexto(.Cells(32).Value)
-            tcheque_ref.Text = .Cells(33).Value
+            tcheque_ref.Text = Convert.ToString(.Cells(33).Value)
             ttarjeta.Text = ConvertirTexto(.Cells(34).Value)
             ttransferencia.Text = ConvertirTexto(.Cells(36).Value)
-            ttransferencia_ref.Text = .Cells(37).Value
+            ttransferencia_ref.Text = Convert.ToString(.Cells(37).Value)
             totraformadepago.Text = ConvertirTexto(.Cells(38).Value)
-            totra_ref.Text = .Cells(39).Value
+            totra_ref.Text = Convert.ToString(.Cells(39).Value)
             testado.Text = .Cells("estado").Value.ToString()
             tvuelto.Text = ConvertirTexto(.Cells(28).Value)
 
@@ -82,7 +82,7 @@ Public Class f_admindte_edit
 
 
     Private Sub f_admindte_edit_Load(sender As Object, e As EventArgs) Handles Me.Load
-        beditarid.Image.Equals(My.Resources.edit_25)
+        beditarid.Image = My.Resources.edit_25
     End Sub
 
     Private Sub bguardar_Click(sender As Object, e As EventArgs) Handles bguardar.Click
@@ -113,7 +113,7 @@ Public Class f_admindte_edit
         tarjeta = convertirvalor(ttarjeta.Text)
         transferencia = convertirvalor(ttransferencia.Text)
         otraformadepago = convertirvalor(totraformadepago.Text)
-        Dim vuelto As Single = tvuelto.Text
+        Dim vuelto As Single = CSng(convertirvalor(tvuelto.Text))
 
         Sumatorio = efectivo + cheque + tarjeta + transferencia + otraformadepago
         Dim sql As String =
