@@ -51,13 +51,13 @@ Public Class f_admindte_editjson
     End Sub
 
     ' ===== Validación con debounce + formato =====
-    Private Sub txtJson_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtJson_TextChanged(sender As Object, e As EventArgs) Handles txtJson.TextChanged
         If _suspendValidate Then Exit Sub
         tmValidate.Stop()
         tmValidate.Start()
     End Sub
 
-    Private Sub tmValidate_Tick(sender As Object, e As EventArgs)
+    Private Sub tmValidate_Tick(sender As Object, e As EventArgs) Handles tmValidate.Tick
         tmValidate.Stop()
         ValidarJsonAsync()
     End Sub
@@ -144,7 +144,7 @@ Public Class f_admindte_editjson
         End Try
     End Sub
 
-    Private Sub bGuardar_Click(sender As Object, e As EventArgs) Handles bguardar.Click
+    Private Sub bGuardar_Click(sender As Object, e As EventArgs)
         Try
             Dim token = JToken.Parse(txtJson.Text)
             Dim jsonSerializado = token.ToString(Formatting.None)
