@@ -58,6 +58,7 @@ Partial Public Class f_administradordte
 
         ' Same fixed file every call, so each run overwrites the previous image.
         _image.Save(ruta, ImageFormat.Png)
+        _image.Dispose()
 
         Dim qr As String = "C:\dte\codigo_qr.png"
         Dim sqlQuery As String
