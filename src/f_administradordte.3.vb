@@ -66,7 +66,8 @@ Partial Public Class f_administradordte
         espacio += 25
         ' The leading line break puts the title one line below espacio. That is why the next step
         ' adds 65 instead of 25.
-        e.Graphics.DrawString(Chr(13) + Chr(10) + tipo_documento, New Font("Arial", 12, FontStyle.Bold Or FontStyle.Underline), Brushes.Black, (265 - e.Graphics.MeasureString(tipo_documento, font2).Width) / 2, espacio)
+        Dim fontTitulo As New Font("Arial", 12, FontStyle.Bold Or FontStyle.Underline)
+        e.Graphics.DrawString(Chr(13) + Chr(10) + tipo_documento, fontTitulo, Brushes.Black, (265 - e.Graphics.MeasureString(tipo_documento, font2).Width) / 2, espacio)
         espacio += 65
         ' The time comes from the clock at printing, not from the stored document. Reprinting the
         ' receipt shows a new time.
@@ -260,12 +261,20 @@ Partial Public Class f_administradordte
             espacio += 20
         End If
 
+        If Convert.ToDecimal(otros) > 0 Then
+            decMonto = Convert.ToDecimal(otros)
+            Dim txtIngresado As String = decMonto.ToString("F2")
+            e.Graphics.DrawString("Otros :", font3, Brushes.Black, 10, espacio)
+            e.Graphics.DrawString(txtIngresado, font3, Brushes.Black, TotalWidth - e.Graphics.MeasureString(txtIngresado, font3).Width - 10, espacio)
+            espacio += 20
+        End If
 
-        ' Change counts cash, card, transfer and cheque against the rounded total. With 20.00 cash
+
+        ' Change counts every payment method against the rounded total. With 20.00 cash
         ' on a 17.50 total, change is 2.50. Zero or negative change is not printed.
-        Dim cambio As Single = (efectivo + tarjeta + transferencia + cheque) - total
-        ' Tourism tax is added to the amount paid, but fp_otros is not.
-        Dim totalpagado As Decimal = efectivo + tarjeta + transferencia + cheque + subTotal
+        Dim cambio As Single = (efectivo + tarjeta + transferencia + cheque + otros) - total
+        ' The amount paid counts every payment method, fp_otros included; tourism tax is part of the total.
+        Dim totalpagado As Decimal = efectivo + tarjeta + transferencia + cheque + otros
         If IsNumeric(cambio) AndAlso Convert.ToDecimal(cambio) > 0 Then
             decMonto = Convert.ToDecimal(cambio)
             Dim txtCambio As String = decMonto.ToString("N2")
@@ -299,10 +308,16 @@ Partial Public Class f_administradordte
             e.Graphics.DrawImage(myBitmap, margin, espacio, 100, 100)
             espacio += 110
         End If
+        myBitmap.Dispose()
 
         espacio += 20
         ' Column 54 of the selected ddatos row supplies the branch text printed at the bottom.
         e.Graphics.DrawString("SUCURSAL : " + ddatos.CurrentRow.Cells(54).Value.ToString, font3, Brushes.Black, 10, espacio)
+        font.Dispose()
+        fontTitulo.Dispose()
+        fuente.Dispose()
+        font3.Dispose()
+        font2.Dispose()
     End Sub
 
 End Class
