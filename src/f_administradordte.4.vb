@@ -298,13 +298,20 @@ Partial Public Class f_administradordte
                 e.Graphics.DrawString(car_str, ftitulo, Brushes.Black, Curh - (e.Graphics.MeasureString(car_str, ftitulo).Width) - margback, pwidth)
                 pwidth += 10
             End If
-            ' Change is the four payment amounts minus the total. For example, 20.00 in cash
+            ' Otros
+            If IsNumeric(fp_otros) AndAlso Convert.ToDecimal(fp_otros) > 0 Then
+                Dim car As Decimal = Convert.ToDecimal(fp_otros)
+                Dim car_str As String = car.ToString("F2")
+                e.Graphics.DrawString("Otros :", ftitulo, Brushes.Black, 0, pwidth)
+                e.Graphics.DrawString(car_str, ftitulo, Brushes.Black, Curh - (e.Graphics.MeasureString(car_str, ftitulo).Width) - margback, pwidth)
+                pwidth += 10
+            End If
+            ' Change is the payment amounts minus the total. For example, 20.00 in cash
             ' against 17.35 gives 2.65. It is printed only when the result is positive.
-            Dim diferencia As Single = (fp_efectivo + fp_tarjeta + fp_transferencia + fp_cheque) - totalapagar
-            ' Tourism tax is added to the payments before the comparison below, so payments of
-            ' 10.50 with 0.50 tax against a total of 11.00 give 11.00, which is not less than
-            ' 11.00, and print CONTADO. Anything short of the total prints CREDITO.
-            Dim allpagos As Decimal = Convert.ToDecimal(fp_efectivo + fp_tarjeta + fp_transferencia + fp_cheque + timpturismo)
+            Dim diferencia As Single = (fp_efectivo + fp_tarjeta + fp_transferencia + fp_cheque + fp_otros) - totalapagar
+            ' Tourism tax is part of the total, not a payment: anything paid short of the total
+            ' prints CREDITO, as the sale stored it.
+            Dim allpagos As Decimal = Convert.ToDecimal(fp_efectivo + fp_tarjeta + fp_transferencia + fp_cheque + fp_otros)
             'CAMBIO
             If IsNumeric(diferencia) AndAlso Convert.ToDecimal(diferencia) > 0 Then
                 Dim car As Decimal = Convert.ToDecimal(diferencia)
@@ -340,6 +347,12 @@ Partial Public Class f_administradordte
             ' This reads column 54 of the selected row, so the grid needs at least 55 columns. A
             ' null value in that cell throws on ToString.
             e.Graphics.DrawString("SUCURSAL : " & ddatos.CurrentRow.Cells(54).Value.ToString, ftitulo, Brushes.Black, 0, pwidth)
+            qrwork.Dispose()
+            fbarra.Dispose()
+            fcabecera.Dispose()
+            ftitulo.Dispose()
+            fcuerpo.Dispose()
+            fnegro.Dispose()
         End If
 
     End Sub
