@@ -212,13 +212,29 @@ Public Class f_buscar_cliente_pos
 
     End Function
 
+    Private Sub LiberarControl(c As Control)
+        Dim hijos(c.Controls.Count - 1) As Control
+        c.Controls.CopyTo(hijos, 0)
+        For Each hijo As Control In hijos
+            LiberarControl(hijo)
+        Next
+        Dim fuente As Font = If(TypeOf c Is Panel, Nothing, c.Font)
+        c.Dispose()
+        If fuente IsNot Nothing Then fuente.Dispose()
+    End Sub
+
     ''' <summary>
     ''' Rebuilds all cards on every call; earlier cards are removed first.
     ''' </summary>
     Private Sub CargarClientes(filtro As String)
 
         Try
+            Dim anteriores(flpClientes.Controls.Count - 1) As Control
+            flpClientes.Controls.CopyTo(anteriores, 0)
             flpClientes.Controls.Clear()
+            For Each anterior As Control In anteriores
+                LiberarControl(anterior)
+            Next
 
             Dim consulta As String = ""
             consulta &= "SELECT id, nombre, dui, nit, telefono, tipo "
