@@ -119,8 +119,8 @@ Public Class f_configuracion_facturacion
             guardar_configuracion_id(6, "costopromedio", costopromedio)
             guardar_configuracion_id(7, "modorestaurante", modorestaurante)
             guardar_configuracion_id(8, "atributodeproducto", atributoproduto)
-            ' No control on this form sets this option, so saving always writes "no".
-            guardar_configuracion_id(9, "POS58", "no")
+            ' No control on this form sets this option, so saving keeps the stored value and writes "no" only when missing.
+            asegurar_configuracion_id(9, "POS58", "no")
             guardar_configuracion_id(10, "valorpropina", xvalorpropina)
             guardar_configuracion_id(11, "preguntarsiimprimirtkdte", preguntarimprimirtkdte)
 
