@@ -14,7 +14,7 @@ Public Class f_correo
             Dim destinatario As String = tcorredestino.Text
             Dim smtphost As String = servidor
 
-            Dim mail As New System.Net.Mail.MailMessage()
+            Using mail As New System.Net.Mail.MailMessage()
             mail.From = New MailAddress(remitente)
             mail.To.Add(destinatario)
             mail.Subject = asunto
@@ -22,13 +22,15 @@ Public Class f_correo
             mail.IsBodyHtml = False
 
 
-            Dim smtp As New System.Net.Mail.SmtpClient(smtphost)
+            Using smtp As New System.Net.Mail.SmtpClient(smtphost)
             ' The port string is converted to Integer here. Non-numeric text throws and ends in
             ' the error message.
             smtp.Port = puerto
             smtp.Credentials = New System.Net.NetworkCredential(remitente, clave)
             smtp.EnableSsl = True
             smtp.Send(mail)
+            End Using
+            End Using
 
             MsgBox("Correo enviado correctamente.", vbInformation)
         Catch ex As Exception
