@@ -33,6 +33,11 @@ emisor_correo, ambiente, token, clave_publica, clave_privada, clave_api As Strin
                 Return 0D
             End If
 
+            Dim valorDecimal As Decimal
+            If Decimal.TryParse(texto, System.Globalization.NumberStyles.Number, System.Globalization.CultureInfo.CurrentCulture, valorDecimal) Then
+                Return valorDecimal
+            End If
+
             Return Val(texto)
         Catch ex As Exception
             Return 0D
@@ -57,7 +62,7 @@ emisor_correo, ambiente, token, clave_publica, clave_privada, clave_api As Strin
                 Return 0D
             End If
 
-            Return Val(valor.ToString)
+            Return Convert.ToDecimal(valor)
         Catch ex As Exception
             Return 0D
         End Try
@@ -148,7 +153,7 @@ emisor_correo, ambiente, token, clave_publica, clave_privada, clave_api As Strin
         x = 290
         Dim yn As Single = 20
 
-        e.Graphics.DrawString("COTIZACION", fuenteTitulo, Brushes.Black, (285 - e.Graphics.MeasureString("COTIZACION", fuenteHeaders).Width) / 2, yn)
+        e.Graphics.DrawString("COTIZACION", fuenteTitulo, Brushes.Black, (285 - e.Graphics.MeasureString("COTIZACION", fuenteTitulo).Width) / 2, yn)
         yn += 30
         e.Graphics.DrawString("Numero :  " & Chr(13) & Chr(10) & tidoperacion.Text, fuente, Brushes.Black, 10, yn)
         yn += 25
@@ -255,6 +260,12 @@ emisor_correo, ambiente, token, clave_publica, clave_privada, clave_api As Strin
         yn += 15
         e.Graphics.DrawString(pieticket, fuenteHeaders, Brushes.Black, marginLeft, yn)
         yn += 25
+
+        fuente_grande.Dispose()
+        fuente.Dispose()
+        fuenteCuerpo.Dispose()
+        fuenteHeaders.Dispose()
+        fuenteTitulo.Dispose()
     End Sub
 
     Private Sub f_cotizaciones_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -469,6 +480,7 @@ emisor_correo, ambiente, token, clave_publica, clave_privada, clave_api As Strin
         tcondicion.Text = "Contado"
         tidcliente.Clear()
         tidoperacion.Clear()
+        tcomentario.Clear()
         ddatos.Rows.Clear()
         sumar()
         data.ejecutarcomandoOledb("Delete from cotizaciones_detalle where idoperacion = '0'")
