@@ -188,6 +188,8 @@ Public Class f_cotizaciones_consulta
                 ' Eliminar de cotizaciones_detalle usando el ID de la columna actual (índice 0)
                 data.ejecutarcomandoOledb("DELETE FROM cotizaciones_detalle WHERE idoperacion = '" & ddatos.CurrentRow.Cells(0).Value.ToString().Replace("'", "''") & "'")
 
+                ddatos.Rows.Remove(ddatos.CurrentRow)
+
                 MsgBox("🗑 Registro eliminado correctamente.", MsgBoxStyle.Information, "Proceso completado")
                 ' Recargar el árbol para actualizar las cantidades
                 CargarEstadosEnAdvTree()
