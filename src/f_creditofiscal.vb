@@ -27,8 +27,8 @@ Public Class f_creditofiscal
             ' Capturamos los datos del formulario
             Dim destinatario As String = f_menu.correo.ToString
             Dim contrasena As String = f_menu.contrasena.ToString
-            ' ExportarJsonYGuardar has already replaced this text with the stored correo column,
-            ' so an address typed before clicking is lost when the row is found.
+            ' ExportarJsonYGuardar fills this text from the stored correo column only when it is
+            ' empty or the sale itself sends it, so an address typed before clicking is kept.
             Dim origen As String = tcorreo.Text.ToString
             Dim asunto As String = f_menu.asunto.ToString
             Dim cuerpo As String = f_menu.cuerpo.ToString
@@ -113,7 +113,10 @@ Public Class f_creditofiscal
 
             Dim row As DataRow = dt.Rows(0)
             correo_destino = If(IsDBNull(row("correo")), "", row("correo").ToString())
-            tcorreo.Text = correo_destino
+            ' From facturacion, Load's address is f_administradordte's, not this sale's.
+            If llamadodesde = "facturacion" OrElse String.IsNullOrWhiteSpace(tcorreo.Text) Then
+                tcorreo.Text = correo_destino
+            End If
 
             ' The columns are read by position, so reordering the table changes what is read.
             ' These locals hide the public fields of the same name, which stay unchanged.
@@ -181,12 +184,16 @@ Public Class f_creditofiscal
 
             ' Guardar el archivo PDF en el destino especificado
             Dim rutaArchivo As String = Path.Combine(carpetaDestino, nombreArchivo)
-            ' An earlier PDF with the same control number is overwritten. The status text returned
-            ' by the JSON export is not checked.
+            ' An earlier PDF with the same control number is overwritten. If the JSON export does
+            ' not succeed, any earlier JSON with the same control number is removed.
             IO.File.WriteAllBytes(rutaArchivo, pdfBytes)
 
             ' Llamar al método para exportar el JSON y guardarlo en la misma carpeta
-            ExportarJsonYGuardar()
+            Dim resultadoJson As String = ExportarJsonYGuardar()
+            If Not resultadoJson.StartsWith("OK") Then
+                IO.File.Delete(Path.Combine(carpetaDestino, numerodecontrol & ".json"))
+                MessageBox.Show(resultadoJson, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End If
 
         Catch ex As Exception
             MessageBox.Show("Error al exportar PDF: " & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
