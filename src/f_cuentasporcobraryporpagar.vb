@@ -180,7 +180,7 @@ Public Class f_cuentasporcobraryporpagar
 
             f_abonos.tabonos.Text = totalabonos.ToString("N2")
             f_abonos.tcargos.Text = cargos.ToString("N2")
-            f_abonos.tsaldo.Text = (cargos - abonado).ToString("N2")
+            f_abonos.tsaldo.Text = (saldo + cargos - totalabonos).ToString("N2")
 
         End If
 
@@ -419,9 +419,7 @@ Public Class f_cuentasporcobraryporpagar
 
     Private Sub pd_PrintPage(sender As Object, e As PrintPageEventArgs) Handles pd.PrintPage
 
-        Dim fontTitulo As New Font("Consolas", 8, FontStyle.Regular)
-        Dim fontHeader As New Font("Consolas", 8, FontStyle.Bold)
-        Dim fmtRight As New StringFormat() With {.Alignment = StringAlignment.Far, .LineAlignment = StringAlignment.Near}
+        Using fontTitulo As New Font("Consolas", 8, FontStyle.Regular), fontHeader As New Font("Consolas", 8, FontStyle.Bold), fmtRight As New StringFormat() With {.Alignment = StringAlignment.Far, .LineAlignment = StringAlignment.Near}
 
         Dim x As Integer = e.MarginBounds.Left
         Dim y As Integer = e.MarginBounds.Top
@@ -532,6 +530,7 @@ Public Class f_cuentasporcobraryporpagar
         e.Graphics.DrawString("** DOCUMENTO DE CORTESIA **", fontTitulo, Brushes.Black, x, y)
 
         e.HasMorePages = False
+        End Using
     End Sub
 
     Private Sub bimprimirestadodecuenta_Click(sender As Object, e As EventArgs) Handles bimprimirestadodecuenta.Click
