@@ -41,7 +41,9 @@ Public Class f_datosgenerales
         If Not IsDBNull(CType(f_menu.dconsulta.DataSource, DataTable).Rows(0)("logo")) Then
             Dim imgBytes As Byte() = CType(f_menu.dconsulta.DataSource, DataTable).Rows(0)("logo")
             Using ms As New MemoryStream(imgBytes)
-                tlogo.Image = Image.FromStream(ms)
+                Using tmp As Image = Image.FromStream(ms)
+                    tlogo.Image = New Bitmap(tmp)
+                End Using
             End Using
         Else
             tlogo.Image = Nothing
@@ -97,7 +99,11 @@ Public Class f_datosgenerales
         ' Mostrar el cuadro de diálogo y verificar si el usuario seleccionó un archivo
         If openFileDialog.ShowDialog() = DialogResult.OK Then
             ' Cargar la imagen seleccionada en el PictureBox
-            tlogo.Image = Image.FromFile(openFileDialog.FileName)
+            Dim anterior As Image = tlogo.Image
+            Using original As Image = Image.FromFile(openFileDialog.FileName)
+                tlogo.Image = New Bitmap(original)
+            End Using
+            If anterior IsNot Nothing Then anterior.Dispose()
         End If
     End Sub
 
@@ -215,7 +221,9 @@ Public Class f_datosgenerales
             Using ms As New MemoryStream(blobImagen)
                 ' The preview changes before the database write, so it shows the new logo even if
                 ' the UPDATE below fails.
-                tlogo.Image = Image.FromStream(ms)
+                Using tmp As Image = Image.FromStream(ms)
+                    tlogo.Image = New Bitmap(tmp)
+                End Using
             End Using
 
             ' 🔹 Guardar en la tabla datosgenerales
