@@ -185,13 +185,13 @@ Public Class f_dteanulacion
         ' ContentLength counts UTF-8 bytes, not characters: "ñ" counts as 2.
         request.ContentLength = byteArray.Length
 
-        ' The request body is written before the Try, so an exception while connecting goes to the
-        ' caller instead of the handlers below.
-        Dim dataStream As Stream = request.GetRequestStream()
-        dataStream.Write(byteArray, 0, byteArray.Length)
-        dataStream.Close()
-
+        ' The request body is written inside the Try, so an exception while connecting goes to the
+        ' handlers below.
         Try
+            Dim dataStream As Stream = request.GetRequestStream()
+            dataStream.Write(byteArray, 0, byteArray.Length)
+            dataStream.Close()
+
             Dim response As WebResponse = request.GetResponse()
             dataStream = response.GetResponseStream()
             Dim reader As New StreamReader(dataStream)
@@ -286,8 +286,8 @@ Public Class f_dteanulacion
 
 
             ' The signed document is taken from the "body" field of the reply. If that field is
-            ' missing, ToString throws. Nothing here catches errors, so they escape
-            ' binvalidar_Click and the request is never sent.
+            ' missing, ToString throws. Nothing here catches errors; binvalidar_Click reports
+            ' them and the request is never sent.
             Dim respuestaObj As JObject = JObject.Parse(responseText)
             Dim jsonFirmado As String = respuestaObj("body").ToString()
             firma = jsonFirmado  ' Guarda el documento firmado en la variable
@@ -610,6 +610,7 @@ Public Class f_dteanulacion
             Me.codigotipodocumento = f_administradordte.ddatos.CurrentRow.Cells(5).Value.ToString
 
             ' An unlisted code stops here, before anything is signed or sent.
+            Try
             Select Case codigotipodocumento
                 Case "01"
                     dte_jsonanularfactura()
@@ -631,6 +632,10 @@ Public Class f_dteanulacion
                     Exit Sub
 
             End Select
+            Catch ex As Exception
+                MsgBox("Ocurrió un error al firmar la anulación." & vbCrLf & ex.Message, MsgBoxStyle.Critical, "Error")
+                Exit Sub
+            End Try
 
             enviar_anulacion()
 
