@@ -14,7 +14,7 @@ Public Class f_envioporcorreo
             Dim smtpPort As Integer = 587 ' Ajustar según el puerto SMTP
 
             ' Crear el mensaje de correo
-            Dim mensaje As New MailMessage()
+            Using mensaje As New MailMessage()
             mensaje.From = New MailAddress(remitente)
             mensaje.To.Add(destinatario)
             mensaje.Subject = asunto
@@ -36,7 +36,7 @@ Public Class f_envioporcorreo
             End If
 
             ' Configurar el cliente SMTP
-            Dim clienteSmtp As New SmtpClient(smtpServer, smtpPort)
+            Using clienteSmtp As New SmtpClient(smtpServer, smtpPort)
             clienteSmtp.Credentials = New System.Net.NetworkCredential(remitente, contrasena)
             ' On port 587 SmtpClient uses STARTTLS, so the credentials are sent only after the
             ' connection is encrypted.
@@ -44,6 +44,8 @@ Public Class f_envioporcorreo
 
             ' Enviar el correo
             clienteSmtp.Send(mensaje)
+            End Using
+            End Using
             ' Reached only if Send returned without throwing.
             MessageBox.Show("Correo enviado exitosamente.", "Éxito", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As DirectoryNotFoundException
