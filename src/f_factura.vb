@@ -16,6 +16,7 @@ Public Class f_factura
     Dim data As New DTE_Pro.conexion
     Public idoperacion As Integer
     Public correo_destino, json_enviado, json_respuesta, json_anulacion, numerodecontrol As String
+    Private exportacionCorrecta As Boolean
     ''' <summary>
     ''' Sends only when both files exist. A missing PDF stops before the JSON is checked.
     ''' </summary>
@@ -33,7 +34,7 @@ Public Class f_factura
             ' A non-numeric puerto throws here and falls to the generic Catch.
             Dim port As Integer = CInt(f_menu.puerto)
             ' Configurar el mensaje
-            Dim message As New MailMessage()
+            Using message As New MailMessage()
             ' Correo y nombre del usuario que envía la clave de acceso y documentos
             message.From = New MailAddress(fromAddress, f_menu.tnombrecomercial.Text)
             ' An empty or malformed address throws FormatException, handled by the generic Catch.
@@ -63,7 +64,7 @@ Public Class f_factura
             End If
 
             ' Configurar el cliente SMTP para enviar el correo
-            Dim smtpClient As New System.Net.Mail.SmtpClient(server, port) ' Puede cambiar según el proveedor de correo
+            Using smtpClient As New System.Net.Mail.SmtpClient(server, port) ' Puede cambiar según el proveedor de correo
             smtpClient.Credentials = New System.Net.NetworkCredential(fromAddress, password)
             ' With EnableSsl, SmtpClient uses STARTTLS, so the port must accept STARTTLS rather
             ' than implicit SSL.
@@ -71,9 +72,11 @@ Public Class f_factura
 
             ' Enviar el correo
             smtpClient.Send(message)
+            End Using
 
             ' Notificación de éxito
             MessageBox.Show("Correo enviado exitosamente.", "Éxito", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            End Using
 
         Catch ex As System.IO.DirectoryNotFoundException
             ' Manejo de excepción: Directorio o archivo no encontrado
@@ -112,6 +115,7 @@ Public Class f_factura
             ' Guardar el JSON combinado en el archivo
             File.WriteAllText(archivoJsonRuta, jsonCombinadoString)
 
+            exportacionCorrecta = True
             Return "JSON exportado exitosamente a: " & archivoJsonRuta
         Catch ex As Exception
             MessageBox.Show("Error al exportar JSON: " & ex.Message)
@@ -124,6 +128,7 @@ Public Class f_factura
     ''' numerodecontrol &amp; ".pdf".
     ''' </summary>
     Private Sub ExportarReportViewerAPDF(nombreArchivo As String)
+        exportacionCorrecta = False
         Try
             ' Definir la ruta donde se guardará el archivo PDF
             Dim directorioDestino As String = "C:\dte\enviosporcorreo"
@@ -179,7 +184,9 @@ Public Class f_factura
 
     Private Sub benviarporcorreo_Click(sender As System.Object, e As System.EventArgs) Handles benviarporcorreo.Click
         ExportarReportViewerAPDF(numerodecontrol & ".pdf")
-        EnviarCorreoConAdjuntos()
+        If exportacionCorrecta Then
+            EnviarCorreoConAdjuntos()
+        End If
         ' Closes even when sending failed; errors have already been shown.
         Me.Close()
     End Sub
