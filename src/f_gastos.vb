@@ -1,5 +1,6 @@
 Imports System.Windows.Forms.VisualStyles.VisualStyleElement
 Imports MySql.Data.MySqlClient
+Imports System.Globalization
 
 Public Class f_gastos
     Dim data As New conexion
@@ -60,10 +61,13 @@ Public Class f_gastos
 
         ' Obtener contraseña desde la tabla de caja
         f_menu.dconsulta.DataSource = data.consultar("Select * from caja where id = '" & tcaja.SelectedValue & "' ")
-        Dim contrasenacaja As String = f_menu.dconsulta.Rows(0).Cells(4).Value
+        Dim contrasenacaja As String = Nothing
+        If f_menu.dconsulta.Rows.Count > 0 AndAlso f_menu.dconsulta.Rows(0).Cells(4).Value IsNot Nothing AndAlso Not IsDBNull(f_menu.dconsulta.Rows(0).Cells(4).Value) Then
+            contrasenacaja = f_menu.dconsulta.Rows(0).Cells(4).Value.ToString()
+        End If
 
         ' Comparar la contraseña ingresada con la obtenida de la base de datos
-        If contrasenacaja = tcontrasena.Text Then
+        If contrasenacaja IsNot Nothing AndAlso contrasenacaja = tcontrasena.Text Then
             ' Conversión de fechas a formatos numéricos
 
             ' Convertir fechas en números para `fecha_count`
@@ -79,16 +83,20 @@ Public Class f_gastos
                 Dim selectedCajaRow As DataRowView = CType(tcaja.SelectedItem, DataRowView)
                 cajanombre = selectedCajaRow("nombre").ToString()
             End If
-            Dim valor As Single = 0 ' Valor por defecto en caso de error
+            Dim valor As Decimal = 0 ' Valor por defecto en caso de error
 
             If Not String.IsNullOrEmpty(tvalor.Text) Then
-                Single.TryParse(tvalor.Text, valor)
+                If Not Decimal.TryParse(tvalor.Text, valor) Then
+                    MsgBox("El valor es invalido", MsgBoxStyle.Critical)
+                    tvalor.Focus()
+                    Exit Sub
+                End If
             End If
 
             ' Insertar datos en la tabla `gastos`
             data.ejecutarcomandoOledb("INSERT INTO `gastos` " &
                                       "(`fecha`, `fecha_count`, `caja`, `caja_nombre`, `sucursal`, `descripcion`, `referencia`, `valor`) " &
-                                      "VALUES ('" & tfecha.Value.Date & "', '" & fecha_count & "', '" & caja & "', '" & MySqlHelper.EscapeString(cajanombre) & "', '" & MySqlHelper.EscapeString(tsucursal.Text) & "', '" & MySqlHelper.EscapeString(tdescripcion.Text) & "', '" & MySqlHelper.EscapeString(treferencia.Text) & "', '" & valor & "')")
+                                      "VALUES ('" & tfecha.Value.Date & "', '" & fecha_count & "', '" & caja & "', '" & MySqlHelper.EscapeString(cajanombre) & "', '" & MySqlHelper.EscapeString(tsucursal.Text) & "', '" & MySqlHelper.EscapeString(tdescripcion.Text) & "', '" & MySqlHelper.EscapeString(treferencia.Text) & "', '" & valor.ToString(CultureInfo.InvariantCulture) & "')")
 
             MsgBox("Guardado exitosamente", MsgBoxStyle.Information)
             bnuevo.PerformClick()
@@ -154,6 +162,7 @@ Public Class f_gastos
 
                     ' Eliminar la fila del DataGridView
                     ddatos.Rows.Remove(ddatos.CurrentRow)
+                    sumar()
                 Else
                     ddatos.ClearSelection()
                 End If
