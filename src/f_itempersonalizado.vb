@@ -10,8 +10,8 @@ Public Class f_itempersonalizado
 
         descripcion = tdescripcion.Text
 
-        ' Non-numeric text in either box makes the conversion throw.
-        If tpreciounitario.TextLength > 0 And tcantidad.TextLength > 0 Then
+        ' Non-numeric text in either box skips the calculation.
+        If tpreciounitario.TextLength > 0 And tcantidad.TextLength > 0 AndAlso Single.TryParse(tcantidad.Text, cantidad) AndAlso Single.TryParse(tpreciounitario.Text, precio) Then
 
             cantidad = CType(tcantidad.Text, Single)
             precio = CType(tpreciounitario.Text, Single)
@@ -26,7 +26,7 @@ Public Class f_itempersonalizado
     Private Sub bagregar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bagregar.Click
 
 
-        If tcantidad.TextLength > 0 And tpreciounitario.TextLength > 0 Then
+        If tcantidad.TextLength > 0 And tpreciounitario.TextLength > 0 AndAlso IsNumeric(tcantidad.Text) AndAlso IsNumeric(tpreciounitario.Text) Then
 
             Dim descripcion As String
             descripcion = tdescripcion.Text
