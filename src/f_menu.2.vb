@@ -19,11 +19,13 @@ Partial Public Class f_menu
             ' Obtiene el array de bytes de la imagen
             Dim imagenBytes As Byte() = TryCast(dt.Rows(0)("logo"), Byte())
 
-            If imagenBytes IsNot Nothing Then
+            If imagenBytes IsNot Nothing AndAlso imagenBytes.Length > 0 Then
                 ' Convierte el array de bytes en una imagen
 
                 Using mstream As New System.IO.MemoryStream(imagenBytes)
-                    plogo.Image = Image.FromStream(mstream)
+                    Using imgOrigen As Image = Image.FromStream(mstream)
+                        plogo.Image = New Bitmap(imgOrigen)
+                    End Using
                 End Using
             Else
                 MessageBox.Show("No se encontró una imagen en el registro.", "Sin Imagen", MessageBoxButtons.OK, MessageBoxIcon.Information)
