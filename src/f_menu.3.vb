@@ -19,7 +19,7 @@ Partial Public Class f_menu
                 If Not fila.IsNewRow Then
 
                     ' Leer solo la primera columna (columna 0)
-                    Dim valorCelda1 As String = fila.Cells(0).Value.ToString().Trim()
+                    Dim valorCelda1 As String = Convert.ToString(fila.Cells(0).Value).Trim()
 
                     ' Verificar si la celda tiene algún valor
                     If Not String.IsNullOrEmpty(valorCelda1) Then
@@ -351,7 +351,7 @@ Partial Public Class f_menu
     Private Sub crear_trigger_trg_doc_au_saldo()
         ' When a document moves to another client, the old client is recalculated as well, so the
         ' amount leaves the previous balance.
-        data.ejecutarcomandoOledb("CREATE TRIGGER trg_doc_au_saldo AFTER UPDATE ON documentosemitidos FOR EACH ROW BEGIN IF OLD.cliente_id IS NOT NULL AND OLD.cliente_id <> NEW.cliente_id THEN CALL sp_recalcular_saldo_cliente(OLD.cliente_id); END IF; IF NEW.cliente_id IS NOT NULL THEN CALL sp_recalcular_saldo_cliente(NEW.cliente_id); END IF; END;")
+        data.ejecutarcomandoOledb("CREATE TRIGGER trg_doc_au_saldo AFTER UPDATE ON documentosemitidos FOR EACH ROW BEGIN IF OLD.cliente_id IS NOT NULL AND NOT (OLD.cliente_id <=> NEW.cliente_id) THEN CALL sp_recalcular_saldo_cliente(OLD.cliente_id); END IF; IF NEW.cliente_id IS NOT NULL THEN CALL sp_recalcular_saldo_cliente(NEW.cliente_id); END IF; END;")
     End Sub
 
     Private Sub crear_trigger_trg_doc_ad_saldo()
@@ -366,7 +366,7 @@ Partial Public Class f_menu
     Private Sub crear_trigger_trg_abono_au_saldo()
         ' Same rule for abonos: a changed idcliente recalculates both the previous and the new
         ' client.
-        data.ejecutarcomandoOledb("CREATE TRIGGER trg_abono_au_saldo AFTER UPDATE ON abonos FOR EACH ROW BEGIN IF OLD.idcliente IS NOT NULL AND OLD.idcliente <> NEW.idcliente THEN CALL sp_recalcular_saldo_cliente(OLD.idcliente); END IF; IF NEW.idcliente IS NOT NULL THEN CALL sp_recalcular_saldo_cliente(NEW.idcliente); END IF; END;")
+        data.ejecutarcomandoOledb("CREATE TRIGGER trg_abono_au_saldo AFTER UPDATE ON abonos FOR EACH ROW BEGIN IF OLD.idcliente IS NOT NULL AND NOT (OLD.idcliente <=> NEW.idcliente) THEN CALL sp_recalcular_saldo_cliente(OLD.idcliente); END IF; IF NEW.idcliente IS NOT NULL THEN CALL sp_recalcular_saldo_cliente(NEW.idcliente); END IF; END;")
     End Sub
 
     Private Sub crear_trigger_trg_abono_ad_saldo()
