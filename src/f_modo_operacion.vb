@@ -213,8 +213,10 @@ Public Class f_modo_operacion
 
             If respuesta = DialogResult.Yes Then
                 EjecutarProceso(tablas)
+                If My.Forms.f_datosgenerales IsNot Nothing Then
+                    My.Forms.f_datosgenerales.Close()
+                End If
             End If
-            My.Forms.f_datosgenerales.Close()
 
         Catch ex As Exception
             MessageBox.Show("Error: " & ex.Message, "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Error)
