@@ -131,7 +131,7 @@ Partial Public Class f_nuevaconexion
             If Not ValidarCampos() Then Exit Sub
 
             ' On failure, ProbarConexion has already shown its own error, so this just exits.
-            If Not conexionProbada Then
+            If Not conexionProbada OrElse ultimaCadenaServidor <> ObtenerCadenaServidor() OrElse ultimaCadenaBD <> ObtenerCadenaConBD() Then
                 ProbarConexion()
                 If Not conexionProbada Then Exit Sub
             End If
@@ -221,9 +221,9 @@ Partial Public Class f_nuevaconexion
         ' Quitar USE dump
         sql = Regex.Replace(
             sql,
-            "USE\s+`?[^`;\r\n]+`?\s*;",
+            "^[ \t]*USE\s+`?[^`;\r\n]+`?\s*;",
             "",
-            RegexOptions.IgnoreCase
+            RegexOptions.IgnoreCase Or RegexOptions.Multiline
         )
 
         ' Cambiar comentario de base
@@ -256,7 +256,7 @@ Partial Public Class f_nuevaconexion
         Try
             If Not ValidarCampos() Then Exit Sub
 
-            Dim sfd As New SaveFileDialog()
+            Using sfd As New SaveFileDialog()
             sfd.Title = "Guardar archivo de conexión"
             sfd.Filter = "Archivos de texto (*.txt)|*.txt|Todos los archivos (*.*)|*.*"
             sfd.FileName = "conexion_" & txtdatabase.Text.Trim & ".txt"
@@ -281,6 +281,7 @@ Partial Public Class f_nuevaconexion
 
                 MessageBox.Show("Archivo de conexión guardado correctamente.", "Éxito", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
+            End Using
         Catch ex As Exception
             lblestado.Text = "Error al guardar archivo: " & ex.Message
             lblestado.ForeColor = Color.Red
