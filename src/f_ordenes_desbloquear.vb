@@ -24,7 +24,7 @@ Public Class f_ordenes_desbloquear
             Dim rol As String = ""
             For Each row As DataGridViewRow In f_menu.dconsulta.Rows
                 If row.IsNewRow Then Continue For
-                If Not row.Cells("CONTRASENA").Value Is Nothing Then
+                If Not row.Cells("CONTRASENA").Value Is Nothing AndAlso Not IsDBNull(row.Cells("CONTRASENA").Value) Then
                     If row.Cells("CONTRASENA").Value.ToString.Trim = contra Then
                         nombre = row.Cells("USUARIO").Value.ToString
                         rol = row.Cells("ROL").Value.ToString
