@@ -38,7 +38,7 @@ Public Class f_productos
                 If codigoSuc.StartsWith("SUC") AndAlso Integer.TryParse(codigoSuc.Replace("SUC", ""), numSuc) Then
                     If numSuc >= 1 AndAlso numSuc <= 10 Then
                         Dim targetColIndex As Integer = baseCol + (numSuc - 1) ' E1 es baseCol+0
-                        If targetColIndex >= 0 AndAlso targetColIndex < f_menu.ddatos.Columns.Count Then
+                        If targetColIndex >= 0 AndAlso targetColIndex < ddatos.Columns.Count Then
                             ddatos.Columns(targetColIndex).Visible = True
                             ddatos.Columns(targetColIndex).HeaderText = infoSuc
                         End If
@@ -244,7 +244,11 @@ Public Class f_productos
     End Sub
 
     Private Sub bbuscarlineas_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bbuscarlineas.Click
-        ddatos.DataSource = data.consultar("Select * from productos where linea = '" + MySqlHelper.EscapeString(tlinea.Text) + "'")
+        If tlinea.Text = "TODAS LAS LÍNEAS" Then
+            ddatos.DataSource = data.consultar("Select * from productos")
+        Else
+            ddatos.DataSource = data.consultar("Select * from productos where linea = '" + MySqlHelper.EscapeString(tlinea.Text) + "'")
+        End If
         tbuscar.Focus()
     End Sub
 
