@@ -26,7 +26,7 @@ Public Class f_productos_linea
             MessageBox.Show("El producto ya existe en la lista.", "Validación", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         Else
             ' El producto no existe, proceder con el registro
-            data.ejecutarcomandoOledb("Insert into productos_linea (descripcion) values ('" & tdescripcion.Text.Replace("\", "\\").Replace("'", "''") & "')")
+            data.ejecutarcomandoOledb("Insert into productos_linea (descripcion) values ('" & tdescripcion.Text.Trim().Replace("\", "\\").Replace("'", "''") & "')")
             f_productos_registro.tlinea.DataSource = data.consultar("Select * from productos_linea order by descripcion")
             f_productos_registro.tlinea.DisplayMember = "descripcion"
             MessageBox.Show("Producto registrado con éxito.", "Información", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -39,8 +39,8 @@ Public Class f_productos_linea
         ' Verifica si los índices de fila y columna son válidos
         If e.RowIndex >= 0 AndAlso e.ColumnIndex >= 0 Then
             ' Acceder al valor de la celda editada
-            Dim valor = ddatos.Rows(e.RowIndex).Cells(2).Value
-            MessageBox.Show("Contenido de la celda 2: " & valor.ToString(), "Celda editada")
+            Dim valor = ddatos.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
+            MessageBox.Show("Contenido de la celda " & e.ColumnIndex & ": " & Convert.ToString(valor), "Celda editada")
             data.ejecutarcomandoOledb("Update productos_linea")
         End If
     End Sub
