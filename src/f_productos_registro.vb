@@ -55,10 +55,13 @@ Public Class f_productos_registro
                 End If
 
                 Using ms As New MemoryStream(data)
-                    Dim img As Image = Image.FromStream(ms)
-                    ' Image.FromStream needs its stream open for the image's lifetime, so the
-                    ' picture is copied into a new Bitmap before the MemoryStream is disposed.
-                    pb.Image = New Bitmap(img)
+                    Using img As Image = Image.FromStream(ms)
+                        ' Image.FromStream needs its stream open for the image's lifetime, so the
+                        ' picture is copied into a new Bitmap before the MemoryStream is disposed.
+                        Dim anterior As Image = pb.Image
+                        pb.Image = New Bitmap(img)
+                        If anterior IsNot Nothing Then anterior.Dispose()
+                    End Using
                 End Using
             End Using
         Catch ex As Exception
@@ -72,10 +75,10 @@ Public Class f_productos_registro
     ''' </summary>
     Public Sub VerificarCamposProductos()
         Try
-            ' Verificar si existe columna 'visibilidadweb'
-            Dim dtCheck As DataTable = data.consultar("SHOW COLUMNS FROM productos LIKE 'visibilidadweb'")
+            ' Verificar si existe columna 'visibilidadenweb'
+            Dim dtCheck As DataTable = data.consultar("SHOW COLUMNS FROM productos LIKE 'visibilidadenweb'")
             If dtCheck.Rows.Count = 0 Then
-                data.ejecutarcomandoOledb("ALTER TABLE productos ADD COLUMN visibilidadweb VARCHAR(2) DEFAULT 'SI'")
+                data.ejecutarcomandoOledb("ALTER TABLE productos ADD COLUMN visibilidadenweb VARCHAR(2) DEFAULT 'SI'")
             End If
 
             ' Verificar si existe columna 'existenciasenwebmayorque'
