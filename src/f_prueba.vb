@@ -83,9 +83,13 @@ Public Class f_prueba
     End Sub
 
     Private Sub bagregar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bagregar.Click
-        ' Enter also fires this through AcceptButton. Blank text still adds a row, and adding
-        ' throws while the grid is bound to an imported CSV table.
-        ddatos.Rows.Add(tcodigo.Text)
+        ' Enter also fires this through AcceptButton. Blank text still adds a row, and while the
+        ' grid is bound to an imported CSV table the row goes into that table.
+        If TypeOf ddatos.DataSource Is DataTable Then
+            DirectCast(ddatos.DataSource, DataTable).Rows.Add(tcodigo.Text)
+        Else
+            ddatos.Rows.Add(tcodigo.Text)
+        End If
         tcodigo.Clear()
         tcodigo.Focus()
     End Sub
