@@ -14,7 +14,7 @@ Public Class f_registrodeajustes
         For Each fila As DataGridViewRow In ddatos.Rows
             If fila.IsNewRow Then Continue For
 
-            If fila.Cells(2).Value.ToString = tdescripcion.Text.Trim Then
+            If fila.Cells(2).Value.ToString.Trim = tdescripcion.Text.Trim Then
                 bandera = True
                 Exit For
             End If
