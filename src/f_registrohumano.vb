@@ -214,7 +214,7 @@ Public Class f_registrohumano
                 sql &= "codigo_actividad = '" & SqlTxt(tactividad_codigo.Text) & "', "
                 sql &= "actividad = '" & SqlTxt(tactividad.Text) & "', "
                 sql &= "tipo = '" & SqlTxt(ttipo.Text) & "', "
-                sql &= "observaciones = '" & SqlTxt(tnombrecliente.Text) & "', "
+                sql &= "observaciones = observaciones, "
 
                 sql &= "pais = '" & SqlTxt(tpais.Text) & "', "
                 sql &= "pais_codigo = '" & SqlTxt(tpaiscodigo.Text) & "' "
