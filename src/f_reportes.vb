@@ -200,7 +200,7 @@ Public Class f_reportes
     End Sub
 
     Private Sub tkardex_CheckedChanged(sender As Object, e As EventArgs) Handles tkardex.CheckedChanged
-        f_rkardex1.Show()
+        If tkardex.Checked Then f_rkardex1.Show()
 
         bimprimirenticket.Visible = False
         lcodigo.Visible = True
@@ -460,7 +460,7 @@ Public Class f_reportes
                         egresos = egresos + r.Cells("valor").Value
                     Next
                     idcaja_nombre = idcaja + "-" + nombrecaja
-                    f_menu.dconsulta.DataSource = data.consultar("Select * from abonos where caja = '" + textosql(idcaja_nombre) + "'")
+                    f_menu.dconsulta.DataSource = data.consultar("Select * from abonos where fecha_count >= '" & Me.desde & "' and fecha_count <= '" & Me.hasta & "' and caja = '" + textosql(idcaja_nombre) + "'")
                     For Each r As DataGridViewRow In f_menu.dconsulta.Rows
                         abonos = abonos + (r.Cells("fp_efectivo").Value + r.Cells("fp_cheque").Value + r.Cells("fp_tarjeta").Value + r.Cells("fp_transferencia").Value + r.Cells("fp_otros").Value)
                     Next
@@ -573,15 +573,15 @@ Public Class f_reportes
             Case "Imprimir Libro de Notas de Credito"
 
                 Dim encabcezadoreportes As String = "REPORTE DE NOTAS DE CREDITO" + vbNewLine
-                encabcezadoreportes = "SUCURSAL : " + tsucursal.Text + vbNewLine
+                encabcezadoreportes = encabcezadoreportes + "SUCURSAL : " + tsucursal.Text + vbNewLine
                 encabcezadoreportes = encabcezadoreportes + "PERIODO DE DESDE : " + tdesde.Text + "  HASTA : " + thasta.Text
                 data.ejecutarcomandoOledb("Update datosgenerales set encabezadoreportes = '" + textosql(encabcezadoreportes) + "'")
 
                 f_libroventascf.Show()
 
             Case "Imprimir Libro de Ventas Factura"
-                Dim encabcezadoreportes As String = "LIBRO DE VENTAS"
-                encabcezadoreportes = encabcezadoreportes + "REPORTE DE COMPRAS" + vbNewLine
+                Dim encabcezadoreportes As String = ""
+                encabcezadoreportes = encabcezadoreportes + "LIBRO DE VENTAS" + vbNewLine
                 encabcezadoreportes = encabcezadoreportes + "SUCURSAL : " + tsucursal.Text + vbNewLine
                 encabcezadoreportes = encabcezadoreportes + "PERIODO DE DESDE : " + tdesde.Text + "  HASTA : " + thasta.Text
                 data.ejecutarcomandoOledb("Update datosgenerales set encabezadoreportes = '" + textosql(encabcezadoreportes) + "'")
@@ -1243,8 +1243,9 @@ Public Class f_reportes
             darqueo.Rows.Add("EFECTIVO", efectivo.ToString("N2"))
             darqueo.Rows.Add("CHEQUE", cheque.ToString("N2"))
             darqueo.Rows.Add("TARJETA", tarjeta.ToString("N2"))
+            darqueo.Rows.Add("TRANSFERENCIA", transferencia.ToString("N2"))
             darqueo.Rows.Add("OTROS", otros.ToString("N2"))
-            totalpagos = efectivo + cheque + tarjeta + otros
+            totalpagos = efectivo + cheque + tarjeta + transferencia + otros
             darqueo.Rows.Add("TOTAL PAGOS", totalpagos.ToString("N2"))
             darqueo.Rows.Add("")
             darqueo.Rows.Add("GASTOS")
@@ -1513,7 +1514,7 @@ Public Class f_reportes
 
         Next
 
-        tfiltro.SelectedIndex = 0
+        If tfiltro.Items.Count > 0 Then tfiltro.SelectedIndex = 0
 
 
         tfiltro.DropDownStyle = ComboBoxStyle.DropDownList
