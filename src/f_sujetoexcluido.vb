@@ -10,6 +10,7 @@ Public Class f_sujetoexcluido
     Public correo_destino As String
     Public json_enviado, json_respuesta, json_anulacion As String
     Public numerodecontrol As String
+    Private exportacionCorrecta As Boolean
     Public Sub EnviarCorreoConAdjuntos()
         Try
             ' Habilitar TLS 1.2
@@ -24,7 +25,7 @@ Public Class f_sujetoexcluido
             Dim servidor As String = f_menu.servidor.ToString
             Dim puerto As Integer = CInt(f_menu.puerto)
             ' Crear objeto de correo
-            Dim mensajeCorreo As New MailMessage()
+            Using mensajeCorreo As New MailMessage()
             mensajeCorreo.From = New System.Net.Mail.MailAddress(correo)
             ' An empty or malformed address throws here and ends in the general Catch.
             mensajeCorreo.To.Add(correo_destino)
@@ -47,14 +48,16 @@ Public Class f_sujetoexcluido
                 Throw New System.IO.DirectoryNotFoundException("La carpeta especificada no existe: " & directorioEnvio)
             End If
             ' Configurar y enviar el correo
-            Dim smtp As New SmtpClient(servidor, puerto)
+            Using smtp As New SmtpClient(servidor, puerto)
             smtp.Credentials = New System.Net.NetworkCredential(correo, contrasena)
             ' SmtpClient uses STARTTLS here, so the server port must accept it.
             smtp.EnableSsl = True
             ' Enviar el correo
             smtp.Send(mensajeCorreo)
+            End Using
             ' Liberar los archivos adjuntos
             mensajeCorreo.Dispose()
+            End Using
         Catch ex As IO.DirectoryNotFoundException
             ' Manejo de la excepción si el directorio no existe
             MessageBox.Show("Error: " & ex.Message, "Carpeta no encontrada", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -99,6 +102,7 @@ Public Class f_sujetoexcluido
         End Try
     End Function
     Private Sub ExportarReportViewerAPDF(nombreArchivo As String)
+        exportacionCorrecta = False
         Try
             ' Carpeta de destino para el PDF
             Dim carpetaDestino As String = "C:\dte\enviosporcorreo"
@@ -125,6 +129,7 @@ Public Class f_sujetoexcluido
             Dim rutaCompleta As String = System.IO.Path.Combine(carpetaDestino, nombreArchivo)
             ' Guardar el PDF en el archivo especificado
             System.IO.File.WriteAllBytes(rutaCompleta, pdfBytes)
+            exportacionCorrecta = True
             ' The JSON is written after the folder was cleared, so it travels with the PDF; its
             ' errors appear in its own message box and do not stop the send.
             ExportarJsonYGuardar()
@@ -149,7 +154,9 @@ Public Class f_sujetoexcluido
         ' The export must run before the send, since the mail attaches whatever the export leaves
         ' in C:\dte\enviosporcorreo.
         ExportarReportViewerAPDF(numerodecontrol & ".pdf")
-        EnviarCorreoConAdjuntos()
+        If exportacionCorrecta Then
+            EnviarCorreoConAdjuntos()
+        End If
         ' The form closes even if the export or send failed; failures show only in the message
         ' boxes.
         Me.Close()
