@@ -83,7 +83,8 @@ Public Class imprimiendotkrapido
 
         ' The leading vbNewLine pushes the title down one line, which is why the next step is 65
         ' rather than 25.
-        e.Graphics.DrawString(vbNewLine & tipo_documento, New Font("Arial", 12, FontStyle.Bold Or FontStyle.Underline), Brushes.Black, ((MargenIzquierdo - e.Graphics.MeasureString(tipo_documento, Fuente).Width) / 2), Altura)
+        Dim FuenteTitulo As New Font("Arial", 12, FontStyle.Bold Or FontStyle.Underline)
+        e.Graphics.DrawString(vbNewLine & tipo_documento, FuenteTitulo, Brushes.Black, ((AnchoPapel - e.Graphics.MeasureString(tipo_documento, FuenteTitulo).Width) / 2), Altura)
         Altura = Altura + 65
 
         Dim fecha_date As Date
@@ -199,7 +200,7 @@ Public Class imprimiendotkrapido
 
         Altura = Altura + 20
 
-        Dim subtotal_final As Single = 0
+        Dim subtotal_final As Decimal = 0
 
         For Each row As DataGridViewRow In dkardex.Rows
             Dim tiope_d_detalle As String
@@ -220,7 +221,7 @@ Public Class imprimiendotkrapido
                 Dim cantidad As String = row.Cells("cantidad").Value.ToString
                 Dim detalle As String = row.Cells("descripcion").Value.ToString  'descripcion
                 Dim monto As Decimal = Convert.ToDecimal(row.Cells("monto").Value)
-                ' The running subtotal is a Single that collects the Decimal amounts from each
+                ' The running subtotal is a Decimal that collects the Decimal amounts from each
                 ' line.
                 subtotal_final += monto
 
@@ -252,9 +253,9 @@ Public Class imprimiendotkrapido
         Dim total_d As String
         Dim FuenteTotal As New Font(FuenteNormal, FontStyle.Bold)
 
-        subtotal_final = subtotal_final.ToString("N2")
+        subtotal_final = Math.Round(subtotal_final, 2, MidpointRounding.AwayFromZero)
 
-        Dim totalizando As New Decimal(subtotal_final)
+        Dim totalizando As Decimal = subtotal_final
 
         e.Graphics.DrawString("_ _ _ _ _ _ _ _ _ _ _ _ _ _ _ _ _ _ _ _ _ _ _ _ _ _ _ _ _", FuenteTotal, Brushes.Black, 10, Altura)
         Altura = Altura + 20
@@ -264,6 +265,7 @@ Public Class imprimiendotkrapido
         If IsNumeric(tri_turismo) AndAlso Convert.ToDecimal(tri_turismo) > 0 Then
             Dim turismo_decimal As Decimal = Convert.ToDecimal(tri_turismo)
             Dim turismo_d As String = turismo_decimal.ToString("F2")
+            totalizando += turismo_decimal
 
             e.Graphics.DrawString("Impuesto Turismo (5%):", FuenteNormal, Brushes.Black, 10, Altura)
             e.Graphics.DrawString(turismo_d, FuenteNormal, Brushes.Black, Ancho - e.Graphics.MeasureString(turismo_d, FuenteNormal).Width - 10, Altura)
@@ -319,9 +321,9 @@ Public Class imprimiendotkrapido
             Altura += 20
         End If
 
-        ' Change is the sum of payments minus the subtotal. For example, 20.00 in cash against
+        ' Change is the sum of payments minus the total to pay. For example, 20.00 in cash against
         ' 17.35 gives 2.65. It is printed only when positive.
-        Dim cambioSingle As Single = (ValorPago(fp_efectivo) + ValorPago(fp_tarjeta) + ValorPago(fp_transferencia) + ValorPago(fp_cheque)) - subtotal_final
+        Dim cambioSingle As Decimal = (ValorPago(fp_efectivo) + ValorPago(fp_tarjeta) + ValorPago(fp_transferencia) + ValorPago(fp_cheque)) - totalizando
         Dim pagadoDec As Decimal = (ValorPago(fp_efectivo) + ValorPago(fp_tarjeta) + ValorPago(fp_transferencia) + ValorPago(fp_cheque))
         If IsNumeric(cambioSingle) AndAlso Convert.ToDecimal(cambioSingle) > 0 Then
             Dim value_dec_cambio As Decimal = Convert.ToDecimal(cambioSingle)
@@ -335,8 +337,8 @@ Public Class imprimiendotkrapido
 
         Dim condicion_De_pago As String
 
-        ' Payments below the subtotal mean CREDITO. Paying exactly the subtotal counts as CONTADO.
-        If pagadoDec < subtotal_final Then
+        ' Payments below the total to pay mean CREDITO. Paying exactly the total counts as CONTADO.
+        If pagadoDec < totalizando Then
             condicion_De_pago = "CREDITO"
         Else
             condicion_De_pago = "CONTADO"
@@ -361,6 +363,13 @@ Public Class imprimiendotkrapido
 
 
         Altura = Altura + 110
+
+        qr_bitmap.Dispose()
+        FuenteTotal.Dispose()
+        FuenteTitulo.Dispose()
+        Arial_7.Dispose()
+        FuenteNormal.Dispose()
+        Fuente.Dispose()
     End Sub
 
     ''' <summary>
