@@ -204,6 +204,8 @@ Public Class pruebasdte
         barra.Maximum = cantidadDocs
         barra.Value = 0
         dlog.Rows.Clear()
+        bFacturarMasivo.Enabled = False
+        cbTipoDte.Enabled = False
 
         For n As Integer = 1 To cantidadDocs
             Dim codigoGeneracion As String = ""
@@ -241,6 +243,8 @@ Public Class pruebasdte
             Application.DoEvents()
         Next
 
+        bFacturarMasivo.Enabled = True
+        cbTipoDte.Enabled = True
         lestado.Text = "Finalizado"
         MsgBox("Proceso finalizado.", MsgBoxStyle.Information)
     End Sub
@@ -479,7 +483,7 @@ Public Class pruebasdte
         dr("tipoGeneracion") = 2
         ' The related document is referenced by the generation code stored for it.
         dr("numeroDocumento") = r("codigogeneracion").ToString()
-        dr("fechaEmision") = Date.Now.ToString("yyyy-MM-dd")
+        dr("fechaEmision") = CDate(r("fecha")).ToString("yyyy-MM-dd")
         docRel.Add(dr)
 
         json("documentoRelacionado") = docRel
