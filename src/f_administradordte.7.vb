@@ -189,6 +189,7 @@ Partial Public Class f_administradordte
                 Dim nombreArchivo As String = "codigo_qr.png"
                 Dim rutaCompleta As String = System.IO.Path.Combine(carpeta_temp, nombreArchivo)
                 imageqr.Save(rutaCompleta, System.Drawing.Imaging.ImageFormat.Png)
+                imageqr.Dispose()
                 Dim rutaImagenQR As String = rutaCompleta
                 Dim bytesImagen As Byte() = IO.File.ReadAllBytes(rutaImagenQR)
                 Dim hexString As String = BitConverter.ToString(bytesImagen).Replace("-", "")
