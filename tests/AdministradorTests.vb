@@ -426,6 +426,35 @@ Public Class AdministradorTests
     End Sub
 
     <Fact>
+    Public Sub Anular_SinConexionConLaAutoridad_LoAvisaYNoAnula()
+        ' The signer answers; the authority is unreachable (a closed proxy port, localhost bypassed).
+        Dim dia As New Date(2024, 3, 12)
+        Dim op = Documento("01", "VENTA", dia, 11.3D, sello:="2024SELLOSINRED")
+        Dim proxy As Net.IWebProxy = Net.WebRequest.DefaultWebProxy
+        Dim libre As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        libre.Start()
+        Dim cerrado As Integer = CType(libre.LocalEndpoint, Net.IPEndPoint).Port
+        libre.Stop()
+        Dim f = Admin(dia, dia)
+        Try
+            f.bbuscardte.PerformClick()
+            Clic(f.ddatos, 62, Fila(f, op))
+            Dim a As f_dteanulacion = DTE_Pro.My.MyProject.Forms.f_dteanulacion
+            a.resp_nombre.Text = "ADMINISTRADOR"
+            a.resp_numerodocumento.Text = "01234567-8"
+            a.tmotivo.Text = "ERROR EN EL DOCUMENTO"
+            Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:" & cerrado, True)
+            Dim avisos = Responder(Sub() a.binvalidar.PerformClick(), DialogResult.Yes, DialogResult.Yes, DialogResult.OK)
+            Assert.StartsWith("Error sin respuesta de Hacienda", avisos.Last)
+            Assert.Equal("PROCESADO", PruebaBase.Sql("SELECT estado FROM documentosemitidos WHERE idoperacion = " & op).Rows(0)(0))
+            a.Close()
+        Finally
+            Net.WebRequest.DefaultWebProxy = proxy
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ExportarEnBloque_UnJsonYUnPdfPorDocumento()
         Dim dia As New Date(2024, 3, 13)
         Dim v1 = Documento("01", "VENTA", dia, 11.3D, sello:="2024SELLOA", cliente:="CLIENTE BLOQUE")
