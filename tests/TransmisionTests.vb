@@ -211,4 +211,17 @@ Public Class TransmisionTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub PruebasMasivas_NotaDeCredito_LlevaLaFechaDelDocumentoRelacionado()
+        Dim op = Ventanas.Documento("03", "VENTA", New Date(2024, 3, 14), 11.3D)
+        Using p As New pruebasdte
+            p.Show()
+            p.cbTipoDte.SelectedValue = "05"
+            p.tIdOperacionNC.Text = op.ToString
+            Ventanas.Responder(Sub() p.bFacturarMasivo.PerformClick(), DialogResult.OK)
+            Dim json As JObject = JObject.Parse(CStr(PruebaBase.Sql("SELECT json_enviado FROM documentosemitidos WHERE tipodocumento_codigo = '05' ORDER BY id DESC LIMIT 1").Rows(0)(0)))
+            Assert.Equal("2024-03-14", json("documentoRelacionado")(0)("fechaEmision").ToString)
+        End Using
+    End Sub
+
 End Class
