@@ -283,7 +283,7 @@ Public Class imprimiendotkrapido
         Altura += 20
 
         ' Each payment method gets a line only when its stored value is numeric and positive. The
-        ' order is cash, card, transfer, cheque.
+        ' order is cash, card, transfer, cheque, others.
         If IsNumeric(fp_efectivo) AndAlso Convert.ToDecimal(fp_efectivo) > 0 Then
             Dim value_dec_efect As Decimal = Convert.ToDecimal(fp_efectivo)
             Dim pago_efectivo As String = value_dec_efect.ToString("F2")
@@ -321,10 +321,18 @@ Public Class imprimiendotkrapido
             Altura += 20
         End If
 
+        If IsNumeric(fp_otros) AndAlso Convert.ToDecimal(fp_otros) > 0 Then
+            Dim pago_otros As String = Convert.ToDecimal(fp_otros).ToString("F2")
+
+            e.Graphics.DrawString("Otros :", FuenteNormal, Brushes.Black, 10, Altura)
+            e.Graphics.DrawString(pago_otros, FuenteNormal, Brushes.Black, Ancho - e.Graphics.MeasureString(pago_otros, FuenteNormal).Width - 10, Altura)
+            Altura += 20
+        End If
+
         ' Change is the sum of payments minus the total to pay. For example, 20.00 in cash against
         ' 17.35 gives 2.65. It is printed only when positive.
-        Dim cambioSingle As Decimal = (ValorPago(fp_efectivo) + ValorPago(fp_tarjeta) + ValorPago(fp_transferencia) + ValorPago(fp_cheque)) - totalizando
-        Dim pagadoDec As Decimal = (ValorPago(fp_efectivo) + ValorPago(fp_tarjeta) + ValorPago(fp_transferencia) + ValorPago(fp_cheque))
+        Dim cambioSingle As Decimal = (ValorPago(fp_efectivo) + ValorPago(fp_tarjeta) + ValorPago(fp_transferencia) + ValorPago(fp_cheque) + ValorPago(fp_otros)) - totalizando
+        Dim pagadoDec As Decimal = (ValorPago(fp_efectivo) + ValorPago(fp_tarjeta) + ValorPago(fp_transferencia) + ValorPago(fp_cheque) + ValorPago(fp_otros))
         If IsNumeric(cambioSingle) AndAlso Convert.ToDecimal(cambioSingle) > 0 Then
             Dim value_dec_cambio As Decimal = Convert.ToDecimal(cambioSingle)
             Dim cambio_d2 As String = value_dec_cambio.ToString("F2")
