@@ -62,6 +62,20 @@ Public Class CuentasTests
     End Sub
 
     <Fact>
+    Public Sub Abonar_MuestraElSaldoPendiente()
+        Dim caja As String = Nothing
+        Cliente("CLIENTE PENDIENTE", caja)
+        Dim f = Cuentas("CLIENTE PENDIENTE")
+        Try
+            Clic(f.ddatos, 7, 0)
+            Assert.Equal(60D.ToString("N2"), DTE_Pro.My.MyProject.Forms.f_abonos.tsaldo.Text)
+            DTE_Pro.My.MyProject.Forms.f_abonos.Close()
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Debito_SubeElSaldo_YLaClaveErradaNoGuardaNada()
         Dim caja As String = Nothing
         Dim id = Cliente("CLIENTE DEBITO", caja)
