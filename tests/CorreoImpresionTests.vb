@@ -133,4 +133,23 @@ Public Class CorreoImpresionTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub ReimprimirTicket_PagadoConOtros_LoMuestraYEsContado()
+        Dim m As f_menu = Menu()
+        Dim op As Integer = Documento("01", "cliente01@dtepro.local")
+        PruebaBase.Ejecutar("UPDATE documentosemitidos SET fp_efectivo = 0, fp_otros = 14.69 WHERE idoperacion = " & op)
+        Dim f As f_administradordte = Administrador("01")
+        Try
+            For Each pos58 In {"no", "si"}
+                m.pos58 = pos58
+                Dim pdf As String = Esperar(Ejecucion("print"), Sub() Clic(f, 56, op), Function(a) Lineas(a).Contains("DTE-01-M001P001-" & op.ToString("000000000000000")))
+                Assert.Contains("Otros : 14.69", Lineas(pdf))
+                Assert.Contains("Condición de Pago : CONTADO", Lineas(pdf))
+            Next
+        Finally
+            m.pos58 = "no"
+            f.Close()
+        End Try
+    End Sub
+
 End Class
