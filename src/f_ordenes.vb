@@ -335,6 +335,8 @@ Public Class f_ordenes
         End If
 
         e.HasMorePages = False
+        fontTitle.Dispose()
+        fontSubHead.Dispose()
     End Sub
 
 
@@ -1311,6 +1313,8 @@ Public Class f_ordenes
         y += 22
 
         e.HasMorePages = False
+        fuenteNormal.Dispose()
+        fuenteNegrita.Dispose()
     End Sub
 
     ' Escapa comillas, barras invertidas y demás caracteres especiales para valores de texto en consultas
