@@ -279,7 +279,9 @@ Partial Public Class f_menu
                 ' Leer la imagen desde el stream de la respuesta
                 Using stream As Stream = response.GetResponseStream()
                     ' Cargar la imagen en el PictureBox
-                    pb.Image = Image.FromStream(stream)
+                    Using img As Image = Image.FromStream(stream)
+                        pb.Image = New Bitmap(img)
+                    End Using
                 End Using
             End Using
         Catch ex As Exception
