@@ -322,6 +322,22 @@ Public Class AdministradorTests
     End Sub
 
     <Fact>
+    Public Sub EnviarPorCorreo_FacturaSinRespuesta_NoEnviaElJsonAnterior()
+        Dim dia As New Date(2024, 3, 8)
+        Dim op = Documento("01", "VENTA", dia, 11.3D, sello:="2024SELLOCORREO")
+        PruebaBase.Ejecutar("UPDATE documentosemitidos SET json_respuesta = '' WHERE idoperacion = " & op)
+        File.WriteAllText(Path.Combine(Directory.CreateDirectory("C:\dte\enviosporcorreo").FullName, "DTE-01-M001P001-" & op.ToString("000000000000000") & ".json"), "{}")
+        Dim f = Admin(dia, dia)
+        Try
+            f.bventa.PerformClick()
+            f.bbuscardte.PerformClick()
+            Assert.DoesNotContain("Correo enviado exitosamente.", Responder(Sub() Clic(f.ddatos, 59, Fila(f, op)), DialogResult.Yes))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Editar_PagosEstadoClienteConClaveYJson()
         Dim dia As New Date(2024, 3, 10)
         Dim v = Documento("01", "VENTA", dia, 11.3D)
