@@ -75,6 +75,19 @@ Public Class ConfiguracionTests
     End Sub
 
     <Fact>
+    Public Sub Menu_LogoVacio_AvisaSinImagen()
+        Dim menu As f_menu = Sesion()
+        Dim logo As Byte() = CType(PruebaBase.Sql("SELECT logo FROM datosgenerales").Rows(0)(0), Byte())
+        PruebaBase.Ejecutar("UPDATE datosgenerales SET logo = ''")
+        Try
+            Dim cargar = GetType(f_menu).GetMethod("CargarImagenDesdeProductos", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            Assert.Equal({"No se encontró una imagen en el registro."}, Responder(Sub() cargar.Invoke(menu, Nothing)))
+        Finally
+            PruebaBase.Ejecutar("UPDATE datosgenerales SET logo = 0x" & BitConverter.ToString(logo).Replace("-", ""))
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ModoOperacion_ConContrasenaDeAdministrador_LimpiaLasTablasYPasaAProduccion()
         Dim menu As f_menu = Sesion()
         PruebaBase.Ejecutar("INSERT INTO ord_grupos (nombre) VALUES ('GRUPO PRUEBA')")
