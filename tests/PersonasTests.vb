@@ -38,6 +38,7 @@ Public Class PersonasTests
             Assert.Equal("46613", r("codigo_actividad"))
             Assert.Equal("GT", r("pais_codigo"))
             Assert.Equal("", f.tnombrecliente.Text)
+            PruebaBase.Ejecutar("UPDATE clientes SET observaciones = 'NOTA' WHERE nombre = 'ANA PROVEEDORA'")
 
             ' Found among the suppliers, loaded and changed.
             f.tbuscar.Text = "12345-6"
@@ -53,6 +54,7 @@ Public Class PersonasTests
             Assert.Equal("Soyapango", r("ciudad"))
             Assert.Equal("Guatemala", r("pais"))
             Assert.Equal("GT", r("pais_codigo"))
+            Assert.Equal("NOTA", r("observaciones"))
         Finally
             f.Close()
         End Try
