@@ -343,6 +343,7 @@ Public Class ProductosTests
             catalogo.bbuscar.PerformClick()
             Celda(catalogo.ddatos, 0, 26)
             Dim item As f_itempersonalizado = DTE_Pro.My.MyProject.Forms.f_itempersonalizado
+            item.tcantidad.Text = "."
             item.tcantidad.Text = "3"
             item.bagregar.PerformClick()
             Assert.Equal(2, f.ddatos.Rows.Count)
