@@ -117,6 +117,22 @@ Public Class ReportesTests
     End Sub
 
     <Fact>
+    Public Sub Arqueo_SumaLasTransferenciasALosPagos()
+        Dim f = Reportes()
+        Try
+            PruebaBase.Ejecutar("INSERT INTO caja (fechainicio, fechainicio_count, nombre, contrasena, sucursal, apertura, estado) VALUES ('9/6/2024', " & FechaCount(Dia) & ", 'CAJA TRANSFER', '1', 'SUC1', 0, 'ACTIVA')")
+            Dim id As Integer = CInt(PruebaBase.Sql("SELECT MAX(id) FROM caja").Rows(0)(0))
+            PruebaBase.Ejecutar("INSERT INTO abonos (tipo, idcliente, nombre, fecha, fecha_count, doc_referencia, saldo_anterior, abono, saldo, caja, sucursal, fp_transferencia) VALUES ('CXC', 0, 'CLIENTE REPORTES', '10/6/2024', " & FechaCount(Dia) & ", 'N. 2', 6, 6, 0, '" & id & "-CAJA TRANSFER', 'SUC1', 6)")
+            f.tarqueo.Checked = True
+            f.tfiltro.SelectedItem = id & "-CAJA TRANSFER"
+            f.arqueo()
+            Assert.Equal("6.00", f.darqueo.Rows.Cast(Of DataGridViewRow).First(Function(x) CStr(x.Cells(0).Value) = "TOTAL PAGOS").Cells(1).Value)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ListasDe80mm_VentasEInventario_SeImprimen()
         Dim f = Reportes()
         Try
