@@ -114,6 +114,20 @@ Public Class ConfiguracionTests
     End Sub
 
     <Fact>
+    Public Sub ConfiguracionGeneral_GuardarConservaPOS58()
+        Dim menu As f_menu = Sesion()
+        Dim antes As String = PruebaBase.Sql("SELECT valor FROM configuraciones WHERE id = 9").Rows(0)(0).ToString
+        PruebaBase.Ejecutar("UPDATE configuraciones SET valor = 'si' WHERE id = 9")
+        Try
+            menu.FacturacionToolStripMenuItem.PerformClick()
+            Responder(Sub() DTE_Pro.My.MyProject.Forms.f_configuracion_facturacion.bguardarcambios.PerformClick(), "no")
+            Assert.Equal("si", PruebaBase.Sql("SELECT valor FROM configuraciones WHERE id = 9").Rows(0)(0))
+        Finally
+            PruebaBase.Ejecutar("UPDATE configuraciones SET valor = '" & antes & "' WHERE id = 9")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ConfiguracionGeneral_GuardaLosValores_YSucursalesAgregaYEdita()
         Dim menu As f_menu = Sesion()
         PruebaBase.Ejecutar("UPDATE configuraciones SET valor = 'no' WHERE id = 7")
