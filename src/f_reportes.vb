@@ -967,8 +967,7 @@ Public Class f_reportes
                 AddHandler printDoc.PrintPage,
                     Sub(sender As Object, e As PrintPageEventArgs)
 
-                        Dim fuenteCorto As New Font("Courier New", 10, FontStyle.Bold)
-                        Dim fuenteLargo As New Font("Courier New", 8)
+                        Using fuenteCorto As New Font("Courier New", 10, FontStyle.Bold), fuenteLargo As New Font("Courier New", 8)
 
                         Dim posX As Integer = 5
                         Dim posY As Integer = 5
@@ -1026,6 +1025,7 @@ Public Class f_reportes
                         e.Graphics.DrawString("TOTAL: $ " + total.ToString("0.00"), fuenteCorto, Brushes.Black, posX, posY)
 
                         e.HasMorePages = False
+                        End Using
                     End Sub
                 printDoc.Print()
             Case "Imprimir Inventarios"
@@ -1080,8 +1080,7 @@ Public Class f_reportes
                 AddHandler printDoc.PrintPage,
                     Sub(sender As Object, e As PrintPageEventArgs)
 
-                        Dim fuenteCorto As New Font("Courier New", 10, FontStyle.Bold)
-                        Dim fuenteLargo As New Font("Courier New", 8)
+                        Using fuenteCorto As New Font("Courier New", 10, FontStyle.Bold), fuenteLargo As New Font("Courier New", 8)
 
                         Dim posX As Integer = 5
                         Dim posY As Integer = 5
@@ -1142,6 +1141,7 @@ Public Class f_reportes
                         e.Graphics.DrawString("TOTAL EXISTENCIAS: " + total.ToString("0.##"), fuenteCorto, Brushes.Black, posX, posY)
 
                         e.HasMorePages = False
+                        End Using
                     End Sub
                 printDoc.Print()
         End Select
@@ -1324,10 +1324,7 @@ Public Class f_reportes
 
     Private Sub pdTicket_PrintPage(sender As Object, e As Printing.PrintPageEventArgs) Handles pdTicket.PrintPage
 
-        Dim fontTitulo As New Font("Consolas", 13, FontStyle.Bold)     ' título más grande
-        Dim fontNormal As New Font("Consolas", 10, FontStyle.Regular)  ' cuerpo
-        Dim fontBold As New Font("Consolas", 10, FontStyle.Bold)       ' negritas
-        Dim fontResaltado As New Font("Consolas", 12, FontStyle.Bold)
+        Using fontTitulo As New Font("Consolas", 13, FontStyle.Bold), fontNormal As New Font("Consolas", 10, FontStyle.Regular), fontBold As New Font("Consolas", 10, FontStyle.Bold), fontResaltado As New Font("Consolas", 12, FontStyle.Bold)
 
         Dim formatCulture As System.Globalization.CultureInfo = System.Globalization.CultureInfo.GetCultureInfo("en-US")
 
@@ -1463,6 +1460,7 @@ Public Class f_reportes
 
         e.HasMorePages = False
         rowIndex = 0 ' reset para la próxima impresión
+        End Using
 
     End Sub
 
