@@ -200,7 +200,7 @@ Public Class f_reportes
     End Sub
 
     Private Sub tkardex_CheckedChanged(sender As Object, e As EventArgs) Handles tkardex.CheckedChanged
-        f_rkardex1.Show()
+        If tkardex.Checked Then f_rkardex1.Show()
 
         bimprimirenticket.Visible = False
         lcodigo.Visible = True
@@ -460,7 +460,7 @@ Public Class f_reportes
                         egresos = egresos + r.Cells("valor").Value
                     Next
                     idcaja_nombre = idcaja + "-" + nombrecaja
-                    f_menu.dconsulta.DataSource = data.consultar("Select * from abonos where caja = '" + textosql(idcaja_nombre) + "'")
+                    f_menu.dconsulta.DataSource = data.consultar("Select * from abonos where fecha_count >= '" & Me.desde & "' and fecha_count <= '" & Me.hasta & "' and caja = '" + textosql(idcaja_nombre) + "'")
                     For Each r As DataGridViewRow In f_menu.dconsulta.Rows
                         abonos = abonos + (r.Cells("fp_efectivo").Value + r.Cells("fp_cheque").Value + r.Cells("fp_tarjeta").Value + r.Cells("fp_transferencia").Value + r.Cells("fp_otros").Value)
                     Next
@@ -573,15 +573,15 @@ Public Class f_reportes
             Case "Imprimir Libro de Notas de Credito"
 
                 Dim encabcezadoreportes As String = "REPORTE DE NOTAS DE CREDITO" + vbNewLine
-                encabcezadoreportes = "SUCURSAL : " + tsucursal.Text + vbNewLine
+                encabcezadoreportes = encabcezadoreportes + "SUCURSAL : " + tsucursal.Text + vbNewLine
                 encabcezadoreportes = encabcezadoreportes + "PERIODO DE DESDE : " + tdesde.Text + "  HASTA : " + thasta.Text
                 data.ejecutarcomandoOledb("Update datosgenerales set encabezadoreportes = '" + textosql(encabcezadoreportes) + "'")
 
                 f_libroventascf.Show()
 
             Case "Imprimir Libro de Ventas Factura"
-                Dim encabcezadoreportes As String = "LIBRO DE VENTAS"
-                encabcezadoreportes = encabcezadoreportes + "REPORTE DE COMPRAS" + vbNewLine
+                Dim encabcezadoreportes As String = ""
+                encabcezadoreportes = encabcezadoreportes + "LIBRO DE VENTAS" + vbNewLine
                 encabcezadoreportes = encabcezadoreportes + "SUCURSAL : " + tsucursal.Text + vbNewLine
                 encabcezadoreportes = encabcezadoreportes + "PERIODO DE DESDE : " + tdesde.Text + "  HASTA : " + thasta.Text
                 data.ejecutarcomandoOledb("Update datosgenerales set encabezadoreportes = '" + textosql(encabcezadoreportes) + "'")
@@ -967,8 +967,7 @@ Public Class f_reportes
                 AddHandler printDoc.PrintPage,
                     Sub(sender As Object, e As PrintPageEventArgs)
 
-                        Dim fuenteCorto As New Font("Courier New", 10, FontStyle.Bold)
-                        Dim fuenteLargo As New Font("Courier New", 8)
+                        Using fuenteCorto As New Font("Courier New", 10, FontStyle.Bold), fuenteLargo As New Font("Courier New", 8)
 
                         Dim posX As Integer = 5
                         Dim posY As Integer = 5
@@ -1026,6 +1025,7 @@ Public Class f_reportes
                         e.Graphics.DrawString("TOTAL: $ " + total.ToString("0.00"), fuenteCorto, Brushes.Black, posX, posY)
 
                         e.HasMorePages = False
+                        End Using
                     End Sub
                 printDoc.Print()
             Case "Imprimir Inventarios"
@@ -1080,8 +1080,7 @@ Public Class f_reportes
                 AddHandler printDoc.PrintPage,
                     Sub(sender As Object, e As PrintPageEventArgs)
 
-                        Dim fuenteCorto As New Font("Courier New", 10, FontStyle.Bold)
-                        Dim fuenteLargo As New Font("Courier New", 8)
+                        Using fuenteCorto As New Font("Courier New", 10, FontStyle.Bold), fuenteLargo As New Font("Courier New", 8)
 
                         Dim posX As Integer = 5
                         Dim posY As Integer = 5
@@ -1142,6 +1141,7 @@ Public Class f_reportes
                         e.Graphics.DrawString("TOTAL EXISTENCIAS: " + total.ToString("0.##"), fuenteCorto, Brushes.Black, posX, posY)
 
                         e.HasMorePages = False
+                        End Using
                     End Sub
                 printDoc.Print()
         End Select
@@ -1243,8 +1243,9 @@ Public Class f_reportes
             darqueo.Rows.Add("EFECTIVO", efectivo.ToString("N2"))
             darqueo.Rows.Add("CHEQUE", cheque.ToString("N2"))
             darqueo.Rows.Add("TARJETA", tarjeta.ToString("N2"))
+            darqueo.Rows.Add("TRANSFERENCIA", transferencia.ToString("N2"))
             darqueo.Rows.Add("OTROS", otros.ToString("N2"))
-            totalpagos = efectivo + cheque + tarjeta + otros
+            totalpagos = efectivo + cheque + tarjeta + transferencia + otros
             darqueo.Rows.Add("TOTAL PAGOS", totalpagos.ToString("N2"))
             darqueo.Rows.Add("")
             darqueo.Rows.Add("GASTOS")
@@ -1323,10 +1324,7 @@ Public Class f_reportes
 
     Private Sub pdTicket_PrintPage(sender As Object, e As Printing.PrintPageEventArgs) Handles pdTicket.PrintPage
 
-        Dim fontTitulo As New Font("Consolas", 13, FontStyle.Bold)     ' título más grande
-        Dim fontNormal As New Font("Consolas", 10, FontStyle.Regular)  ' cuerpo
-        Dim fontBold As New Font("Consolas", 10, FontStyle.Bold)       ' negritas
-        Dim fontResaltado As New Font("Consolas", 12, FontStyle.Bold)
+        Using fontTitulo As New Font("Consolas", 13, FontStyle.Bold), fontNormal As New Font("Consolas", 10, FontStyle.Regular), fontBold As New Font("Consolas", 10, FontStyle.Bold), fontResaltado As New Font("Consolas", 12, FontStyle.Bold)
 
         Dim formatCulture As System.Globalization.CultureInfo = System.Globalization.CultureInfo.GetCultureInfo("en-US")
 
@@ -1462,6 +1460,7 @@ Public Class f_reportes
 
         e.HasMorePages = False
         rowIndex = 0 ' reset para la próxima impresión
+        End Using
 
     End Sub
 
@@ -1513,7 +1512,7 @@ Public Class f_reportes
 
         Next
 
-        tfiltro.SelectedIndex = 0
+        If tfiltro.Items.Count > 0 Then tfiltro.SelectedIndex = 0
 
 
         tfiltro.DropDownStyle = ComboBoxStyle.DropDownList

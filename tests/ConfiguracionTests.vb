@@ -75,6 +75,19 @@ Public Class ConfiguracionTests
     End Sub
 
     <Fact>
+    Public Sub Menu_LogoVacio_AvisaSinImagen()
+        Dim menu As f_menu = Sesion()
+        Dim logo As Byte() = CType(PruebaBase.Sql("SELECT logo FROM datosgenerales").Rows(0)(0), Byte())
+        PruebaBase.Ejecutar("UPDATE datosgenerales SET logo = ''")
+        Try
+            Dim cargar = GetType(f_menu).GetMethod("CargarImagenDesdeProductos", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+            Assert.Equal({"No se encontró una imagen en el registro."}, Responder(Sub() cargar.Invoke(menu, Nothing)))
+        Finally
+            PruebaBase.Ejecutar("UPDATE datosgenerales SET logo = 0x" & BitConverter.ToString(logo).Replace("-", ""))
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ModoOperacion_ConContrasenaDeAdministrador_LimpiaLasTablasYPasaAProduccion()
         Dim menu As f_menu = Sesion()
         PruebaBase.Ejecutar("INSERT INTO ord_grupos (nombre) VALUES ('GRUPO PRUEBA')")
@@ -97,6 +110,20 @@ Public Class ConfiguracionTests
         Finally
             f.Close()
             PruebaBase.Ejecutar("UPDATE datosgenerales SET ambiente = '00'")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ConfiguracionGeneral_GuardarConservaPOS58()
+        Dim menu As f_menu = Sesion()
+        Dim antes As String = PruebaBase.Sql("SELECT valor FROM configuraciones WHERE id = 9").Rows(0)(0).ToString
+        PruebaBase.Ejecutar("UPDATE configuraciones SET valor = 'si' WHERE id = 9")
+        Try
+            menu.FacturacionToolStripMenuItem.PerformClick()
+            Responder(Sub() DTE_Pro.My.MyProject.Forms.f_configuracion_facturacion.bguardarcambios.PerformClick(), "no")
+            Assert.Equal("si", PruebaBase.Sql("SELECT valor FROM configuraciones WHERE id = 9").Rows(0)(0))
+        Finally
+            PruebaBase.Ejecutar("UPDATE configuraciones SET valor = '" & antes & "' WHERE id = 9")
         End Try
     End Sub
 
