@@ -49,7 +49,7 @@ Partial Public Class f_administradordte
         ddocumentosemitidos.DataSource = data.consultar("Select * from documentosemitidos where idoperacion = '" & idoperacionsql & "'")
         ' Kardex lines with a zero unit price are left out, so they never appear among the items.
         dkardex.DataSource = data.consultar("Select * from kardex where idoperacion = '" & idoperacionsql & "' and preciounitario <> 0")
-        Dim codgeneracion, qr, numcontrol, f1, sello, coddoc, Senior, cliente, vendedor As String
+        Dim codgeneracion, qr, numcontrol, f1, sello, coddoc, correo, cliente, vendedor As String
         Dim fp_efectivo, fp_cheque, fp_tarjeta, fp_transferencia, fp_otros As Single
         ' If no issued document matches, the page is cancelled and nothing prints.
         If ddocumentosemitidos.Rows.Count = 0 Then
@@ -62,7 +62,7 @@ Partial Public Class f_administradordte
             sello = Convert.ToString(ddocumentosemitidos.Rows(0).Cells("sello").Value)
             coddoc = Convert.ToString(ddocumentosemitidos.Rows(0).Cells("tipodocumento").Value)
             cliente = Convert.ToString(ddocumentosemitidos.Rows(0).Cells("cliente").Value)
-            Senior = Convert.ToString(ddocumentosemitidos.Rows(0).Cells("correo").Value)
+            correo = Convert.ToString(ddocumentosemitidos.Rows(0).Cells("correo").Value)
             Dim telefono As String = Convert.ToString(ddocumentosemitidos.Rows(0).Cells("telefono").Value)
             Dim direccion As String = Convert.ToString(ddocumentosemitidos.Rows(0).Cells("direccion").Value)
             Dim municipio As String = Convert.ToString(ddocumentosemitidos.Rows(0).Cells("municipio").Value)
@@ -171,7 +171,7 @@ Partial Public Class f_administradordte
                 e.Graphics.DrawString(cliente, ftitulo, Brushes.Black, New RectangleF(0, pwidth, MaxWidth, 300))
                 pwidth += CInt(e.Graphics.MeasureString(cliente, ftitulo, MaxWidth).Height) + 2
 
-                Dim cliente_correo As String = Convert.ToString(Senior).Trim
+                Dim cliente_correo As String = Convert.ToString(correo).Trim
                 If cliente_correo.Length > 0 Then
                     e.Graphics.DrawString("CORREO :", ftitulo, Brushes.Black, 0, pwidth)
                     pwidth += 10

@@ -357,15 +357,15 @@ Partial Public Class f_administradordte
 
     Private Sub tanuladas_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles tanuladas.LinkClicked
         Dim fechaInicial As Date = CDate("1/1/2024")
-        Dim dias, semanas As Integer
+        Dim desdeContador, hastaContador As Integer
         ' fecha_count stores days since 1 Jan 2024; 15 Jan 2024 gives 14. Day and month are both
         ' 1, so the date parses the same in any culture.
-        dias = DateDiff(DateInterval.Day, fechaInicial, tdesde.Value.Date)
-        ' Despite its name, this holds days too and serves as the inclusive upper bound.
-        semanas = DateDiff(DateInterval.Day, fechaInicial, thasta.Value.Date)
+        desdeContador = DateDiff(DateInterval.Day, fechaInicial, tdesde.Value.Date)
+        ' The inclusive upper bound.
+        hastaContador = DateDiff(DateInterval.Day, fechaInicial, thasta.Value.Date)
         ' Until a type button is clicked, metodo is Nothing and concatenates as an empty string,
         ' so only rows with an empty metodo match.
-        ddatos.DataSource = data.consultar("Select * from documentosemitidos where fecha_count >= '" & dias & "' and fecha_count <= '" & semanas & "' and metodo = '" & metodo & "' and estado = 'ANULADO'")
+        ddatos.DataSource = data.consultar("Select * from documentosemitidos where fecha_count >= '" & desdeContador & "' and fecha_count <= '" & hastaContador & "' and metodo = '" & metodo & "' and estado = 'ANULADO'")
     End Sub
 
 

@@ -122,7 +122,7 @@ Public Class f_trasladosyajustes
             ' ten days later it is 10.
             fd = "1/1/2024"
 
-            Dim weekno As Integer = DateDiff(DateInterval.Day, fd, Date.Now.Date)
+            Dim fechacount As Integer = DateDiff(DateInterval.Day, fd, Date.Now.Date)
             Dim correlativo As Integer
             f_menu.dconsulta.DataSource = data.consultar("Select * from correlativos where descripcion = 'operacion'")
 
@@ -165,7 +165,7 @@ Public Class f_trasladosyajustes
 
                 ' One kardex row per grid line; all of them share correlativodocumento as
                 ' idoperacion.
-                data.ejecutarcomandoOledb("Insert into kardex (fecha, fecha_count, idoperacion, tipoinventario , codigo, cantidad, descripcion, preciounitario, monto, tipodeventa, tipodocumento, doc_referencia, desde, para, metodo ) values ('" & Date.Now.Date & "', '" & weekno & "', '" & correlativodocumento & "', '" & ttipo.Text & "', '" & Replace(codigo, "'", "''") & "', '" & cantidad & "', '" & Replace(item, "'", "''") & "', '" & p & "', '" & st & "', 'AFECTAS', '" & tdocumento & "', '0', '" & Replace(tdesde.Text, "'", "''") & "', '" & Replace(tpara.Text, "'", "''") & "', '" & Replace(tpor.Text, "'", "''") & "')")
+                data.ejecutarcomandoOledb("Insert into kardex (fecha, fecha_count, idoperacion, tipoinventario , codigo, cantidad, descripcion, preciounitario, monto, tipodeventa, tipodocumento, doc_referencia, desde, para, metodo ) values ('" & Date.Now.Date & "', '" & fechacount & "', '" & correlativodocumento & "', '" & ttipo.Text & "', '" & Replace(codigo, "'", "''") & "', '" & cantidad & "', '" & Replace(item, "'", "''") & "', '" & p & "', '" & st & "', 'AFECTAS', '" & tdocumento & "', '0', '" & Replace(tdesde.Text, "'", "''") & "', '" & Replace(tpara.Text, "'", "''") & "', '" & Replace(tpor.Text, "'", "''") & "')")
 
                 Dim a As Boolean = False
                 ' dactualizarproductos holds each product code once, so the later stock refresh
@@ -185,7 +185,7 @@ Public Class f_trasladosyajustes
 
             ' total is the value last set by sumar. It is not recalculated from the rows during
             ' the save.
-            data.ejecutarcomandoOledb("Insert into documentosemitidos (fecha, fecha_count, idoperacion, tipodocumento, tipodocumento_codigo, cliente, cantidaditem, ventas_afectas, totalapagar, estado, desde, para, metodo) values ('" & Date.Now.Date & "', '" & weekno & "', '" & correlativodocumento & "', '" & tdocumento & "', '" & codigotipo & "', '" & Replace(tdescripcion.Text, "'", "''") & "', '" & nitems & "', '" & total & "', '" & total & "', '" & estado & "', '" & Replace(tdesde.Text, "'", "''") & "', '" & Replace(tpara.Text, "'", "''") & "', '" & tipodocumento & "')")
+            data.ejecutarcomandoOledb("Insert into documentosemitidos (fecha, fecha_count, idoperacion, tipodocumento, tipodocumento_codigo, cliente, cantidaditem, ventas_afectas, totalapagar, estado, desde, para, metodo) values ('" & Date.Now.Date & "', '" & fechacount & "', '" & correlativodocumento & "', '" & tdocumento & "', '" & codigotipo & "', '" & Replace(tdescripcion.Text, "'", "''") & "', '" & nitems & "', '" & total & "', '" & total & "', '" & estado & "', '" & Replace(tdesde.Text, "'", "''") & "', '" & Replace(tpara.Text, "'", "''") & "', '" & tipodocumento & "')")
             data.ejecutarcomandoOledb("Update correlativos set numero = '" & correlativodocumento & "' WHERE descripcion = 'operacion' ")
             ' Runs after every movement is written, so the refreshed stock includes this document.
             f_menu.actualizarexistencia()

@@ -331,10 +331,10 @@ Public Class imprimiendotkrapido
 
         ' Change is the sum of payments minus the total to pay. For example, 20.00 in cash against
         ' 17.35 gives 2.65. It is printed only when positive.
-        Dim cambioSingle As Decimal = (ValorPago(fp_efectivo) + ValorPago(fp_tarjeta) + ValorPago(fp_transferencia) + ValorPago(fp_cheque) + ValorPago(fp_otros)) - totalizando
+        Dim cambio As Decimal = (ValorPago(fp_efectivo) + ValorPago(fp_tarjeta) + ValorPago(fp_transferencia) + ValorPago(fp_cheque) + ValorPago(fp_otros)) - totalizando
         Dim pagadoDec As Decimal = (ValorPago(fp_efectivo) + ValorPago(fp_tarjeta) + ValorPago(fp_transferencia) + ValorPago(fp_cheque) + ValorPago(fp_otros))
-        If IsNumeric(cambioSingle) AndAlso Convert.ToDecimal(cambioSingle) > 0 Then
-            Dim value_dec_cambio As Decimal = Convert.ToDecimal(cambioSingle)
+        If IsNumeric(cambio) AndAlso Convert.ToDecimal(cambio) > 0 Then
+            Dim value_dec_cambio As Decimal = Convert.ToDecimal(cambio)
             Dim cambio_d2 As String = value_dec_cambio.ToString("F2")
 
             e.Graphics.DrawString("Cambio :", FuenteNormal, Brushes.Black, 10, Altura)
