@@ -138,25 +138,25 @@ Partial Public Class f_administradordte
 
                 e.Graphics.DrawString("GIRO:", ftitulo, Brushes.Black, 0, pwidth)
                 pwidth += 10
-                Dim emisor_giro As String = Convert.ToString(f_menu.emisor_actividad)
+                Dim emisor_giro As String = f_menu.emisor_actividad
                 e.Graphics.DrawString(emisor_giro, ftitulo, Brushes.Black, New RectangleF(0, pwidth, MaxWidth, 300))
                 pwidth += CInt(e.Graphics.MeasureString(emisor_giro, ftitulo, MaxWidth).Height) + 2
 
 
                 e.Graphics.DrawString("DIRECCION:", ftitulo, Brushes.Black, 0, pwidth)
                 pwidth += 10
-                Dim emisor_direccion As String = Convert.ToString(f_menu.suc_direccion)
+                Dim emisor_direccion As String = f_menu.suc_direccion
                 e.Graphics.DrawString(emisor_direccion, ftitulo, Brushes.Black, New RectangleF(0, pwidth, MaxWidth, 300))
                 pwidth += CInt(e.Graphics.MeasureString(emisor_direccion, ftitulo, MaxWidth).Height) + 2
                 ' Optional fields print only when they are non-empty after trimming, so blank
                 ' values leave no empty label.
-                Dim emisor_tel As String = Convert.ToString(If(f_menu.suc_telefono, "")).Trim
+                Dim emisor_tel As String = If(f_menu.suc_telefono, "").Trim
                 If emisor_tel.Length > 0 Then
                     e.Graphics.DrawString("TELEFONO :", ftitulo, Brushes.Black, 0, pwidth)
                     e.Graphics.DrawString(emisor_tel, ftitulo, Brushes.Black, Curh - (e.Graphics.MeasureString(emisor_tel, ftitulo).Width) - margback, pwidth)
                     pwidth += 12
                 End If
-                Dim emisor_correo As String = Convert.ToString(f_menu.emisor_correo).Trim
+                Dim emisor_correo As String = f_menu.emisor_correo.Trim
                 If emisor_correo.Length > 0 Then
                     e.Graphics.DrawString("CORREO :", ftitulo, Brushes.Black, 0, pwidth)
                     pwidth += 10
@@ -171,27 +171,27 @@ Partial Public Class f_administradordte
                 e.Graphics.DrawString(cliente, ftitulo, Brushes.Black, New RectangleF(0, pwidth, MaxWidth, 300))
                 pwidth += CInt(e.Graphics.MeasureString(cliente, ftitulo, MaxWidth).Height) + 2
 
-                Dim cliente_correo As String = Convert.ToString(correo).Trim
+                Dim cliente_correo As String = correo.Trim
                 If cliente_correo.Length > 0 Then
                     e.Graphics.DrawString("CORREO :", ftitulo, Brushes.Black, 0, pwidth)
                     pwidth += 10
                     e.Graphics.DrawString(cliente_correo, ftitulo, Brushes.Black, New RectangleF(0, pwidth, MaxWidth, 300))
                     pwidth += CInt(e.Graphics.MeasureString(cliente_correo, ftitulo, MaxWidth).Height) + 2
                 End If
-                Dim cliente_tel As String = Convert.ToString(telefono).Trim
+                Dim cliente_tel As String = telefono.Trim
                 If cliente_tel.Length > 0 Then
                     e.Graphics.DrawString("TELEFONO :", ftitulo, Brushes.Black, 0, pwidth)
                     pwidth += 10
                     e.Graphics.DrawString(cliente_tel, ftitulo, Brushes.Black, New RectangleF(0, pwidth, MaxWidth, 300))
                     pwidth += CInt(e.Graphics.MeasureString(cliente_tel, ftitulo, MaxWidth).Height) + 2
                 End If
-                Dim cliente_dir As String = Convert.ToString(direccion).Trim
+                Dim cliente_dir As String = direccion.Trim
                 If cliente_dir.Length > 0 Then
                     e.Graphics.DrawString("DIRECCION :", ftitulo, Brushes.Black, 0, pwidth)
                     pwidth += 10
                     ' The receiver address is printed together with the municipio and depto,
                     ' separated by commas.
-                    Dim direstatico As String = cliente_dir & ", " & Convert.ToString(municipio) & ", " & Convert.ToString(depto)
+                    Dim direstatico As String = cliente_dir & ", " & municipio & ", " & depto
                     e.Graphics.DrawString(direstatico, ftitulo, Brushes.Black, New RectangleF(0, pwidth, MaxWidth, 300))
                     pwidth += CInt(e.Graphics.MeasureString(direstatico, ftitulo, MaxWidth).Height) + 2
                 End If

@@ -190,8 +190,7 @@ Partial Public Class f_administradordte
                 Dim rutaCompleta As String = System.IO.Path.Combine(carpeta_temp, nombreArchivo)
                 imageqr.Save(rutaCompleta, System.Drawing.Imaging.ImageFormat.Png)
                 imageqr.Dispose()
-                Dim rutaImagenQR As String = rutaCompleta
-                Dim bytesImagen As Byte() = IO.File.ReadAllBytes(rutaImagenQR)
+                Dim bytesImagen As Byte() = IO.File.ReadAllBytes(rutaCompleta)
                 Dim hexString As String = BitConverter.ToString(bytesImagen).Replace("-", "")
                 ' Every PDF reads the QR code from datosgenerales, so this update has no WHERE
                 ' clause and must run before the report adapters Fill datosgenerales below. Each

@@ -84,7 +84,6 @@ Partial Public Class f_administradordte
         Dim totalprecio As Single = 265
         Dim margin As Integer = 10
 
-        Dim width As Integer = TotalWidth - (margin * 2)
         ' Column 5 of the selected ddatos row decides the layout. A value of "16" drops the issuer
         ' and recipient blocks here, and the QR code further down. ddatos must have a current row.
         If ddatos.CurrentRow.Cells(5).Value <> "16" Then
@@ -202,8 +201,7 @@ Partial Public Class f_administradordte
         Dim font As New Font(font3, FontStyle.Bold)
         ' The total is rounded to two decimals by going through an N2 string. For example, 17.456
         ' becomes 17.46.
-        total = CType(CType(total.ToString("N2"), Single), Single)
-        Dim totalDecimal As Decimal = total
+        total = CType(total.ToString("N2"), Single)
         e.Graphics.DrawString("_ _ _ _ _ _ _ _ _ _ _ _ _ _ _ _ _ _ _ _ _ _ _ _ _ _ _ _ _", font, Brushes.Black, 10, espacio)
         espacio += 20
         Dim decMonto3 As Decimal

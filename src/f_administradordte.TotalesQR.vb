@@ -60,11 +60,10 @@ Partial Public Class f_administradordte
         _image.Save(ruta, ImageFormat.Png)
         _image.Dispose()
 
-        Dim qr As String = "C:\dte\codigo_qr.png"
         Dim sqlQuery As String
 
-        ' Reads back the file just saved. This path must stay equal to ruta.
-        Dim arr() As Byte = File.ReadAllBytes(qr)
+        ' Reads back the file just saved.
+        Dim arr() As Byte = File.ReadAllBytes(ruta)
         ' BitConverter gives "89-50-4E"; removing dashes leaves "89504E", which after 0x forms a
         ' MySQL hex literal.
         Dim strQR As String = BitConverter.ToString(arr).Replace("-", "")

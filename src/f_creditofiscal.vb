@@ -29,7 +29,7 @@ Public Class f_creditofiscal
             Dim contrasena As String = f_menu.contrasena.ToString
             ' ExportarJsonYGuardar fills this text from the stored correo column only when it is
             ' empty or the sale itself sends it, so an address typed before clicking is kept.
-            Dim origen As String = tcorreo.Text.ToString
+            Dim origen As String = tcorreo.Text
             Dim asunto As String = f_menu.asunto.ToString
             Dim cuerpo As String = f_menu.cuerpo.ToString
             Dim servidor As String = f_menu.servidor.ToString

@@ -27,7 +27,7 @@ Public Class f_factura
 
             Dim fromAddress As String = f_menu.correo.ToString()
             Dim password As String = f_menu.contrasena.ToString()
-            Dim toAddress As String = Me.tcorreo.Text.ToString()
+            Dim toAddress As String = Me.tcorreo.Text
             Dim subject As String = f_menu.asunto.ToString()
             Dim body As String = f_menu.cuerpo.ToString()
             Dim server As String = f_menu.servidor.ToString()

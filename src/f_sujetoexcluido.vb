@@ -18,7 +18,7 @@ Public Class f_sujetoexcluido
             ' Configuración del servidor SMTP
             Dim correo As String = f_menu.correo.ToString
             Dim contrasena As String = f_menu.contrasena.ToString
-            Dim correo_destino As String = tcorreo.Text.ToString
+            Dim correo_destino As String = tcorreo.Text
             Dim asunto As String = f_menu.asunto.ToString
             Dim cuerpo As String = f_menu.cuerpo.ToString
             ' Variables para almacenar información del correreo

@@ -123,7 +123,6 @@ Public Class f_trasladosyajustes
             fd = "1/1/2024"
 
             Dim fechacount As Integer = DateDiff(DateInterval.Day, fd, Date.Now.Date)
-            Dim correlativo As Integer
             f_menu.dconsulta.DataSource = data.consultar("Select * from correlativos where descripcion = 'operacion'")
 
             Dim correlativodocumento As Integer

@@ -66,7 +66,6 @@ Public Class imprimiendotkrapido
         ' Centring uses x = (AnchoPapel - text width) / 2. For example, a name 185 wide starts at
         ' x = 50.
         Const AnchoPapel As Integer = 285
-        Const MargenIzquierdo As Single = 265
         Altura = 20
 
         'NOMBRE COMERCIAL
@@ -104,7 +103,6 @@ Public Class imprimiendotkrapido
         Ancho = 290
         Dim Columnas As Single = 265
         Dim Margen As Integer = 10
-        Dim Ancho_D As Integer = Ancho - (Margen * 2)
 
         e.Graphics.DrawString("DATOS DEL EMISOR : ", Fuente, Brushes.Black, 10, Altura)
         Altura = Altura + 25
@@ -333,9 +331,8 @@ Public Class imprimiendotkrapido
         ' 17.35 gives 2.65. It is printed only when positive.
         Dim cambio As Decimal = (ValorPago(fp_efectivo) + ValorPago(fp_tarjeta) + ValorPago(fp_transferencia) + ValorPago(fp_cheque) + ValorPago(fp_otros)) - totalizando
         Dim pagadoDec As Decimal = (ValorPago(fp_efectivo) + ValorPago(fp_tarjeta) + ValorPago(fp_transferencia) + ValorPago(fp_cheque) + ValorPago(fp_otros))
-        If IsNumeric(cambio) AndAlso Convert.ToDecimal(cambio) > 0 Then
-            Dim value_dec_cambio As Decimal = Convert.ToDecimal(cambio)
-            Dim cambio_d2 As String = value_dec_cambio.ToString("F2")
+        If IsNumeric(cambio) AndAlso cambio > 0 Then
+            Dim cambio_d2 As String = cambio.ToString("F2")
 
             e.Graphics.DrawString("Cambio :", FuenteNormal, Brushes.Black, 10, Altura)
             e.Graphics.DrawString(cambio_d2, FuenteNormal, Brushes.Black, Ancho - e.Graphics.MeasureString(cambio_d2, FuenteNormal).Width - 10, Altura)
