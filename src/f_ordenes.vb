@@ -1295,14 +1295,14 @@ Public Class f_ordenes
         ' The tip line appears only with a nonzero percentage, but the tip is added to the total
         ' either way.
         If f_menu.valor_propina <> 0 Then
-            Dim rectPropina As New RectangleF(x, y, ancho - 40, fuenteNegrita.GetHeight(e.Graphics))
+            Dim rectPropina As New RectangleF(x, y, ancho - margenDerecho, fuenteNegrita.GetHeight(e.Graphics))
             e.Graphics.DrawString(lpropina.Text & propina.ToString("C", cultura), fuenteNegrita, Brushes.Black, rectPropina.Right - e.Graphics.MeasureString(lpropina.Text & propina.ToString("C", cultura), fuenteNegrita).Width, y)
             y += 22
         End If
 
         ' Total
         total = CDec(CSng(total) + propina)
-        Dim rectTotal As New RectangleF(x, y, ancho - 40, fuenteNegrita.GetHeight(e.Graphics))
+        Dim rectTotal As New RectangleF(x, y, ancho - margenDerecho, fuenteNegrita.GetHeight(e.Graphics))
         e.Graphics.DrawString("TOTAL: " & total.ToString("C", cultura), fuenteNegrita, Brushes.Black, rectTotal.Right - e.Graphics.MeasureString("TOTAL: " & total.ToString("C", cultura), fuenteNegrita).Width, y)
         y += 22
 
