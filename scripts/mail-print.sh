@@ -1,5 +1,5 @@
 #!/bin/bash
-# Mail server and PDF printer for DTE Pro on this machine (issue 10). Run as root; idempotent.
+# Mail server and PDF printer for DTE Pro on this machine. Run as root; idempotent.
 # - Mail: exim (Debian's exim4-daemon-light) on 127.0.0.1:587 offering STARTTLS with a certificate for
 #   "localhost" from the local CA run/ca/ca.{crt,key}; after STARTTLS it accepts AUTH PLAIN/LOGIN of
 #   ventas@dtepro.local / correolocal and stores every message, whatever its recipient, in the Maildir

@@ -1,5 +1,5 @@
 #!/usr/bin/env bash
-# Stand-ins for the two outside servers the program calls (issue 9):
+# Stand-ins for the two outside servers the program calls:
 #   stubs/Firmador  the local signing service, http://localhost:8113/firmardocumento/
 #   stubs/ApiMH     the tax authority's API, plain HTTP on 127.0.0.1:8114, reached as
 #                   https://apitest.dtes.mh.gob.sv and https://api.dtes.mh.gob.sv through

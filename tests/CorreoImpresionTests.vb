@@ -6,7 +6,7 @@ Imports Newtonsoft.Json.Linq
 Imports DTE_Pro
 
 ''' <summary>
-''' Mail and printing (issue 10): what the program sends through the local mail server and prints on the
+''' Mail and printing: what the program sends through the local mail server and prints on the
 ''' default printer, read back where scripts/mail-print.sh keeps it (run/mail/new and run/print of the checkout).
 ''' </summary>
 Public Class CorreoImpresionTests
