@@ -156,8 +156,7 @@ Public Class f_mesasadmin
     Private Sub bguardarpropina_Click(sender As Object, e As EventArgs) Handles bguardarpropina.Click
         ' The tip is stored as text in configuraciones row 10. It is then copied to f_menu and
         ' f_ordenes recalculates its sums.
-        Dim propina As Single
-        If Not Single.TryParse(tpropina.Text, propina) Then
+        If Not IsNumeric(tpropina.Text) Then
             MsgBox("Escribe un valor numérico.", MsgBoxStyle.Information)
             tpropina.Focus()
             Exit Sub
