@@ -264,4 +264,27 @@ Public Class conexion
         Return i
     End Function
 
+    ''' <summary>
+    ''' The same command with its values as parameters, given as name, value, name, value...
+    ''' </summary>
+    Function ejecutarcomandoOledb(ByVal sql As String, ByVal ParamArray parametros() As Object) As Integer
+
+        Dim i As Integer = 0
+        Try
+            Using cn As New MySqlConnection(cnStr)
+                Using cmd As New MySqlCommand(sql, cn)
+                    For j As Integer = 0 To parametros.Length - 2 Step 2
+                        cmd.Parameters.AddWithValue(CStr(parametros(j)), parametros(j + 1))
+                    Next
+                    cn.Open()
+                    i = cmd.ExecuteNonQuery()
+                End Using
+            End Using
+        Catch ex As Exception
+            MsgBox("Error al ejecutar el comando" & vbCrLf & ex.Message)
+        End Try
+
+        Return i
+    End Function
+
 End Class

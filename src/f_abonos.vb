@@ -220,13 +220,13 @@ Public Class f_abonos
 
         ' 📝 Insertar abono
         data.ejecutarcomandoOledb(
-    "Insert into abonos (tipo, idcliente, nombre, fecha, fecha_count, doc_referencia, saldo_anterior, abono, saldo, caja, sucursal, fp_efectivo, fp_tarjeta, fp_cheque, fp_cheque_ref, fp_transferencia, fp_transferencia_ref, fp_otros, fp_otros_ref) values ('" &
-    modo & "', '" & tidcliente.Text & "', '" & tnombre.Text & "', '" & tfecha.Value.Date & "', '" & dias & "', '" & texto & "', '" & zsaldoanterior & "', '" & zabono & "', '" & zsaldoactual & "', '" & tcaja.Text & "', '" & f_menu.tsucursal.Text & "', '" &
-    tefectivo.Text & "', '" & ttarjeta.Text & "', '" & tcheque.Text & "', '" & tcheque_ref.Text & "', '" & ttransferencia.Text & "', '" & ttransferencia_ref.Text & "', '" & totraformadepago.Text & "', '" & totra_ref.Text & "')"
+    "Insert into abonos (tipo, idcliente, nombre, fecha, fecha_count, doc_referencia, saldo_anterior, abono, saldo, caja, sucursal, fp_efectivo, fp_tarjeta, fp_cheque, fp_cheque_ref, fp_transferencia, fp_transferencia_ref, fp_otros, fp_otros_ref) values (@tipo, @idcliente, @nombre, @fecha, @fecha_count, @doc_referencia, @saldo_anterior, @abono, @saldo, @caja, @sucursal, @fp_efectivo, @fp_tarjeta, @fp_cheque, @fp_cheque_ref, @fp_transferencia, @fp_transferencia_ref, @fp_otros, @fp_otros_ref)",
+    "@tipo", modo, "@idcliente", tidcliente.Text, "@nombre", tnombre.Text, "@fecha", CStr(tfecha.Value.Date), "@fecha_count", dias, "@doc_referencia", texto, "@saldo_anterior", zsaldoanterior, "@abono", zabono, "@saldo", zsaldoactual, "@caja", tcaja.Text, "@sucursal", f_menu.tsucursal.Text,
+    "@fp_efectivo", tefectivo.Text, "@fp_tarjeta", ttarjeta.Text, "@fp_cheque", tcheque.Text, "@fp_cheque_ref", tcheque_ref.Text, "@fp_transferencia", ttransferencia.Text, "@fp_transferencia_ref", ttransferencia_ref.Text, "@fp_otros", totraformadepago.Text, "@fp_otros_ref", totra_ref.Text
 )
 
         ' 🔃 Refrescar grilla
-        ddatos.DataSource = data.consultar("Select * from abonos where tipo = '" & modo & "' and idcliente = '" & tidcliente.Text & "' order by fecha_count")
+        ddatos.DataSource = data.consultar("Select * from abonos where tipo = @tipo and idcliente = @idcliente order by fecha_count", "@tipo", modo, "@idcliente", tidcliente.Text)
 
 
         ' 🔄 Actualizar variables globales

@@ -29,7 +29,7 @@ Public Class CuentasTests
     Private Shared Function Abonar(f As f_cuentasporcobraryporpagar, caja As String, monto As String, boton As String, clave As String, Optional ticket As DialogResult = DialogResult.Yes) As List(Of String)
         Clic(f.ddatos, 7, 0)
         Dim a As f_abonos = DTE_Pro.My.MyProject.Forms.f_abonos
-        a.tdocumentoreferencia.Text = "REC-" & monto
+        a.tdocumentoreferencia.Text = "REC D'ARCY-" & monto
         a.tefectivo.Text = monto
         a.tcaja.SelectedItem = caja
         Dim b As Button = If(boton = "abono", a.babonar, a.bdebitar)
@@ -54,6 +54,7 @@ Public Class CuentasTests
             Assert.Equal(25D, CDec(r("abono")))
             Assert.Equal(35D, CDec(r("saldo")))
             Assert.Equal(caja, r("caja"))
+            Assert.EndsWith("REF.REC D'ARCY-25", CStr(r("doc_referencia")))
             Assert.Equal(35D, Saldo(id))
             Assert.Single(Nuevos(AddressOf Impresos, antes))
         Finally
