@@ -6,17 +6,15 @@ Public Class f_metodos
     End Sub
 
     Private Sub ttipo_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ttipo.SelectedIndexChanged
-        ddatos.DataSource = data.consultar("Select * from ajustesdeinventario where metodo = '" & ttipo.Text & "'")
+        ddatos.DataSource = data.consultar("Select * from ajustesdeinventario where metodo = @metodo", "@metodo", ttipo.Text)
     End Sub
 
     Private Sub bregistrar_Click(sender As System.Object, e As System.EventArgs) Handles bregistrar.Click
         ' An empty description is refused and nothing is inserted.
         If tdescripcion.TextLength > 0 Then
-            ' Doubling each apostrophe keeps a quote typed in the description inside the SQL
-            ' string literal.
-            data.ejecutarcomandoOledb("insert into ajustesdeinventario (metodo, descripcion) values ('" & ttipo.Text & "', '" & tdescripcion.Text.Replace("'", "''") & "')")
+            data.ejecutarcomandoOledb("insert into ajustesdeinventario (metodo, descripcion) values (@metodo, @descripcion)", "@metodo", ttipo.Text, "@descripcion", tdescripcion.Text)
             ' Requerying by the current type shows the new method in the list.
-            ddatos.DataSource = data.consultar("Select * from ajustesdeinventario where metodo = '" & ttipo.Text & "'")
+            ddatos.DataSource = data.consultar("Select * from ajustesdeinventario where metodo = @metodo", "@metodo", ttipo.Text)
             MsgBox("Registrado exitosamente ", MsgBoxStyle.Information)
             tdescripcion.Clear()
         Else
@@ -33,7 +31,7 @@ Public Class f_metodos
             If respuesta = MsgBoxResult.Yes Then
                 ' Cell 0 is the hidden id column, which identifies the row to delete.
                 data.ejecutarcomandoOledb("delete from ajustesdeinventario where id = '" & ddatos.CurrentRow.Cells(0).Value & "'")
-                ddatos.DataSource = data.consultar("Select * from ajustesdeinventario where metodo = '" & ttipo.Text & "'")
+                ddatos.DataSource = data.consultar("Select * from ajustesdeinventario where metodo = @metodo", "@metodo", ttipo.Text)
             Else
                 ddatos.ClearSelection()
             End If

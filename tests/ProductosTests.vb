@@ -381,7 +381,7 @@ Public Class ProductosTests
     <Fact>
     Public Sub Ajuste_ConMetodoNuevo_EntraALaSucursal_YDestinosIgualesNo()
         Dim menu As f_menu = Sesion()
-        PruebaBase.Ejecutar("DELETE FROM ajustesdeinventario WHERE descripcion IN ('DONACION PRUEBA','BORRAR PRUEBA')")
+        PruebaBase.Ejecutar("DELETE FROM ajustesdeinventario WHERE descripcion IN ('DONACION PRUEBA','BORRAR\\PRUEBA')")
         PruebaBase.Ejecutar("DELETE FROM productos WHERE codigo = 'AJU-1'")
         PruebaBase.Ejecutar("INSERT INTO productos (codigo, descripcion, p1) VALUES ('AJU-1','AJUSTE UNO',4)")
         Dim f As f_trasladosyajustes = DTE_Pro.My.MyProject.Forms.f_trasladosyajustes
@@ -392,11 +392,11 @@ Public Class ProductosTests
             metodos.ttipo.Text = "ENTRADA"
             metodos.tdescripcion.Text = "DONACION PRUEBA"
             Responder(Sub() metodos.bregistrar.PerformClick())
-            metodos.tdescripcion.Text = "BORRAR PRUEBA"
+            metodos.tdescripcion.Text = "BORRAR\PRUEBA"
             Responder(Sub() metodos.bregistrar.PerformClick())
-            Dim borrar As Integer = metodos.ddatos.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(2).Value.ToString = "BORRAR PRUEBA").Index
+            Dim borrar As Integer = metodos.ddatos.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells(2).Value.ToString = "BORRAR\PRUEBA").Index
             Responder(Sub() Celda(metodos.ddatos, borrar, 3), "si")
-            Assert.Equal(1, PruebaBase.Sql("SELECT * FROM ajustesdeinventario WHERE descripcion IN ('DONACION PRUEBA','BORRAR PRUEBA')").Rows.Count)
+            Assert.Equal(1, PruebaBase.Sql("SELECT * FROM ajustesdeinventario WHERE descripcion IN ('DONACION PRUEBA','BORRAR\\PRUEBA')").Rows.Count)
             metodos.Close()
 
             f.bajustedeinventario.Checked = True
