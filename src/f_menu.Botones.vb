@@ -125,10 +125,10 @@ Partial Public Class f_menu
             ' Validar si es un usuario con contraseña igual y rol admin
             Dim consulta As String = ""
             consulta &= "SELECT * FROM usuarios "
-            consulta &= "WHERE contrasena = '" & inputPass.Replace("'", "''") & "' "
+            consulta &= "WHERE contrasena = @contrasena "
             consulta &= "AND rol = 'ADMINISTRADOR'"
 
-            Dim dt = data.consultar(consulta)
+            Dim dt = data.consultar(consulta, "@contrasena", inputPass)
 
             ' Verificar usuario
             If dt IsNot Nothing AndAlso dt.Rows.Count > 0 Then

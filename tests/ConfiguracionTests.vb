@@ -177,7 +177,7 @@ Public Class ConfiguracionTests
     Public Sub Correlativos_SoloConContrasenaDeAdministrador_GuardaElContador()
         Dim menu As f_menu = Sesion()
         Dim fila As DataRow = PruebaBase.Sql("SELECT id, suc1 FROM `cat-002` WHERE uso = 'x' ORDER BY id").Rows(0)
-        Assert.Equal({"Ingrese contraseña de administrador:", "Contraseña incorrecta o no tiene permisos de administrador."}, Responder(Sub() menu.CorrelativosToolStripMenuItem.PerformClick(), "mala", "").ToArray)
+        Assert.Equal({"Ingrese contraseña de administrador:", "Contraseña incorrecta o no tiene permisos de administrador."}, Responder(Sub() menu.CorrelativosToolStripMenuItem.PerformClick(), "mala\", "").ToArray)
         Assert.False(DTE_Pro.My.MyProject.Forms.bcorrelativos.Visible)
 
         Responder(Sub() menu.CorrelativosToolStripMenuItem.PerformClick(), "admin")
