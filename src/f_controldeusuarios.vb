@@ -3,9 +3,9 @@ Public Class f_controldeusuarios
 
     Dim data As New conexion
 
-    ' Duplica las comillas simples para que el valor no rompa la sentencia SQL
+    ' Duplica las barras invertidas y las comillas simples para que el valor no rompa la sentencia SQL
     Private Function textosql(ByVal valor As Object) As String
-        Return Convert.ToString(valor).Replace("'", "''")
+        Return Convert.ToString(valor).Replace("\", "\\").Replace("'", "''")
     End Function
 
     Private Sub f_controldeusuarios_Load(sender As Object, e As EventArgs) Handles MyBase.Load

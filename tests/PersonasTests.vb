@@ -121,12 +121,12 @@ Public Class PersonasTests
         Dim f As f_controldeusuarios = DTE_Pro.My.MyProject.Forms.f_controldeusuarios
         Try
             f.tusuario.Text = "cajero1"
-            f.tcontrasena.Text = "clave1"
+            f.tcontrasena.Text = "clave\1"
             f.trol.Text = "VENDEDOR"
             f.tsucursal.Text = "SUC1"
             f.bregistrar.PerformClick()
             Dim u As DataTable = PruebaBase.Sql("SELECT * FROM usuarios WHERE usuario = 'cajero1'")
-            Assert.Equal("clave1", u.Rows(0)("contrasena"))
+            Assert.Equal("clave\1", u.Rows(0)("contrasena"))
             Assert.Equal("VENDEDOR", u.Rows(0)("rol"))
             Dim fila As Integer = f.ddatos.Rows.Cast(Of DataGridViewRow).First(Function(x) CStr(x.Cells(1).Value) = "cajero1").Index
             Assert.Equal("●●●●●●●●", f.ddatos.Rows(fila).Cells(2).Value)
@@ -135,7 +135,7 @@ Public Class PersonasTests
             f.ddatos.Rows(fila).Cells(1).Value = "cajera1"
             Responder(Sub() Celda(f.ddatos, fila, 5), "si", "")
             u = PruebaBase.Sql("SELECT * FROM usuarios WHERE usuario = 'cajera1'")
-            Assert.Equal("clave1", u.Rows(0)("contrasena"))
+            Assert.Equal("clave\1", u.Rows(0)("contrasena"))
             ' A new password typed in the cell is saved.
             f.ddatos.Rows(fila).Cells(2).Value = "clave2"
             Responder(Sub() Celda(f.ddatos, fila, 5), "si", "")
