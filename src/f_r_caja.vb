@@ -21,9 +21,14 @@ Public Class f_r_caja
 
         ElseIf a = "Imprimir Caja x Rango" Then
 
-            ' Range mode never fills abonos, so payments print empty.
             documentosemitidosTableAdapter.xcajaxrangoFillBy(Me.dteproDataSet.documentosemitidos, f_reportes.desde, f_reportes.hasta, nombrecaja)
             gastosTableAdapter.xcajaxrangoFillBy(Me.dteproDataSet.gastos, f_reportes.desde, f_reportes.hasta, idcaja)
+
+            ' Payments of the range and branch; those of other registers are taken out.
+            abonosTableAdapter.xrangoysucursalFillBy(Me.dteproDataSet.abonos, f_reportes.desde, f_reportes.hasta, f_reportes.tsucursal.Text)
+            For Each abono In Me.dteproDataSet.abonos.Where(Function(r) Convert.ToString(r("caja")) <> nombrecaja).ToList()
+                Me.dteproDataSet.abonos.RemoveabonosRow(abono)
+            Next
 
         End If
         Me.ReportViewer1.RefreshReport()

@@ -50,6 +50,7 @@ Public Class ReportesTests
     <InlineData("tcxp", "", "f_cxc", "documentosemitidos")>
     <InlineData("tcajageneral", "caja", "f_r_caja", "documentosemitidos")>
     <InlineData("tcajaxrango", "caja", "f_r_caja", "gastos")>
+    <InlineData("tcajaxrango", "caja", "f_r_caja", "abonos")>
     <InlineData("tinventario", "", "f_rinventarios", "productos")>
     <InlineData("tkardex", "", "f_rkardex", "kardex")>
     <InlineData("r_librodeventascf", "", "f_libroventascf", "documentosemitidos")>
