@@ -338,7 +338,8 @@ Partial Public Class f_administradordte
 
                     Case Else
 
-                        If MsgBox("Desea eliminar este documento? ", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+                        ' A document without a sello (cell 42) is annulled once, by the block after this Select.
+                        If ddatos.CurrentRow.Cells(42).Value <> "" AndAlso MsgBox("Desea eliminar este documento? ", MsgBoxStyle.Information + MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                             'Eliminamos los detalles en kardex
                             data.ejecutarcomandoOledb("Update kardex set desde = 'ANULADA', para = 'ANULADA' where idoperacion = '" & EscaparSql(ddatos.CurrentRow.Cells(3).Value) & "'")
                             'Actualizamos kardex 

@@ -251,7 +251,8 @@ Public Class AdministradorTests
             f.bajustes.PerformClick()
             f.bbuscardte.PerformClick()
             Assert.Contains("; Exentas: $ 0.00 ; No Sujetas: $ 0.00", f.ttotal.Text)
-            Responder(Sub() Clic(f.ddatos, 62, Fila(f, op)), DialogResult.Yes, DialogResult.OK, DialogResult.No)
+            Dim avisos = Responder(Sub() Clic(f.ddatos, 62, Fila(f, op)), DialogResult.Yes, DialogResult.OK)
+            Assert.Single(avisos, Function(m) m.StartsWith("Desea eliminar"))
             Assert.Equal("ANULADO", PruebaBase.Sql("SELECT estado FROM documentosemitidos WHERE idoperacion = " & op).Rows(0)(0))
             Assert.Equal("ANULADA", PruebaBase.Sql("SELECT desde FROM kardex WHERE idoperacion = " & op).Rows(0)(0))
         Finally
