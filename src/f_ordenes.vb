@@ -792,6 +792,7 @@ Public Class f_ordenes
                             data.ejecutarcomandoOledb("Delete from ord_ordenes where id = '" + TextoSql(comanda) + "'")
                         End If
                         ddatos.Rows.Remove(ddatos.CurrentRow)
+                        sumar()
                     End If
 
                 End If

@@ -145,6 +145,7 @@ Public Class OrdenesTests
                 Else
                     Assert.Equal(2, f.ddatos.Rows.Count)
                     Assert.Equal(2, quedan)
+                    Assert.Equal("$1.98", f.ttotal.Text)  ' the pupusa and the soda and the 10 % tip
                 End If
             Next
         Finally
