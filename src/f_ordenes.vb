@@ -341,6 +341,17 @@ Public Class f_ordenes
 
 
     ''' <summary>
+    ''' Empties flpMain, disposing its buttons and the fonts that CrearBotonModerno gave them.
+    ''' </summary>
+    Private Sub LimpiarBotones()
+        For Each btn As Control In flpMain.Controls.Cast(Of Control).ToList()
+            Dim fuente As Font = btn.Font
+            btn.Dispose()
+            fuente.Dispose()
+        Next
+    End Sub
+
+    ''' <summary>
     ''' Tag is only an initial value; group, line and product buttons replace it with what their
     ''' click handler reads.
     ''' </summary>
@@ -374,7 +385,7 @@ Public Class f_ordenes
     Private Sub CargarGrupos()
         Dim dt As DataTable = data.consultar("SELECT nombre FROM ord_grupos ORDER BY nombre ASC")
 
-        flpMain.Controls.Clear()
+        LimpiarBotones()
         dconsulta.DataSource = Nothing
 
         If dt Is Nothing OrElse dt.Rows.Count = 0 Then
@@ -406,7 +417,7 @@ Public Class f_ordenes
 
         dconsulta.DataSource = dt
 
-        flpMain.Controls.Clear()
+        LimpiarBotones()
 
         If dt Is Nothing OrElse dt.Rows.Count = 0 Then
             ' Nada que cargar
@@ -454,7 +465,7 @@ Public Class f_ordenes
         dconsulta.DataSource = dtLineas
 
         ' Limpiar el área para ponerla en modo "navegación por líneas"
-        flpMain.Controls.Clear()
+        LimpiarBotones()
 
         If dtLineas Is Nothing Then Exit Sub
 
@@ -519,7 +530,7 @@ Public Class f_ordenes
     "SELECT id, codigo, descripcion, p1, p2, p3, comandar FROM productos WHERE linea = '" & TextoSql(info("descripcion")) & "' ORDER BY descripcion ASC")
 
         dconsulta.DataSource = dtProductos
-        flpMain.Controls.Clear()
+        LimpiarBotones()
 
         If dtProductos Is Nothing Then Exit Sub
 
@@ -852,7 +863,7 @@ Public Class f_ordenes
         dconsulta.DataSource = dtLineas
 
         ' Limpia el área principal
-        flpMain.Controls.Clear()
+        LimpiarBotones()
         If dtLineas Is Nothing OrElse dtLineas.Rows.Count = 0 Then
             Exit Sub
         End If
@@ -893,7 +904,7 @@ Public Class f_ordenes
 
         dconsulta.DataSource = dt
 
-        flpMain.Controls.Clear()
+        LimpiarBotones()
 
         If dt Is Nothing OrElse dt.Rows.Count = 0 Then
             ' Nada que cargar
@@ -933,7 +944,7 @@ Public Class f_ordenes
 
         dconsulta.DataSource = dt
 
-        flpMain.Controls.Clear()
+        LimpiarBotones()
 
         If dt Is Nothing OrElse dt.Rows.Count = 0 Then
             ' Nada que cargar
@@ -980,7 +991,7 @@ Public Class f_ordenes
         ' every product with a non-null description or code.
         Dim dtProductos As DataTable = data.consultar(sql)
         dconsulta.DataSource = dtProductos
-        flpMain.Controls.Clear()
+        LimpiarBotones()
 
         If dtProductos Is Nothing OrElse dtProductos.Rows.Count = 0 Then
             ' No hay resultados, salimos.

@@ -117,7 +117,9 @@ Public Class OrdenesTests
             ' Saving locks the screen again; then the occupied list shows the table.
             Assert.False(f.Enabled)
             Desbloquear("admin")
+            Dim grupos As List(Of Button) = f.flpMain.Controls.OfType(Of Button).ToList
             f.ToolStripMenuItem1.PerformClick()
+            Assert.True(grupos.All(Function(b) b.IsDisposed))
             Assert.Equal({"ORD-M1"}, f.flpMain.Controls.OfType(Of Button).Select(Function(b) b.Text).Where(Function(t) t.StartsWith("ORD-")).ToArray)
         Finally
             Cerrar(f)
