@@ -245,27 +245,8 @@ Public Class conexion
     End Function
 
     ''' <summary>
-    ''' On error this returns 0, which looks the same as a command that affected no rows.
-    ''' </summary>
-    Function ejecutarcomandoOledb(ByVal sql As String) As Integer
-
-        Dim i As Integer = 0
-        Try
-            Using cn As New MySqlConnection(cnStr)
-                Using cmd As New MySqlCommand(sql, cn)
-                    cn.Open()
-                    i = cmd.ExecuteNonQuery()
-                End Using
-            End Using
-        Catch ex As Exception
-            MsgBox("Error al ejecutar el comando" & vbCrLf & ex.Message)
-        End Try
-
-        Return i
-    End Function
-
-    ''' <summary>
-    ''' The same command with its values as parameters, given as name, value, name, value...
+    ''' On error this returns 0, which looks the same as a command that affected no rows. Values
+    ''' may follow as parameters, given as name, value, name, value...
     ''' </summary>
     Function ejecutarcomandoOledb(ByVal sql As String, ByVal ParamArray parametros() As Object) As Integer
 
